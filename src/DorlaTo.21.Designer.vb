@@ -1,0 +1,51 @@
+Partial Class DorlaTo
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents lb_ZI_LightLevel_94 As Label
+    Friend WithEvents lb_ZI_LightLevel_93 As Label
+    Friend WithEvents lb_ZI_LightLevel_92 As Label
+    Friend WithEvents lb_ZI_LightLevel_91 As Label
+    Friend WithEvents lb_ZI_LightLevel_90 As Label
+    Friend WithEvents lb_ZI_LightLevel_89 As Label
+    Friend WithEvents lb_ZI_LightLevel_88 As Label
+    Friend WithEvents lb_ZI_LightLevel_87 As Label
+    Friend WithEvents lb_ZI_LightLevel_86 As Label
+    Friend WithEvents lb_ZI_LightLevel_85 As Label
+    Friend WithEvents lb_ZI_LightLevel_84 As Label
+    Friend WithEvents lb_ZI_LightLevel_83 As Label
+    Friend WithEvents lb_ZI_LightLevel_82 As Label
+    Friend WithEvents lb_ZI_LightLevel_81 As Label
+    Friend WithEvents gb_ZI_SceneNames As GroupBox
+    Friend WithEvents lbl_ZI_Scene20 As Label
+    Friend WithEvents lbl_ZI_Scene19 As Label
+    Friend WithEvents lbl_ZI_Scene18 As Label
+    Friend WithEvents lbl_ZI_Scene17 As Label
+    Friend WithEvents lbl_ZI_Scene16 As Label
+    Friend WithEvents lbl_ZI_Scene15 As Label
+    Friend WithEvents lbl_ZI_Scene14 As Label
+    Friend WithEvents lbl_ZI_Scene13 As Label
+    Friend WithEvents lbl_ZI_Scene12 As Label
+    Friend WithEvents lbl_ZI_Scene11 As Label
+    Friend WithEvents lbl_ZI_Scene10 As Label
+    Friend WithEvents lbl_ZI_Scene09 As Label
+    Friend WithEvents lbl_ZI_Scene08 As Label
+    Friend WithEvents lbl_ZI_Scene07 As Label
+    Friend WithEvents lbl_ZI_Scene06 As Label
+    Friend WithEvents lbl_ZI_Scene05 As Label
+    Friend WithEvents lbl_ZI_Scene04 As Label
+    Friend WithEvents lbl_ZI_Scene03 As Label
+    Friend WithEvents lbl_ZI_Scene02 As Label
+    Friend WithEvents lbl_ZI_Scene01 As Label
+    Friend WithEvents tb_ZI_SceneName_20 As TextBox
+    Friend WithEvents tb_ZI_SceneName_19 As TextBox
+    Friend WithEvents tb_ZI_SceneName_18 As TextBox
+    Friend WithEvents tb_ZI_SceneName_17 As TextBox
+    Friend WithEvents tb_ZI_SceneName_16 As TextBox
+    Friend WithEvents tb_ZI_SceneName_15 As TextBox
+    Friend WithEvents tb_ZI_SceneName_14 As TextBox
+    Friend WithEvents tb_ZI_SceneName_13 As TextBox
+    Friend WithEvents tb_ZI_SceneName_12 As TextBox
+    Friend WithEvents tb_ZI_SceneName_11 As TextBox
+    Friend WithEvents tb_ZI_SceneName_10 As TextBox
+    Friend WithEvents tb_ZI_SceneName_09 As TextBox
+End Class

@@ -1,0 +1,54 @@
+Partial Class DorlaTo
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents cmd_LL_Scene_02 As System.Windows.Forms.Button
+    Friend WithEvents cmd_LL_Scene_01 As System.Windows.Forms.Button
+    Friend WithEvents lbl_LL_Scene_06 As System.Windows.Forms.Label
+    Friend WithEvents lbl_LL_Scene_04 As System.Windows.Forms.Label
+    Friend WithEvents lbl_LL_Scene_10 As System.Windows.Forms.Label
+    Friend WithEvents lbl_LL_Scene_07 As System.Windows.Forms.Label
+    Friend WithEvents lbl_LL_Scene_08 As System.Windows.Forms.Label
+    Friend WithEvents lbl_LL_Scene_09 As System.Windows.Forms.Label
+    Friend WithEvents lbl_LL_Scene_05 As System.Windows.Forms.Label
+    Friend WithEvents lbl_LL_Scene_03 As System.Windows.Forms.Label
+    Friend WithEvents lbl_LL_Scene_02 As System.Windows.Forms.Label
+    Friend WithEvents lbl_LL_Scene_01 As System.Windows.Forms.Label
+    Friend WithEvents lbl_LL_Scene_16 As System.Windows.Forms.Label
+    Friend WithEvents lbl_LL_Scene_14 As System.Windows.Forms.Label
+    Friend WithEvents lbl_LL_Scene_20 As System.Windows.Forms.Label
+    Friend WithEvents lbl_LL_Scene_17 As System.Windows.Forms.Label
+    Friend WithEvents lbl_LL_Scene_18 As System.Windows.Forms.Label
+    Friend WithEvents lbl_LL_Scene_19 As System.Windows.Forms.Label
+    Friend WithEvents lbl_LL_Scene_15 As System.Windows.Forms.Label
+    Friend WithEvents lbl_LL_Scene_13 As System.Windows.Forms.Label
+    Friend WithEvents lbl_LL_Scene_12 As System.Windows.Forms.Label
+    Friend WithEvents lbl_LL_Scene_11 As System.Windows.Forms.Label
+    Friend WithEvents Button1 As System.Windows.Forms.Button
+    Friend WithEvents gb_LL_FadeRate As System.Windows.Forms.GroupBox
+    Friend WithEvents gb_LL_SceneLink As System.Windows.Forms.GroupBox
+    Friend WithEvents lbl_LL_FadeRate As System.Windows.Forms.Label
+    Friend WithEvents gb_SI_ZoneSetup As System.Windows.Forms.GroupBox
+    Friend WithEvents cmdUpdateProcessor As System.Windows.Forms.Button
+    Friend WithEvents cmdDiscardChanges As System.Windows.Forms.Button
+    Friend WithEvents ts_lb_CurrentAddress As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents Panel1 As System.Windows.Forms.Panel
+    Friend WithEvents cmdConnect As System.Windows.Forms.Button
+    Friend WithEvents Menu_Settings_Reset As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SaveCurrentProcessorToFileToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator1 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ExitToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents OpenFileDialog As System.Windows.Forms.OpenFileDialog
+    Friend WithEvents SaveFileDialog As System.Windows.Forms.SaveFileDialog
+    Friend WithEvents LoadFromFileToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents chk_ZI_LightLevel_2 As System.Windows.Forms.CheckBox
+    Friend WithEvents chk_ZI_LightLevel_1 As System.Windows.Forms.CheckBox
+    Friend WithEvents chk_ZI_LightLevel_12 As System.Windows.Forms.CheckBox
+    Friend WithEvents chk_ZI_LightLevel_11 As System.Windows.Forms.CheckBox
+    Friend WithEvents chk_ZI_LightLevel_10 As System.Windows.Forms.CheckBox
+    Friend WithEvents chk_ZI_LightLevel_9 As System.Windows.Forms.CheckBox
+    Friend WithEvents chk_ZI_LightLevel_8 As System.Windows.Forms.CheckBox
+    Friend WithEvents chk_ZI_LightLevel_7 As System.Windows.Forms.CheckBox
+    Friend WithEvents chk_ZI_LightLevel_6 As System.Windows.Forms.CheckBox
+    Friend WithEvents chk_ZI_LightLevel_5 As System.Windows.Forms.CheckBox
+    Friend WithEvents chk_ZI_LightLevel_4 As System.Windows.Forms.CheckBox
+End Class

@@ -1,0 +1,53 @@
+Partial Class DorlaTo
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents MenuStrip1 As System.Windows.Forms.MenuStrip
+    Friend WithEvents Menu_File As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents StatusStrip1 As System.Windows.Forms.StatusStrip
+    Friend WithEvents Menu_Settings As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Menu_Setting_ComPortSettings As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ComPort As System.IO.Ports.SerialPort
+    Friend WithEvents ProgressBar1 As System.Windows.Forms.ToolStripProgressBar
+    Friend WithEvents CommsInfoText As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents CommsInfoText_Timer As System.Windows.Forms.Timer
+    Friend WithEvents MainTabs As System.Windows.Forms.TabControl
+    Friend WithEvents tab_SystemSetup As System.Windows.Forms.TabPage
+    Friend WithEvents tab_LightLevels As System.Windows.Forms.TabPage
+    Friend WithEvents tab_TimeClock As System.Windows.Forms.TabPage
+    Friend WithEvents SystemTreeView As System.Windows.Forms.TreeView
+    Friend WithEvents cms_ZoneNames As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents gbProcessorInfo As System.Windows.Forms.GroupBox
+    Friend WithEvents lb_SI_ControlChannelsUsed As System.Windows.Forms.Label
+    Friend WithEvents lbl_SI_NoOfZones As System.Windows.Forms.Label
+    Friend WithEvents lbl_SI_ProcessorName As System.Windows.Forms.Label
+    Friend WithEvents lbl_SI_ProcessorVersion As System.Windows.Forms.Label
+    Friend WithEvents gbZoneInfo As System.Windows.Forms.GroupBox
+    Friend WithEvents lb_ZI_NumberOfControlChannelsSpare As System.Windows.Forms.Label
+    Friend WithEvents lb_ZI_NumberOfControlChannels As System.Windows.Forms.Label
+    Friend WithEvents lb_ZI_ZoneName As System.Windows.Forms.Label
+    Friend WithEvents nud_SI_Channel_01 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents nud_SI_Channel_16 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents nud_SI_Channel_15 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents nud_SI_Channel_14 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents nud_SI_Channel_13 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents nud_SI_Channel_12 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents nud_SI_Channel_11 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents nud_SI_Channel_10 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents nud_SI_Channel_09 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents nud_SI_Channel_08 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents nud_SI_Channel_07 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents nud_SI_Channel_06 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents nud_SI_Channel_05 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents nud_SI_Channel_04 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents nud_SI_Channel_03 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents nud_SI_Channel_02 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents lb_SI_ZoneName_16 As System.Windows.Forms.Label
+    Friend WithEvents lb_SI_ZoneName_15 As System.Windows.Forms.Label
+    Friend WithEvents lb_SI_ZoneName_14 As System.Windows.Forms.Label
+    Friend WithEvents lb_SI_ZoneName_13 As System.Windows.Forms.Label
+    Friend WithEvents lb_SI_ZoneName_12 As System.Windows.Forms.Label
+    Friend WithEvents lb_SI_ZoneName_11 As System.Windows.Forms.Label
+    Friend WithEvents lb_SI_ZoneName_10 As System.Windows.Forms.Label
+    Friend WithEvents lb_SI_ZoneName_09 As System.Windows.Forms.Label
+    Friend WithEvents lb_SI_ZoneName_08 As System.Windows.Forms.Label
+End Class

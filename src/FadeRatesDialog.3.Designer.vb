@@ -1,0 +1,60 @@
+Partial Class FadeRatesDialog
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents lbl_Hrs10 As System.Windows.Forms.Label
+    Friend WithEvents nud_Min10 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents nud_Secs10 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents nud_Hrs10 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents lbl_Secs20 As System.Windows.Forms.Label
+    Friend WithEvents lbl_Mins20 As System.Windows.Forms.Label
+    Friend WithEvents lbl_Hrs20 As System.Windows.Forms.Label
+    Friend WithEvents nud_Min20 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents nud_Secs20 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents nud_Hrs20 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents lbl_Secs19 As System.Windows.Forms.Label
+    Friend WithEvents lbl_Mins19 As System.Windows.Forms.Label
+    Friend WithEvents lbl_Hrs19 As System.Windows.Forms.Label
+    Friend WithEvents nud_Min19 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents nud_Secs19 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents nud_Hrs19 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents lbl_Secs18 As System.Windows.Forms.Label
+    Friend WithEvents lbl_Mins18 As System.Windows.Forms.Label
+    Friend WithEvents lbl_Hrs18 As System.Windows.Forms.Label
+    Friend WithEvents nud_Min18 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents nud_Secs18 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents nud_Hrs18 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents lbl_Secs17 As System.Windows.Forms.Label
+    Friend WithEvents lbl_Mins17 As System.Windows.Forms.Label
+    Friend WithEvents lbl_Hrs17 As System.Windows.Forms.Label
+    Friend WithEvents nud_Min17 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents nud_Secs17 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents nud_Hrs17 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents lbl_Secs16 As System.Windows.Forms.Label
+    Friend WithEvents lbl_Mins16 As System.Windows.Forms.Label
+    Friend WithEvents lbl_Hrs16 As System.Windows.Forms.Label
+    Friend WithEvents nud_Min16 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents nud_Secs16 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents nud_Hrs16 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents lbl_Secs15 As System.Windows.Forms.Label
+    Friend WithEvents lbl_Mins15 As System.Windows.Forms.Label
+    Friend WithEvents lbl_Hrs15 As System.Windows.Forms.Label
+    Friend WithEvents nud_Min15 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents nud_Secs15 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents nud_Hrs15 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents lbl_Secs14 As System.Windows.Forms.Label
+    Friend WithEvents lbl_Mins14 As System.Windows.Forms.Label
+    Friend WithEvents lbl_Hrs14 As System.Windows.Forms.Label
+    Friend WithEvents nud_Min14 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents nud_Secs14 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents nud_Hrs14 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents lbl_Secs13 As System.Windows.Forms.Label
+    Friend WithEvents lbl_Mins13 As System.Windows.Forms.Label
+    Friend WithEvents lbl_Hrs13 As System.Windows.Forms.Label
+    Friend WithEvents nud_Min13 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents nud_Secs13 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents nud_Hrs13 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents lbl_Secs12 As System.Windows.Forms.Label
+    Friend WithEvents lbl_Mins12 As System.Windows.Forms.Label
+    Friend WithEvents lbl_Hrs12 As System.Windows.Forms.Label
+
+End Class

@@ -1,0 +1,63 @@
+Partial Class SceneLinkDialog
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents lbl_After01 As System.Windows.Forms.Label
+    Friend WithEvents lbl_Scene01 As System.Windows.Forms.Label
+    Friend WithEvents lbl_Sec01 As System.Windows.Forms.Label
+    Friend WithEvents cb_Scene01 As System.Windows.Forms.ComboBox
+    Friend WithEvents lbl_Min01 As System.Windows.Forms.Label
+    Friend WithEvents nud_Min01 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents lbl_Hrs01 As System.Windows.Forms.Label
+    Friend WithEvents nud_Hrs01 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents nud_Sec01 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents lbl_After02 As System.Windows.Forms.Label
+    Friend WithEvents lbl_Scene02 As System.Windows.Forms.Label
+    Friend WithEvents lbl_Sec02 As System.Windows.Forms.Label
+    Friend WithEvents cb_Scene02 As System.Windows.Forms.ComboBox
+    Friend WithEvents lbl_Min02 As System.Windows.Forms.Label
+    Friend WithEvents nud_Min02 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents lbl_Hrs02 As System.Windows.Forms.Label
+    Friend WithEvents nud_Hrs02 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents nud_Sec02 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents lbl_After03 As System.Windows.Forms.Label
+    Friend WithEvents lbl_Scene03 As System.Windows.Forms.Label
+    Friend WithEvents lbl_Sec03 As System.Windows.Forms.Label
+    Friend WithEvents cb_Scene03 As System.Windows.Forms.ComboBox
+    Friend WithEvents lbl_Min03 As System.Windows.Forms.Label
+    Friend WithEvents nud_Min03 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents lbl_Hrs03 As System.Windows.Forms.Label
+    Friend WithEvents nud_Hrs03 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents nud_Sec03 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents lbl_After04 As System.Windows.Forms.Label
+    Friend WithEvents lbl_Scene04 As System.Windows.Forms.Label
+    Friend WithEvents lbl_Sec04 As System.Windows.Forms.Label
+    Friend WithEvents cb_Scene04 As System.Windows.Forms.ComboBox
+    Friend WithEvents lbl_Min04 As System.Windows.Forms.Label
+    Friend WithEvents nud_Min04 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents lbl_Hrs04 As System.Windows.Forms.Label
+    Friend WithEvents nud_Hrs04 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents nud_Sec04 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents lbl_After05 As System.Windows.Forms.Label
+    Friend WithEvents lbl_Scene05 As System.Windows.Forms.Label
+    Friend WithEvents lbl_Sec05 As System.Windows.Forms.Label
+    Friend WithEvents cb_Scene05 As System.Windows.Forms.ComboBox
+    Friend WithEvents lbl_Min05 As System.Windows.Forms.Label
+    Friend WithEvents nud_Min05 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents lbl_Hrs05 As System.Windows.Forms.Label
+    Friend WithEvents nud_Hrs05 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents nud_Sec05 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents lbl_After06 As System.Windows.Forms.Label
+    Friend WithEvents lbl_Scene06 As System.Windows.Forms.Label
+    Friend WithEvents lbl_Sec06 As System.Windows.Forms.Label
+    Friend WithEvents cb_Scene06 As System.Windows.Forms.ComboBox
+    Friend WithEvents lbl_Min06 As System.Windows.Forms.Label
+    Friend WithEvents nud_Min06 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents lbl_Hrs06 As System.Windows.Forms.Label
+    Friend WithEvents nud_Hrs06 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents nud_Sec06 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents lbl_After07 As System.Windows.Forms.Label
+    Friend WithEvents lbl_Scene07 As System.Windows.Forms.Label
+    Friend WithEvents lbl_Sec07 As System.Windows.Forms.Label
+    Friend WithEvents cb_Scene07 As System.Windows.Forms.ComboBox
+
+End Class
