@@ -69,7 +69,7 @@ Partial Public Class DorlaTo
         If flg = True Then
             MainTabs.TabPages.Remove(tab_MemRead)
         Else
-            MainTabs.TabPages.Add(Me.TabPage_MemoryRead)
+            MainTabs.TabPages.Add(tab_MemRead)
         End If
     End Sub
 #End Region

@@ -48,10 +48,315 @@ Partial Public Class DorlaTo
     ''' </summary>
     Friend WithEvents ck_ZI_ChanPatch_64 As System.Windows.Forms.CheckBox
 
+    ' The form's state. The modules read and write these as DorlaTo.X. Processor addresses run 0 to 16,
+    ' zones 0 to 16, channels 1 to 96, scenes 1 to 20, time cues 1 to 160 and memory bytes 0 to 20480.
+    ' Each Backup_X is shaped exactly like X, because the code Array.Copy's between them.
+    Public CurrentSystem As Integer, CurrentZone As Integer, CurrentControl As Integer
+    Public CurrentScene(16, 16) As Short
+    Public CurrentTextBox As String
+    Public RL_TimeRL_Sent As Integer
+    Public ProcessorMemory(16, 20480) As String, ProcessorMemoryStore(16, 20480) As String
+    Public OfflineMemory(16, 20480) As String, OfflineMemoryStore(16, 20480) As String
+    Public FileMemory(16, 20480) As String
+    Public SaveToFileMemory(16) As String
+    Public ProcessorVersion(16) As String, Backup_ProcessorVersion(16) As String
+    Public ProcessorID(16) As String
+    Public SystemName(16) As String, Backup_SystemName(16) As String
+    Public NumberOfZonesInProcessor(16) As Short, Backup_NumberOfZonesInProcessor(16) As Short
+    Public NumberOfControlChannels(16, 16) As Short, Backup_NumberOfControlChannels(16, 16) As Short
+    Public FirstChannelNumberOfZone(16, 16) As Short, Backup_FirstChannelNumberOfZone(16, 16) As Short
+    Public OutputChannelPatch(16, 144) As Short, Backup_OutputChannelPatch(16, 144) As Short
+    Public OutputControlPatch(16, 16, 96) As Short, Backup_OutputControlPatch(16, 16, 96) As Short
+    Public Output144Chan(16) As Boolean, Backup_Output144Chan(16) As Boolean
+    Public SwitchModePatch(16, 97) As Boolean, Backup_SwitchModePatch(16, 97) As Boolean
+    Public RelaySwitchPatch(16, 64) As Short, Backup_RelaySwitchPatch(16, 64) As Short
+    Public RelaySwitchFunctions(16, 64) As Short, Backup_RelaySwitchFunctions(16, 64) As Short
+    Public ZoneMasteringPatch(16, 16, 16) As Boolean, Backup_ZoneMasteringPatch(16, 16, 16) As Boolean
+    Public ZoneName(16, 16) As String, Backup_ZoneName(16, 16) As String
+    Public SceneName(16, 16, 20) As String, Backup_SceneName(16, 16, 20) As String
+    Public ControlChannelName(16, 16, 96) As String, Backup_ControlChannelName(16, 16, 96) As String
+    Public LightLevels(16, 16, 96, 20) As Short, Backup_LightLevels(16, 16, 96, 20) As Short
+    Public CurrentLightLevels(16, 16, 96) As Short, Backup_CurrentLightLevels(16, 16, 96) As Short
+    Public SliderLevels(96) As Short
+    Public FadeRates(16, 16, 20) As Integer, Backup_FadeRates(16, 16, 20) As Integer
+    Public SceneLinkDelay(16, 16, 20) As Integer, Backup_SceneLinkDelay(16, 16, 20) As Integer
+    Public SceneLinkScene(16, 16, 20) As Short, Backup_SceneLinkScene(16, 16, 20) As Short
+    Public LightLevels_CheckBoxes(16, 16, 96, 4) As Boolean
+    Public LightLevels_CheckBoxes_Group(16, 16) As Short
+    Public TimeClock_Active(16, 160) As Boolean, Backup_TimeClock_Active(16, 160) As Boolean
+    Public TimeClock_BeforeNotAfter(16, 160) As Boolean, Backup_TimeClock_BeforeNotAfter(16, 160) As Boolean
+    Public TimeClock_SunRise(16, 160) As Boolean, Backup_TimeClock_SunRise(16, 160) As Boolean
+    Public TimeClock_SunSet(16, 160) As Boolean, Backup_TimeClock_SunSet(16, 160) As Boolean
+    Public TimeClock_Day(16, 160) As Short, Backup_TimeClock_Day(16, 160) As Short
+    Public TimeClock_Date_Day(16, 160) As Short, Backup_TimeClock_Date_Day(16, 160) As Short
+    Public TimeClock_Date_Month(16, 160) As Short, Backup_TimeClock_Date_Month(16, 160) As Short
+    Public TimeClock_Time_Hour(16, 160) As Short, Backup_TimeClock_Time_Hour(16, 160) As Short
+    Public TimeClock_Time_Min(16, 160) As Short, Backup_TimeClock_Time_Min(16, 160) As Short
+    Public TimeClock_Scene(16, 160) As Short, Backup_TimeClock_Scene(16, 160) As Short
+    Public TimeClock_Zone(16, 160, 16) As Boolean, Backup_TimeClock_Zone(16, 160, 16) As Boolean
+    Public TimeClock_TimeandDate(16) As Date
+    Public User_SystemName(16) As String, User_ProcessorSerialNumber(16) As String, User_DateLastUpdated(16) As String
+    Public User_NumberOfScenes(16, 16) As Short
+    Public User_DesignerName As String = "", User_CompanyName As String = "", User_ProjectName As String = ""
+    ' Blocks already read from each processor.
+    Public bolBasicConfig(16), bolRelaySwitch(16), bolZoneMastering(16), bolNames_ZoneNames(16) As Boolean
+    Public bolNames_SceneNames(16, 16) As Boolean
+    Public bolNames_ChannelNames(16), bolLightFade_Light(16), bolLightFade_Fade(16), bolLightFade_Link(16) As Boolean
+    Public bolMinorConfig(16), bolZoneLink(16), bolCurrentLightLevels(16), bolTimeCues(16) As Boolean
+    Public bolSunSetRise(16), bolUserMemory(16), bolCheckForTimeClock(16), bolTimeClockAvailable(16) As Boolean
+    ' Changes waiting to be written to each processor.
+    Public bolUpdate_BasicConfig(16), bolUpdate_RelaySwitch(16), bolUpdate_TimeCues(16) As Boolean
+    Public bolUpdate_UserMemory(16), bolUpdate_CurrentLightLevels(16) As Boolean
+    Public bolDontUpdate, bolOnline, bolPercentage, bolSaveScene, bolIgnorCheckBox, bolIgnorSliderCheckBoxes As Boolean
+    Public colPaleGreen As Color = Color.FromArgb(192, 255, 192)
+    Public colPaleRed As Color = Color.FromArgb(255, 192, 192)
+    Public colSceneIndication As Color = Color.Red
+
 #End Region
 
 #Region "Restricted Methods"
+    Public Sub New()
+        InitializeComponent()
+        ' Names are read with .Length and .TrimEnd before anything has filled them, so they start empty.
+        For a As Integer = 0 To 16
+            SystemName(a) = ""
+            User_SystemName(a) = ""
+            User_ProcessorSerialNumber(a) = ""
+            User_DateLastUpdated(a) = ""
+            For z As Integer = 0 To 16
+                ZoneName(a, z) = ""
+            Next
+        Next
+    End Sub
 #End Region
 
+#Region "Form Events"
+    Private Sub DorlaTo_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        ' The memory-read tab stays hidden until Ctrl + double-click on the status-bar address.
+        MainTabs.TabPages.Remove(tab_MemRead)
+        If My.Settings.ComPortName <> "" Then ComPort.PortName = My.Settings.ComPortName
+
+        AddCheckBox_SwitchMode()
+        IntialRelayScreenSetup()
+
+        ' Nothing is selected until a system is connected, worked offline or loaded from a file.
+        HideAllGroupBoxes()
+        SI_HideLightLevelSliders()
+        SI_HideChannelSelectRadioButtons()
+        lbl_SS_SelectSystem.Visible = True
+        lbl_LL_SelectZone.Visible = True
+        lbl_TC_SelectSystem.Visible = True
+        tmr_OneSec.Enabled = True
+
+        ' The sizing code works on the form's default instance, so it follows the window only once
+        ' the form is made.
+        DorlaTo_Resize(Me, EventArgs.Empty)
+        AddHandler Me.Resize, AddressOf DorlaTo_Resize
+    End Sub
+
+    Private Sub DorlaTo_Resize(ByVal sender As Object, ByVal e As System.EventArgs)
+        SizeChange_DorlaTo()
+        SizeChange()
+    End Sub
+
+    Private Sub DorlaTo_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
+        SU_ManageSaveDiscard()
+        If ComPort.IsOpen Then ComPort.Close()
+    End Sub
+
+    Private Sub ExitToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ExitToolStripMenuItem.Click
+        Me.Close()
+    End Sub
+
+    Private Sub Menu_Settings_Reset_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Menu_Settings_Reset.Click
+        My.Settings.Reset()
+    End Sub
+
+    Private Sub CommsInfoText_Timer_Tick(ByVal sender As Object, ByVal e As System.EventArgs) Handles CommsInfoText_Timer.Tick
+        ' Messages such as SI_MaxControlReached's stay up until the timer clears them.
+        CommsInfoText.Text = ""
+        CommsInfoText.BackColor = StatusStrip1.BackColor
+        CommsInfoText_Timer.Enabled = False
+    End Sub
+#End Region
+
+#Region "Connect, Offline, Tree, Save and Discard"
+    Private Sub cmdConnect_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdConnect.Click
+        SU_ManageSaveDiscard()
+        bolOnline = True
+        ' GetSystemInfo opens the port, finds the processors and builds the tree.
+        If Not GetSystemInfo() Then
+            bolOnline = False
+            Exit Sub
+        End If
+        For intAddress As Short = 0 To 16
+            If ProcessorVersion(intAddress) <> "" Then Send_SystemSettings(intAddress)
+        Next
+    End Sub
+
+    Private Sub cmdOffline_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdOffline.Click
+        SU_ManageSaveDiscard()
+        bolOnline = False
+        If ComPort.IsOpen Then ComPort.Close()
+        ProcessorVersion(1) = "V57.Offline"
+        Q57_Offline_SetFactoryDefaults(1)
+        SetupTreeView()
+    End Sub
+
+    Private Sub SystemTreeView_BeforeSelect(ByVal sender As Object, ByVal e As System.Windows.Forms.TreeViewCancelEventArgs) Handles SystemTreeView.BeforeSelect
+        SU_ManageSaveDiscard()
+    End Sub
+
+    Private Sub SystemTreeView_AfterSelect(ByVal sender As Object, ByVal e As System.Windows.Forms.TreeViewEventArgs) Handles SystemTreeView.AfterSelect
+        ' Labels read "(S-NN)   name" and "(Z-NN)   name"; zone 0 means no zone is selected.
+        Dim strPath() As String = e.Node.FullPath.Split("\"c)
+        CurrentSystem = CInt(strPath(0).Substring(3, 2))
+        CurrentZone = 0
+        If strPath.Length > 1 Then CurrentZone = CInt(strPath(1).Substring(3, 2))
+        ts_lb_CurrentAddress.Text = "S-" & CurrentSystem.ToString("D2") & ", Z-" & CurrentZone.ToString("D2")
+        lbl_SS_SelectSystem.Visible = False
+        lbl_TC_SelectSystem.Visible = False
+        If e.Node.Level = 0 Then SetupTreeView_System(CurrentSystem)
+        RefreshTab()
+    End Sub
+
+    Private Sub SystemTreeView_BeforeExpand(ByVal sender As Object, ByVal e As System.Windows.Forms.TreeViewCancelEventArgs) Handles SystemTreeView.BeforeExpand
+        ' A zone's controls and outputs are read when it is first opened; "CH1" holds its place.
+        If e.Node.Level = 1 AndAlso e.Node.Nodes(0).Text = "CH1" Then SetupTreeView_Zone(CInt(e.Node.Parent.Text.Substring(3, 2)))
+    End Sub
+
+    Private Sub MainTabs_Selecting(ByVal sender As Object, ByVal e As System.Windows.Forms.TabControlCancelEventArgs) Handles MainTabs.Selecting
+        SU_ManageSaveDiscard()
+    End Sub
+
+    Private Sub MainTabs_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles MainTabs.SelectedIndexChanged
+        RefreshTab()
+    End Sub
+
+    ''' <summary>Moves the channel panel to the selected tab and brings that tab up to date.</summary>
+    Private Sub RefreshTab()
+        SizeChange()
+        If SystemTreeView.SelectedNode Is Nothing Then Exit Sub
+        If MainTabs.SelectedTab Is tab_SystemSetup Then
+            gb_ZI_ChannelPatch.Parent = gbZoneInfo
+            SU_SystemSetup()
+        ElseIf MainTabs.SelectedTab Is tab_LightLevels Then
+            SU_LightLevels()
+        ElseIf MainTabs.SelectedTab Is tab_TimeClock Then
+            SU_TimeClock()
+        ElseIf MainTabs.SelectedTab Is tab_Relays Then
+            SU_Relays()
+        End If
+    End Sub
+
+    Private Sub cmdUpdateProcessor_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdUpdateProcessor.Click
+        Dim intSystem As Short = CShort(CurrentSystem)
+
+        If bolUpdate_BasicConfig(intSystem) Then
+            Write_BasicConfig(intSystem, False)
+            bolUpdate_BasicConfig(intSystem) = False
+        End If
+        If bolUpdate_RelaySwitch(intSystem) Then
+            Write_RelaySwitch(intSystem, False)
+            bolUpdate_RelaySwitch(intSystem) = False
+        End If
+
+        ' Names have no pending flag: a name that differs from its backup is written.
+        Dim bolNames As Boolean = SystemName(intSystem) <> Backup_SystemName(intSystem)
+        For intZone As Short = 1 To 16
+            bolNames = bolNames OrElse ZoneName(intSystem, intZone) <> Backup_ZoneName(intSystem, intZone)
+        Next
+        If bolNames Then Write_Names_Zone(intSystem, False)
+        For intZone As Short = 1 To 16
+            For intScene As Short = 1 To 20
+                If SceneName(intSystem, intZone, intScene) <> Backup_SceneName(intSystem, intZone, intScene) Then
+                    Write_Names_Scene(intSystem, intZone, False)
+                    Exit For
+                End If
+            Next
+        Next
+        bolNames = False
+        For intZone As Short = 1 To 16
+            For intChannel As Short = 1 To 96
+                bolNames = bolNames OrElse ControlChannelName(intSystem, intZone, intChannel) <> Backup_ControlChannelName(intSystem, intZone, intChannel)
+            Next
+        Next
+        If bolNames Then Write_Names_Channel(intSystem, False)
+
+        If bolUpdate_TimeCues(intSystem) Then
+            Write_TimeCues(intSystem, False)
+            bolUpdate_TimeCues(intSystem) = False
+        End If
+        If bolUpdate_UserMemory(intSystem) Then
+            Write_UserMemory(intSystem, False)
+            bolUpdate_UserMemory(intSystem) = False
+        End If
+
+        ' Hidden first, so SU_ManageSaveDiscard only takes the new backups.
+        cmdUpdateProcessor.Visible = False
+        SU_ManageSaveDiscard()
+        If SystemTreeView.SelectedNode IsNot Nothing AndAlso SystemTreeView.SelectedNode.Level = 0 Then SetupTreeView_System(intSystem)
+        RefreshTab()
+    End Sub
+
+    Private Sub cmdDiscardChanges_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdDiscardChanges.Click
+        Array.Copy(Backup_NumberOfControlChannels, NumberOfControlChannels, NumberOfControlChannels.Length)
+        Array.Copy(Backup_FirstChannelNumberOfZone, FirstChannelNumberOfZone, FirstChannelNumberOfZone.Length)
+        Array.Copy(Backup_NumberOfZonesInProcessor, NumberOfZonesInProcessor, NumberOfZonesInProcessor.Length)
+        Array.Copy(Backup_OutputChannelPatch, OutputChannelPatch, OutputChannelPatch.Length)
+        Array.Copy(Backup_OutputControlPatch, OutputControlPatch, OutputControlPatch.Length)
+        Array.Copy(Backup_Output144Chan, Output144Chan, Output144Chan.Length)
+        Array.Copy(Backup_SwitchModePatch, SwitchModePatch, SwitchModePatch.Length)
+        Array.Copy(Backup_SystemName, SystemName, SystemName.Length)
+        Array.Copy(Backup_ZoneName, ZoneName, ZoneName.Length)
+        Array.Copy(Backup_SceneName, SceneName, SceneName.Length)
+        Array.Copy(Backup_ControlChannelName, ControlChannelName, ControlChannelName.Length)
+        Array.Copy(Backup_LightLevels, LightLevels, LightLevels.Length)
+        Array.Copy(Backup_FadeRates, FadeRates, FadeRates.Length)
+        Array.Copy(Backup_SceneLinkDelay, SceneLinkDelay, SceneLinkDelay.Length)
+        Array.Copy(Backup_SceneLinkScene, SceneLinkScene, SceneLinkScene.Length)
+        Array.Copy(Backup_RelaySwitchPatch, RelaySwitchPatch, RelaySwitchPatch.Length)
+        Array.Copy(Backup_RelaySwitchFunctions, RelaySwitchFunctions, RelaySwitchFunctions.Length)
+        Array.Copy(Backup_TimeClock_Active, TimeClock_Active, TimeClock_Active.Length)
+        Array.Copy(Backup_TimeClock_BeforeNotAfter, TimeClock_BeforeNotAfter, TimeClock_BeforeNotAfter.Length)
+        Array.Copy(Backup_TimeClock_SunRise, TimeClock_SunRise, TimeClock_SunRise.Length)
+        Array.Copy(Backup_TimeClock_SunSet, TimeClock_SunSet, TimeClock_SunSet.Length)
+        Array.Copy(Backup_TimeClock_Day, TimeClock_Day, TimeClock_Day.Length)
+        Array.Copy(Backup_TimeClock_Date_Day, TimeClock_Date_Day, TimeClock_Date_Day.Length)
+        Array.Copy(Backup_TimeClock_Date_Month, TimeClock_Date_Month, TimeClock_Date_Month.Length)
+        Array.Copy(Backup_TimeClock_Time_Hour, TimeClock_Time_Hour, TimeClock_Time_Hour.Length)
+        Array.Copy(Backup_TimeClock_Time_Min, TimeClock_Time_Min, TimeClock_Time_Min.Length)
+        Array.Copy(Backup_TimeClock_Scene, TimeClock_Scene, TimeClock_Scene.Length)
+        Array.Copy(Backup_TimeClock_Zone, TimeClock_Zone, TimeClock_Zone.Length)
+
+        ' User memory has no backup, so it is read again.
+        Dim intSystem As Short = CShort(CurrentSystem)
+        bolUserMemory(intSystem) = False
+        Get_UserMemory(intSystem)
+        bolUpdate_BasicConfig(intSystem) = False
+        bolUpdate_RelaySwitch(intSystem) = False
+        bolUpdate_TimeCues(intSystem) = False
+        bolUpdate_UserMemory(intSystem) = False
+        cmdUpdateProcessor.Visible = False
+        RefreshTab()
+    End Sub
+
+    Private Sub cmdUpdateProcessor_VisibleChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmdUpdateProcessor.VisibleChanged
+        ' The code only ever shows the Update button; Discard goes with it.
+        cmdDiscardChanges.Visible = cmdUpdateProcessor.Visible
+    End Sub
+#End Region
+
+#Region "System Setup"
+#End Region
+
+#Region "Light Levels"
+#End Region
+
+#Region "Time Clock and Relays"
+#End Region
+
+#Region "Files"
+#End Region
 
 End Class

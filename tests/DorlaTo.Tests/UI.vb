@@ -1,0 +1,92 @@
+Imports System.Threading
+
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
+''' <summary>
+''' Runs each test on its own STA thread, as the program runs on its UI thread. The project's
+''' default form instance (My.Forms.DorlaTo, used by every module as DorlaTo) is kept per thread,
+''' so each test gets a fresh main window. Dialogs that the jobs open (message boxes, input boxes,
+''' the project's own dialogs) are answered by a timer on that thread while they are modal.
+''' </summary>
+Public Module UI
+    Private ReadOnly answers As New Queue(Of Object)
+    Private WithEvents tmrAnswer As System.Windows.Forms.Timer
+    Public Shown As New List(Of String)
+
+    Public Sub Run(ByVal body As Action)
+        Dim failure As Exception = Nothing
+        Dim t As New Thread(Sub()
+                                Try
+                                    body()
+                                Catch ex As Exception
+                                    failure = ex
+                                Finally
+                                    If tmrAnswer IsNot Nothing Then tmrAnswer.Dispose()
+                                    For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
+                                        f.Dispose()
+                                    Next
+                                End Try
+                            End Sub)
+        t.SetApartmentState(ApartmentState.STA)
+        t.Start()
+        If Not t.Join(TimeSpan.FromMinutes(3)) Then Throw New TimeoutException("test thread did not finish")
+        If failure IsNot Nothing Then Throw New Exception(failure.Message, failure)
+    End Sub
+
+    ''' <summary>Shows the main window as the program does (Load, first Resize) and returns it.</summary>
+    Public Function Start() As DorlaTo
+        answers.Clear()
+        Shown.Clear()
+        tmrAnswer = New System.Windows.Forms.Timer With {.Interval = 50, .Enabled = True}
+        Dim f As DorlaTo = My.Forms.DorlaTo
+        f.Show()
+        Application.DoEvents()
+        Return f
+    End Function
+
+    ''' <summary>
+    ''' Queues answers for the next modal windows, in order: a String clicks the button with that
+    ''' text (a message box's "Yes"/"No", or for an input box the text to type before OK), an
+    ''' Action(Of Form) works on the dialog itself.
+    ''' </summary>
+    Public Sub Answer(ByVal ParamArray items() As Object)
+        For Each item In items
+            answers.Enqueue(item)
+        Next
+    End Sub
+
+    Private Sub tmrAnswer_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles tmrAnswer.Tick
+        For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
+            If Not f.Modal OrElse Not f.Visible Then Continue For
+            Dim texts = AllControls(f).Select(Function(c) c.Text).ToList()
+            Shown.Add(String.Join(" | ", texts))
+            If answers.Count = 0 Then Throw New InvalidOperationException("unanswered dialog: " & Shown.Last())
+            Dim item = answers.Dequeue()
+            If TypeOf item Is Action(Of Form) Then
+                CType(item, Action(Of Form))(f)
+            Else
+                Dim box = AllControls(f).OfType(Of TextBox).FirstOrDefault()
+                Dim button = AllControls(f).OfType(Of Button).FirstOrDefault(Function(b) b.Text.Replace("&", "") = CStr(item))
+                If button Is Nothing AndAlso box IsNot Nothing Then
+                    box.Text = CStr(item)
+                    button = AllControls(f).OfType(Of Button).First(Function(b) b.Text.Replace("&", "") = "OK")
+                End If
+                button.PerformClick()
+            End If
+            Exit For
+        Next
+    End Sub
+
+    Public Function AllControls(ByVal parent As Control) As IEnumerable(Of Control)
+        Return parent.Controls.Cast(Of Control).SelectMany(Function(c) {c}.Concat(AllControls(c)))
+    End Function
+
+    ''' <summary>Lets queued events and timers run for a while.</summary>
+    Public Sub Pump(Optional ByVal ms As Integer = 100)
+        Dim until = DateTime.Now.AddMilliseconds(ms)
+        Do
+            Application.DoEvents()
+            Thread.Sleep(10)
+        Loop While DateTime.Now < until
+    End Sub
+End Module
