@@ -348,6 +348,41 @@ Partial Public Class DorlaTo
 #End Region
 
 #Region "System Setup"
+    ''' <summary>
+    ''' One handler serves all 144 output boxes; the number after the last "_" is the output. A tick
+    ''' patches that output to the chosen channel (or relay), a cleared box frees it.
+    ''' </summary>
+    Private Sub ck_ZI_ChanPatch_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles _
+            ck_ZI_ChanPatch_1.CheckedChanged, ck_ZI_ChanPatch_2.CheckedChanged, ck_ZI_ChanPatch_3.CheckedChanged, ck_ZI_ChanPatch_4.CheckedChanged, ck_ZI_ChanPatch_5.CheckedChanged, ck_ZI_ChanPatch_6.CheckedChanged, _
+            ck_ZI_ChanPatch_7.CheckedChanged, ck_ZI_ChanPatch_8.CheckedChanged, ck_ZI_ChanPatch_9.CheckedChanged, ck_ZI_ChanPatch_10.CheckedChanged, ck_ZI_ChanPatch_11.CheckedChanged, ck_ZI_ChanPatch_12.CheckedChanged, _
+            ck_ZI_ChanPatch_13.CheckedChanged, ck_ZI_ChanPatch_14.CheckedChanged, ck_ZI_ChanPatch_15.CheckedChanged, ck_ZI_ChanPatch_16.CheckedChanged, ck_ZI_ChanPatch_17.CheckedChanged, ck_ZI_ChanPatch_18.CheckedChanged, _
+            ck_ZI_ChanPatch_19.CheckedChanged, ck_ZI_ChanPatch_20.CheckedChanged, ck_ZI_ChanPatch_21.CheckedChanged, ck_ZI_ChanPatch_22.CheckedChanged, ck_ZI_ChanPatch_23.CheckedChanged, ck_ZI_ChanPatch_24.CheckedChanged, _
+            ck_ZI_ChanPatch_25.CheckedChanged, ck_ZI_ChanPatch_26.CheckedChanged, ck_ZI_ChanPatch_27.CheckedChanged, ck_ZI_ChanPatch_28.CheckedChanged, ck_ZI_ChanPatch_29.CheckedChanged, ck_ZI_ChanPatch_30.CheckedChanged, _
+            ck_ZI_ChanPatch_31.CheckedChanged, ck_ZI_ChanPatch_32.CheckedChanged, ck_ZI_ChanPatch_33.CheckedChanged, ck_ZI_ChanPatch_34.CheckedChanged, ck_ZI_ChanPatch_35.CheckedChanged, ck_ZI_ChanPatch_36.CheckedChanged, _
+            ck_ZI_ChanPatch_37.CheckedChanged, ck_ZI_ChanPatch_38.CheckedChanged, ck_ZI_ChanPatch_39.CheckedChanged, ck_ZI_ChanPatch_40.CheckedChanged, ck_ZI_ChanPatch_41.CheckedChanged, ck_ZI_ChanPatch_42.CheckedChanged, _
+            ck_ZI_ChanPatch_43.CheckedChanged, ck_ZI_ChanPatch_44.CheckedChanged, ck_ZI_ChanPatch_45.CheckedChanged, ck_ZI_ChanPatch_46.CheckedChanged, ck_ZI_ChanPatch_47.CheckedChanged, ck_ZI_ChanPatch_48.CheckedChanged, _
+            ck_ZI_ChanPatch_49.CheckedChanged, ck_ZI_ChanPatch_50.CheckedChanged, ck_ZI_ChanPatch_51.CheckedChanged, ck_ZI_ChanPatch_52.CheckedChanged, ck_ZI_ChanPatch_53.CheckedChanged, ck_ZI_ChanPatch_54.CheckedChanged, _
+            ck_ZI_ChanPatch_55.CheckedChanged, ck_ZI_ChanPatch_56.CheckedChanged, ck_ZI_ChanPatch_57.CheckedChanged, ck_ZI_ChanPatch_58.CheckedChanged, ck_ZI_ChanPatch_59.CheckedChanged, ck_ZI_ChanPatch_60.CheckedChanged, _
+            ck_ZI_ChanPatch_61.CheckedChanged, ck_ZI_ChanPatch_62.CheckedChanged, ck_ZI_ChanPatch_63.CheckedChanged, ck_ZI_ChanPatch_64.CheckedChanged, ck_ZI_ChanPatch_65.CheckedChanged, ck_ZI_ChanPatch_66.CheckedChanged, _
+            ck_ZI_ChanPatch_67.CheckedChanged, ck_ZI_ChanPatch_68.CheckedChanged, ck_ZI_ChanPatch_69.CheckedChanged, ck_ZI_ChanPatch_70.CheckedChanged, ck_ZI_ChanPatch_71.CheckedChanged, ck_ZI_ChanPatch_72.CheckedChanged, _
+            ck_ZI_ChanPatch_73.CheckedChanged, ck_ZI_ChanPatch_74.CheckedChanged, ck_ZI_ChanPatch_75.CheckedChanged, ck_ZI_ChanPatch_76.CheckedChanged, ck_ZI_ChanPatch_77.CheckedChanged, ck_ZI_ChanPatch_78.CheckedChanged, _
+            ck_ZI_ChanPatch_79.CheckedChanged, ck_ZI_ChanPatch_80.CheckedChanged, ck_ZI_ChanPatch_81.CheckedChanged, ck_ZI_ChanPatch_82.CheckedChanged, ck_ZI_ChanPatch_83.CheckedChanged, ck_ZI_ChanPatch_84.CheckedChanged, _
+            ck_ZI_ChanPatch_85.CheckedChanged, ck_ZI_ChanPatch_86.CheckedChanged, ck_ZI_ChanPatch_87.CheckedChanged, ck_ZI_ChanPatch_88.CheckedChanged, ck_ZI_ChanPatch_89.CheckedChanged, ck_ZI_ChanPatch_90.CheckedChanged, _
+            ck_ZI_ChanPatch_91.CheckedChanged, ck_ZI_ChanPatch_92.CheckedChanged, ck_ZI_ChanPatch_93.CheckedChanged, ck_ZI_ChanPatch_94.CheckedChanged, ck_ZI_ChanPatch_95.CheckedChanged, ck_ZI_ChanPatch_96.CheckedChanged, _
+            ck_ZI_ChanPatch_97.CheckedChanged, ck_ZI_ChanPatch_98.CheckedChanged, ck_ZI_ChanPatch_99.CheckedChanged, ck_ZI_ChanPatch_100.CheckedChanged, ck_ZI_ChanPatch_101.CheckedChanged, ck_ZI_ChanPatch_102.CheckedChanged, _
+            ck_ZI_ChanPatch_103.CheckedChanged, ck_ZI_ChanPatch_104.CheckedChanged, ck_ZI_ChanPatch_105.CheckedChanged, ck_ZI_ChanPatch_106.CheckedChanged, ck_ZI_ChanPatch_107.CheckedChanged, ck_ZI_ChanPatch_108.CheckedChanged, _
+            ck_ZI_ChanPatch_109.CheckedChanged, ck_ZI_ChanPatch_110.CheckedChanged, ck_ZI_ChanPatch_111.CheckedChanged, ck_ZI_ChanPatch_112.CheckedChanged, ck_ZI_ChanPatch_113.CheckedChanged, ck_ZI_ChanPatch_114.CheckedChanged, _
+            ck_ZI_ChanPatch_115.CheckedChanged, ck_ZI_ChanPatch_116.CheckedChanged, ck_ZI_ChanPatch_117.CheckedChanged, ck_ZI_ChanPatch_118.CheckedChanged, ck_ZI_ChanPatch_119.CheckedChanged, ck_ZI_ChanPatch_120.CheckedChanged, _
+            ck_ZI_ChanPatch_121.CheckedChanged, ck_ZI_ChanPatch_122.CheckedChanged, ck_ZI_ChanPatch_123.CheckedChanged, ck_ZI_ChanPatch_124.CheckedChanged, ck_ZI_ChanPatch_125.CheckedChanged, ck_ZI_ChanPatch_126.CheckedChanged, _
+            ck_ZI_ChanPatch_127.CheckedChanged, ck_ZI_ChanPatch_128.CheckedChanged, ck_ZI_ChanPatch_129.CheckedChanged, ck_ZI_ChanPatch_130.CheckedChanged, ck_ZI_ChanPatch_131.CheckedChanged, ck_ZI_ChanPatch_132.CheckedChanged, _
+            ck_ZI_ChanPatch_133.CheckedChanged, ck_ZI_ChanPatch_134.CheckedChanged, ck_ZI_ChanPatch_135.CheckedChanged, ck_ZI_ChanPatch_136.CheckedChanged, ck_ZI_ChanPatch_137.CheckedChanged, ck_ZI_ChanPatch_138.CheckedChanged, _
+            ck_ZI_ChanPatch_139.CheckedChanged, ck_ZI_ChanPatch_140.CheckedChanged, ck_ZI_ChanPatch_141.CheckedChanged, ck_ZI_ChanPatch_142.CheckedChanged, ck_ZI_ChanPatch_143.CheckedChanged, ck_ZI_ChanPatch_144.CheckedChanged
+        If bolIgnorCheckBox OrElse CurrentControl < 1 Then Exit Sub
+        Dim thisBox As CheckBox = sender
+        SI_UpdateOutputPatches(CurrentSystem, CShort(thisBox.Name.Substring(thisBox.Name.LastIndexOf("_") + 1)), CurrentControl, thisBox.Checked)
+        bolUpdate_BasicConfig(CurrentSystem) = True
+        cmdUpdateProcessor.Visible = True
+    End Sub
 #End Region
 
 #Region "Light Levels"
