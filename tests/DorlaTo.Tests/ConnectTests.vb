@@ -17,4 +17,150 @@ Public Class ConnectTests
                    Assert.StartsWith("(Z-01)   ", f.SystemTreeView.Nodes(0).Nodes(0).Text)
                End Sub)
     End Sub
+
+    <Fact>
+    Public Sub ConnectReadsASingleProcessorInterface()
+        UI.Run(Sub()
+                   Dim f = Processor.Connect(UI.Start(), "--single")
+                   Assert.Equal({"(S-00)   System 00"}, Labels(f.SystemTreeView.Nodes))
+                   Assert.Equal({"(Z-01)   Zone 01", "(Z-02)   Zone 02", "(Z-03)   Zone 03"}, Labels(f.SystemTreeView.Nodes(0).Nodes))
+                   Assert.Equal("V57.12", f.ProcessorVersion(0))
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub ConnectToAPortThatCannotOpenAsksAndLeavesAnEmptyTree()
+        UI.Run(Sub()
+                   Dim f = UI.Start()
+                   f.MainTabs.SelectedTab = f.tab_TimeClock
+                   f.ComPort.PortName = "/dev/ttyUSB-none"
+                   UI.Answer("No")
+                   f.cmdConnect.PerformClick()
+                   Assert.Contains("Com port could not be opened, try again?", UI.Shown.Single())
+                   Assert.False(f.bolOnline)
+                   Assert.Equal(0, f.SystemTreeView.Nodes.Count)
+                   Assert.Equal(0, f.MainTabs.SelectedIndex)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub WorkOfflineShowsTheFactoryDefaultProcessor()
+        UI.Run(Sub()
+                   Dim f = UI.Start()
+                   f.cmdOffline.PerformClick()
+                   Assert.False(f.bolOnline)
+                   Assert.Equal("V57.Offline", f.ProcessorVersion(1))
+                   Assert.Equal({"(S-01)   System 01"}, Labels(f.SystemTreeView.Nodes))
+                   Assert.StartsWith("(Z-01)   ", f.SystemTreeView.Nodes(0).Nodes(0).Text)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub TreeSelectsProcessorZoneAndControl()
+        UI.Run(Sub()
+                   Dim f = UI.Start()
+                   f.cmdOffline.PerformClick()
+                   Dim system = f.SystemTreeView.Nodes(0)
+                   f.SystemTreeView.SelectedNode = system
+                   Assert.Equal(1, f.CurrentSystem)
+                   Assert.True(f.gbProcessorInfo.Visible)
+                   Assert.Equal("Processor Version : V57.Offline", f.lbl_SI_ProcessorVersion.Text)
+
+                   Dim zone = system.Nodes(0)
+                   zone.Expand()
+                   Assert.StartsWith("(C-01)   ", zone.Nodes(0).Text)
+                   Assert.Equal("Output 1", zone.Nodes(0).Nodes(0).Text)
+                   f.SystemTreeView.SelectedNode = zone
+                   Assert.Equal({1, 1}, {f.CurrentSystem, f.CurrentZone})
+                   Assert.Equal("S-01, Z-01", f.ts_lb_CurrentAddress.Text)
+                   Assert.True(f.gbZoneInfo.Visible)
+
+                   f.SystemTreeView.SelectedNode = zone.Nodes(2)
+                   Assert.Equal(3, f.CurrentControl)
+                   Assert.True(f.rb_ZI_ChanName_3.Checked)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub ChangingTabMovesTheChannelPanelAndUpdatesTheTab()
+        UI.Run(Sub()
+                   Dim f = UI.Start()
+                   f.cmdOffline.PerformClick()
+                   f.SystemTreeView.SelectedNode = f.SystemTreeView.Nodes(0).Nodes(0)
+                   f.MainTabs.SelectedTab = f.tab_LightLevels
+                   Assert.Same(f.gb_LL_LightLevel, f.ZI_ChannelPanal.Parent)
+                   Assert.True(f.gb_LL_SceneSelection.Visible)
+                   f.MainTabs.SelectedTab = f.tab_Relays
+                   Assert.Same(f.tab_Relays, f.gb_ZI_ChannelPatch.Parent)
+                   f.MainTabs.SelectedTab = f.tab_SystemSetup
+                   Assert.Same(f.gb_ZI_ChannelSelect, f.ZI_ChannelPanal.Parent)
+                   Assert.Same(f.gbZoneInfo, f.gb_ZI_ChannelPatch.Parent)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub ProcessorInfoShowsTheProcessorAndAsksForABlankSerialNumber()
+        UI.Run(Sub()
+                   Dim f = Processor.Connect(UI.Start())
+                   f.SystemTreeView.SelectedNode = f.SystemTreeView.Nodes(0)
+                   Assert.Equal("Processor Name : System 01", f.lbl_SI_ProcessorName.Text)
+                   Assert.Equal("Number Of Zones Used : 3/16", f.lbl_SI_NoOfZones.Text)
+                   Assert.Equal("Number Of Control Channels Used : 18/96", f.lb_SI_ControlChannelsUsed.Text)
+                   Assert.Equal("Processor Serial Number : STUBSERIAL000001", f.lbl_SI_ProcessorSerialNumber.Text)
+                   Assert.Equal("Settings last updated : 01/06/2025 12:00", f.lbl_SI_LastUpdated.Text)
+
+                   ' A blank serial number is asked for and written to the processor.
+                   f.User_ProcessorSerialNumber(1) = ""
+                   UI.Answer("w123")
+                   f.MainTabs.SelectedTab = f.tab_LightLevels
+                   f.MainTabs.SelectedTab = f.tab_SystemSetup
+                   Assert.Equal("Processor Serial Number : W123", f.lbl_SI_ProcessorSerialNumber.Text)
+                   f.bolUserMemory(1) = False
+                   f.User_ProcessorSerialNumber(1) = ""
+                   ProcessorVersionSelect.Get_UserMemory(1)
+                   Assert.Equal("W123", f.User_ProcessorSerialNumber(1).Trim())
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub UpdateWritesPendingChangesAndDiscardPutsBackups()
+        UI.Run(Sub()
+                   Dim f = Processor.Connect(UI.Start())
+                   f.SystemTreeView.SelectedNode = f.SystemTreeView.Nodes(0).Nodes(0)
+                   ' A switch-mode change, saved through the prompt when another node is chosen.
+                   f.SwitchModePatch(1, 2) = True
+                   f.bolUpdate_BasicConfig(1) = True
+                   f.cmdUpdateProcessor.Visible = True
+                   Assert.True(f.cmdDiscardChanges.Visible)
+                   UI.Answer("Yes")
+                   f.SystemTreeView.SelectedNode = f.SystemTreeView.Nodes(0)
+                   Assert.False(f.cmdUpdateProcessor.Visible)
+                   f.bolBasicConfig(1) = False
+                   f.SwitchModePatch(1, 2) = False
+                   ProcessorVersionSelect.Get_BasicConfig(1)
+                   Assert.True(f.SwitchModePatch(1, 2))
+
+                   ' A name change that is discarded goes back to the backup.
+                   f.ZoneName(1, 2) = "Changed"
+                   f.cmdUpdateProcessor.Visible = True
+                   f.cmdDiscardChanges.PerformClick()
+                   Assert.Equal("Zone 02", f.ZoneName(1, 2))
+                   Assert.False(f.cmdDiscardChanges.Visible)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub MemoryReadShowsSixteenBytesOfTheProcessor()
+        UI.Run(Sub()
+                   Dim f = Processor.Connect(UI.Start())
+                   f.SystemTreeView.SelectedNode = f.SystemTreeView.Nodes(0)
+                   f.MainTabs.TabPages.Add(f.tab_MemRead)
+                   f.MainTabs.SelectedTab = f.tab_MemRead
+                   f.nud_MemRead_StartAddress.Value = &H3C20
+                   f.cmd_GetMemory.PerformClick()
+                   Assert.Equal(AscW("S"), CInt(f.nud_MemRead_01.Value))
+                   Assert.Equal(AscW("1"), CInt(f.nud_MemRead_16.Value))
+                   Assert.Equal(CStr(AscW("T")), f.lbl_DecMemRead_02.Text)
+               End Sub)
+    End Sub
 End Class

@@ -24,6 +24,7 @@ Public Class MainWindowTests
     <Fact>
     Public Sub ComPortSettingsChoosesAndRemembersThePort()
         UI.Run(Sub()
+                   Processor.Start()
                    Dim ports = IO.Ports.SerialPort.GetPortNames()
                    Assert.NotEmpty(ports)
                    My.Settings.ComPortName = "none-such"
@@ -47,4 +48,55 @@ Public Class MainWindowTests
     End Sub
 
 
+    <Fact>
+    Public Sub CtrlDoubleClickOnTheAddressTogglesTheMemoryReadTab()
+        UI.Run(Sub()
+                   Dim f = UI.Start()
+                   Assert.False(f.MainTabs.TabPages.Contains(f.tab_MemRead))
+                   ' A real Ctrl + double-click on the status-bar address, through the X server.
+                   Dim item = f.ts_lb_CurrentAddress
+                   Dim p = f.StatusStrip1.PointToScreen(New Point(item.Bounds.X + item.Width \ 2, item.Bounds.Y + item.Height \ 2))
+                   For Each expected In {True, False}
+                       UI.Xdo("mousemove", p.X, p.Y, "keydown", "ctrl", "click", "--repeat", 2, "--delay", 80, 1, "keyup", "ctrl")
+                       Assert.Equal(expected, f.MainTabs.TabPages.Contains(f.tab_MemRead))
+                   Next
+                   ' Without Ctrl a double-click does nothing.
+                   UI.Xdo("mousemove", p.X, p.Y, "click", "--repeat", 2, "--delay", 80, 1)
+                   Assert.False(f.MainTabs.TabPages.Contains(f.tab_MemRead))
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub TreeAndTabsFollowTheWindowSize()
+        UI.Run(Sub()
+                   Dim f = UI.Start()
+                   f.Size = New Size(1400, 900)
+                   Assert.Equal(New Size(1400 - 804, 900 - 90), f.SystemTreeView.Size)
+                   Assert.Equal(New Rectangle(f.SystemTreeView.Width + 18, 27, 766, 900 - 90), f.MainTabs.Bounds)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub ExitClosesAndAsksAboutUnsavedChanges()
+        UI.Run(Sub()
+                   Dim f = UI.Start()
+                   f.cmdUpdateProcessor.Visible = True
+                   UI.Answer("No")
+                   f.ExitToolStripMenuItem.PerformClick()
+                   Assert.Single(UI.Shown)
+                   Assert.False(f.Visible)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub ResetClearsTheSavedSettings()
+        UI.Run(Sub()
+                   Dim f = UI.Start()
+                   My.Settings.ComPortName = "/dev/ttyS9"
+                   My.Settings.LightLevel_CheckBox_Store = "x"
+                   f.Menu_Settings_Reset.PerformClick()
+                   Assert.Equal("", My.Settings.ComPortName)
+                   Assert.Equal("", My.Settings.LightLevel_CheckBox_Store)
+               End Sub)
+    End Sub
 End Class

@@ -59,6 +59,9 @@ Public Module UI
         For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
             If Not f.Modal OrElse Not f.Visible Then Continue For
             Dim texts = AllControls(f).Select(Function(c) c.Text).ToList()
+            ' Mono's message box paints its text; it keeps it in a private field.
+            Dim message = f.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+            If message IsNot Nothing Then texts.Insert(0, CStr(message.GetValue(f)))
             Shown.Add(String.Join(" | ", texts))
             If answers.Count = 0 Then Throw New InvalidOperationException("unanswered dialog: " & Shown.Last())
             Dim item = answers.Dequeue()
@@ -80,6 +83,16 @@ Public Module UI
     Public Function AllControls(ByVal parent As Control) As IEnumerable(Of Control)
         Return parent.Controls.Cast(Of Control).SelectMany(Function(c) {c}.Concat(AllControls(c)))
     End Function
+
+    ''' <summary>Sends real mouse and key events through the X server (xdotool), then lets them arrive.</summary>
+    Public Sub Xdo(ByVal ParamArray args() As Object)
+        Using p = Diagnostics.Process.Start(New ProcessStartInfo("xdotool", String.Join(" ", args)) With {.UseShellExecute = False})
+            Do Until p.HasExited
+                Pump(20)
+            Loop
+        End Using
+        Pump(300)
+    End Sub
 
     ''' <summary>Lets queued events and timers run for a while.</summary>
     Public Sub Pump(Optional ByVal ms As Integer = 100)
