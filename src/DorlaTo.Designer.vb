@@ -1598,7 +1598,7 @@ Partial Class DorlaTo
         Me.lbSelect.Location = New System.Drawing.Point(790, 7)
         Me.lbSelect.Name = "lbSelect"
         Me.lbSelect.Size = New System.Drawing.Size(189, 13)
-        Me.lbSelect.Text = "Select a processor in the tree."
+        Me.lbSelect.Visible = False
         '
         'Button1
         '
