@@ -2990,7 +2990,7 @@ Failed:
 
         'Create a memory array to store the original data in, in case of an error
         For i = 0 To 20480
-            DorlaTo.OfflineMemoryStore(intProcessorAddress, i) = DorlaTo.OfflineMemory(intProcessorAddress, i)
+            DorlaTo.ProcessorMemoryStore(intProcessorAddress, i) = DorlaTo.ProcessorMemory(intProcessorAddress, i)
         Next
 
         Dim tempString As String = Nothing
