@@ -392,6 +392,45 @@ Partial Public Class DorlaTo
 #End Region
 
 #Region "Files"
+    Private Sub SaveCurrentProcessorToFileToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SaveCurrentProcessorToFileToolStripMenuItem.Click
+        Dim intSystem As Short = CShort(CurrentSystem)
+
+        ' With bolToFile True each Write_ routine appends its blocks to SaveToFileMemory as Intel-hex lines.
+        SaveToFileMemory(intSystem) = ""
+        Write_BasicConfig(intSystem, True)
+        Write_RelaySwitch(intSystem, True)
+        Write_ZoneMastering(intSystem, True)
+        Write_Names_Zone(intSystem, True)
+        For intZone As Short = 1 To 16
+            Write_Names_Scene(intSystem, intZone, True)
+        Next
+        Write_Names_Channel(intSystem, True)
+        Write_LightFade_Light(intSystem, True)
+        Write_LightFade_Fade(intSystem, True)
+        Write_LightFade_LinkScene(intSystem, True)
+        Write_TimeCues(intSystem, True)
+        Write_UserMemory(intSystem, True)
+
+        If SaveFileDialog.ShowDialog() = Windows.Forms.DialogResult.OK Then IO.File.WriteAllText(SaveFileDialog.FileName, SaveToFileMemory(intSystem))
+    End Sub
+
+    Private Sub LoadFromFileToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LoadFromFileToolStripMenuItem.Click
+        SU_ManageSaveDiscard()
+        If OpenFileDialog.ShowDialog() <> Windows.Forms.DialogResult.OK Then Exit Sub
+
+        ' The file takes the current address; an address with no processor works on it offline.
+        Dim intSystem As Short = CShort(CurrentSystem)
+        Array.Clear(FileMemory, intSystem * 20481, 20481)
+        For Each strLine As String In IO.File.ReadAllLines(OpenFileDialog.FileName)
+            ' As in a download, one bad line fails the whole read.
+            If Not IntelHex.ReadHexLine(strLine, intSystem, True) Then Exit Sub
+        Next
+        If ProcessorVersion(intSystem) = "" Then ProcessorVersion(intSystem) = "V57.Offline"
+        Update_All(intSystem, True)
+        ' Update_All leaves the time cues unflagged, and Get_TimeCues would then read them from elsewhere.
+        bolTimeCues(intSystem) = True
+        SetupTreeView()
+    End Sub
 #End Region
 
 End Class

@@ -408,7 +408,7 @@ Module Q57_Offline_Offline
                 .bolLightFade_Fade(intProcessorAddress) = True
                 .bolLightFade_Link(intProcessorAddress) = True
 
-                .bolUpdate_UserMemory(intProcessorAddress) = True
+                .bolUserMemory(intProcessorAddress) = True
             Else
                 .bolBasicConfig(intProcessorAddress) = False
 
@@ -423,7 +423,7 @@ Module Q57_Offline_Offline
                 .bolLightFade_Fade(intProcessorAddress) = False
                 .bolLightFade_Link(intProcessorAddress) = False
 
-                .bolUpdate_UserMemory(intProcessorAddress) = False
+                .bolUserMemory(intProcessorAddress) = False
             End If
         End With
 
@@ -501,12 +501,12 @@ Module Q57_Offline_Offline
 
             ' Patch the switch mode data into the memory block
             For intCounter2 = 1 To 96
-                ' NOTE THIS: Code switch values are INVERSE of Q16
+                ' FF marks a switch-mode channel, as Q57_Offline_Update_BasicConfig reads it.
                 bolTemp1 = .SwitchModePatch(intProcessorAddress, intCounter2)
                 If bolTemp1 = True Then
-                    strTemp1 = "00"
-                Else
                     strTemp1 = "FF"
+                Else
+                    strTemp1 = "00"
                 End If
                 strMemoryData1((intCounter2 - 1)) = strTemp1
             Next intCounter2
@@ -2147,7 +2147,8 @@ Module Q57_Offline_Offline
                 ' 16-bit value sets zone k + 1, so &H0005 selects zones 1 and 3.
                 strTemp1 = strMemoryData1(intTemp1 + 2) & strMemoryData1(intTemp1 + 1)
 
-                strTemp2 = (Convert.ToString(Convert.ToInt64(strTemp1, 16), 2))
+                ' Two missing bytes join to "", so a leading 0 reads them as 0 like any missing byte.
+                strTemp2 = (Convert.ToString(Convert.ToInt64("0" & strTemp1, 16), 2))
 
                 Do While strTemp2.Length < 16
                     strTemp2 = "0" & strTemp2

@@ -63,7 +63,7 @@ Module Q57_XX
                 .bolLightFade_Light(intProcessorAddress) = True
                 .bolLightFade_Fade(intProcessorAddress) = True
                 .bolLightFade_Link(intProcessorAddress) = True
-                .bolUpdate_UserMemory(intProcessorAddress) = True
+                .bolUserMemory(intProcessorAddress) = True
             Else
                 'Nope, It didn't work so set it back to false
                 .bolBasicConfig(intProcessorAddress) = False
@@ -75,7 +75,7 @@ Module Q57_XX
                 .bolLightFade_Light(intProcessorAddress) = False
                 .bolLightFade_Fade(intProcessorAddress) = False
                 .bolLightFade_Link(intProcessorAddress) = False
-                .bolUpdate_UserMemory(intProcessorAddress) = False
+                .bolUserMemory(intProcessorAddress) = False
             End If
         End With
 
