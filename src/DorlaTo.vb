@@ -244,6 +244,7 @@ Partial Public Class DorlaTo
             SU_LightLevels()
         ElseIf MainTabs.SelectedTab Is tab_TimeClock Then
             SU_TimeClock()
+            If bolTimeClockAvailable(CurrentSystem) Then GetTimeClockTime(CurrentSystem)
         ElseIf MainTabs.SelectedTab Is tab_Relays Then
             SU_Relays()
         End If
@@ -389,6 +390,75 @@ Partial Public Class DorlaTo
 #End Region
 
 #Region "Time Clock and Relays"
+    ''' <summary>Choosing a cue loads it into the settings; bolDontUpdate keeps the load from being taken as edits.</summary>
+    Private Sub clb_TC_Ques_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles clb_TC_Ques.SelectedIndexChanged
+        If clb_TC_Ques.SelectedIndex < 0 Then Exit Sub
+        bolDontUpdate = True
+        TC_Setup_QueX(clb_TC_Ques.SelectedIndex + 1)
+        bolDontUpdate = False
+    End Sub
+
+    ''' <summary>The tick in the cue list turns the cue on or off.</summary>
+    Private Sub clb_TC_Ques_ItemCheck(ByVal sender As Object, ByVal e As System.Windows.Forms.ItemCheckEventArgs) Handles clb_TC_Ques.ItemCheck
+        If bolDontUpdate Then Exit Sub
+        TimeClock_Active(CurrentSystem, e.Index + 1) = (e.NewValue = CheckState.Checked)
+        TimeClock_CheckForChanges(CurrentSystem)
+    End Sub
+
+    ''' <summary>Zone items read "(SXX,ZYY) - name", so characters 6 and 7 give the zone.</summary>
+    Private Sub clb_TC_ZoneSelection_ItemCheck(ByVal sender As Object, ByVal e As System.Windows.Forms.ItemCheckEventArgs) Handles clb_TC_ZoneSelection.ItemCheck
+        Dim intQue As Integer = clb_TC_Ques.SelectedIndex + 1
+        If bolDontUpdate OrElse intQue < 1 Then Exit Sub
+        Dim intZone As Integer = CInt(clb_TC_ZoneSelection.Items(e.Index).ToString.Substring(6, 2))
+        TimeClock_Zone(CurrentSystem, intQue, intZone) = (e.NewValue = CheckState.Checked)
+        TimeClock_CheckForChanges(CurrentSystem)
+    End Sub
+
+    ''' <summary>
+    ''' One handler for every cue setting: the selected cue is read back from the controls (the
+    ''' reverse of TC_Setup_QueX), then the list rows are rebuilt. Of two radio buttons only the
+    ''' newly checked one is acted on.
+    ''' </summary>
+    Private Sub TC_CueSetting_Changed(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles _
+            rb_TC_Day.CheckedChanged, rb_TC_Date.CheckedChanged, rb_TC_Normal.CheckedChanged, rb_TC_Sunrise.CheckedChanged, _
+            rb_TC_Sunset.CheckedChanged, rb_TC_Before.CheckedChanged, rb_TC_After.CheckedChanged, _
+            nud_TC_DayOfMonth.ValueChanged, nud_TC_Hours.ValueChanged, nud_TC_Mins.ValueChanged, _
+            lb_TC_DayOfWeek.SelectedIndexChanged, lb_TC_Month.SelectedIndexChanged, lb_TC_SceneSelection.SelectedIndexChanged
+        Dim intQue As Integer = clb_TC_Ques.SelectedIndex + 1
+        If bolDontUpdate OrElse intQue < 1 Then Exit Sub
+        If TypeOf sender Is RadioButton AndAlso Not sender.Checked Then Exit Sub
+        If rb_TC_Day.Checked Then
+            TimeClock_Date_Day(CurrentSystem, intQue) = 0
+            TimeClock_Date_Month(CurrentSystem, intQue) = 0
+            TimeClock_Day(CurrentSystem, intQue) = lb_TC_DayOfWeek.SelectedIndex
+        Else
+            TimeClock_Date_Month(CurrentSystem, intQue) = lb_TC_Month.SelectedIndex + 1
+            TimeClock_Date_Day(CurrentSystem, intQue) = nud_TC_DayOfMonth.Value
+        End If
+        TimeClock_SunRise(CurrentSystem, intQue) = rb_TC_Sunrise.Checked
+        TimeClock_SunSet(CurrentSystem, intQue) = rb_TC_Sunset.Checked
+        TimeClock_BeforeNotAfter(CurrentSystem, intQue) = rb_TC_Before.Checked
+        TimeClock_Time_Hour(CurrentSystem, intQue) = nud_TC_Hours.Value
+        TimeClock_Time_Min(CurrentSystem, intQue) = nud_TC_Mins.Value
+        TimeClock_Scene(CurrentSystem, intQue) = lb_TC_SceneSelection.SelectedIndex
+        TimeClock_CheckForChanges(CurrentSystem)
+        bolDontUpdate = True
+        TC_DisplayQues(CurrentSystem)
+        bolDontUpdate = False
+    End Sub
+
+    Private Sub cms_TC_DateTime_ItemSetTime_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cms_TC_DateTime_ItemSetTime.Click
+        ' Offline the time shown is the computer's own.
+        If bolOnline Then SetTimeClockTime(CurrentSystem)
+        GetTimeClockTime(CurrentSystem)
+    End Sub
+
+    ''' <summary>The time read from the processor moves on a second at a time while it is shown.</summary>
+    Private Sub tmr_OneSec_Tick(ByVal sender As Object, ByVal e As System.EventArgs) Handles tmr_OneSec.Tick
+        If MainTabs.SelectedTab IsNot tab_TimeClock OrElse Not bolTimeClockAvailable(CurrentSystem) Then Exit Sub
+        TimeClock_TimeandDate(CurrentSystem) = TimeClock_TimeandDate(CurrentSystem).AddSeconds(1)
+        ShowTimeClockTime(CurrentSystem)
+    End Sub
 #End Region
 
 #Region "Files"

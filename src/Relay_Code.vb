@@ -33,6 +33,8 @@ Module Relay_Code
             thing.Text = intX.ToString
             thing.Location = New System.Drawing.Point((MaxX * 40) + 11, (MaxY * 20) + 5)
             thing.AutoSize = True
+            ' Where AutoSize is not honoured (Mono) the default width would cover the next columns.
+            thing.Size = New System.Drawing.Size(40, 20)
             AddHandler thing.CheckedChanged, AddressOf rb_Rly_RelaySwitch
             DorlaTo.gb_Rly_RelaySwitchSelect.Controls.Add(thing)
             MaxY += 1
@@ -66,6 +68,7 @@ Module Relay_Code
             thing.Text = intX.ToString
             thing.Location = New System.Drawing.Point((MaxX * 40) + 11, (MaxY * 20) + 5)
             thing.AutoSize = True
+            thing.Size = New System.Drawing.Size(40, 20)
             AddHandler thing.CheckedChanged, AddressOf rb_Rly_RelayPatch
             DorlaTo.gb_Rly_RelayPatch.Controls.Add(thing)
             MaxY += 1
@@ -130,6 +133,7 @@ Module Relay_Code
             addr_rb.Name = "rb_Rly_SwitchAddress_" & intX.ToString
             addr_rb.Text = intX.ToString
             addr_rb.AutoSize = True
+            addr_rb.Size = New System.Drawing.Size(38, 20)
             ' Address buttons sit at x = 38n - 31, i.e. 7, 45, 83 and 121.
             addr_rb.Location = New System.Drawing.Point((intX * 38) - 31, 60)
             addr_rb.Checked = False
@@ -278,9 +282,11 @@ Module Relay_Code
     End Function
     Public Sub Rly_FunctionChange()
         Dim ThisRelaySwitch As Short = 0
-        ' Uses the same zone/address formula as Rly_SwitchAddress, so the function is stored
-        ' against the switch shown.
-        ThisRelaySwitch = (Rly_Get_Zone() - 1) * 4 + Rly_Get_RlySwitchAddress()
+        ' The function is stored against the switch checked, as rb_Rly_RelayPatch stores the
+        ' patch; a switch clicked directly need not match the zone/address shown.
+        For Each tmp As Control In DorlaTo.gb_Rly_RelaySwitchSelect.Controls
+            If TypeOf tmp Is RadioButton AndAlso CType(tmp, RadioButton).Checked Then ThisRelaySwitch = CInt(tmp.Text)
+        Next
         Dim ThisRelayFunct As Short = 0
         With DorlaTo
             ThisRelayFunct = .combox_Rly_SwitchFunction.SelectedIndex

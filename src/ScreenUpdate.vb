@@ -364,6 +364,19 @@ Module ScreenUpdate
             Array.Copy(.FadeRates, .Backup_FadeRates, .FadeRates.Length)
             Array.Copy(.SceneLinkDelay, .Backup_SceneLinkDelay, .SceneLinkDelay.Length)
             Array.Copy(.SceneLinkScene, .Backup_SceneLinkScene, .SceneLinkScene.Length)
+            Array.Copy(.RelaySwitchPatch, .Backup_RelaySwitchPatch, .RelaySwitchPatch.Length)
+            Array.Copy(.RelaySwitchFunctions, .Backup_RelaySwitchFunctions, .RelaySwitchFunctions.Length)
+            Array.Copy(.TimeClock_Active, .Backup_TimeClock_Active, .TimeClock_Active.Length)
+            Array.Copy(.TimeClock_BeforeNotAfter, .Backup_TimeClock_BeforeNotAfter, .TimeClock_BeforeNotAfter.Length)
+            Array.Copy(.TimeClock_Date_Day, .Backup_TimeClock_Date_Day, .TimeClock_Date_Day.Length)
+            Array.Copy(.TimeClock_Date_Month, .Backup_TimeClock_Date_Month, .TimeClock_Date_Month.Length)
+            Array.Copy(.TimeClock_Day, .Backup_TimeClock_Day, .TimeClock_Day.Length)
+            Array.Copy(.TimeClock_Scene, .Backup_TimeClock_Scene, .TimeClock_Scene.Length)
+            Array.Copy(.TimeClock_SunRise, .Backup_TimeClock_SunRise, .TimeClock_SunRise.Length)
+            Array.Copy(.TimeClock_SunSet, .Backup_TimeClock_SunSet, .TimeClock_SunSet.Length)
+            Array.Copy(.TimeClock_Time_Hour, .Backup_TimeClock_Time_Hour, .TimeClock_Time_Hour.Length)
+            Array.Copy(.TimeClock_Time_Min, .Backup_TimeClock_Time_Min, .TimeClock_Time_Min.Length)
+            Array.Copy(.TimeClock_Zone, .Backup_TimeClock_Zone, .TimeClock_Zone.Length)
 
 
         End With
