@@ -364,6 +364,8 @@ Module ScreenUpdate
             Array.Copy(.FadeRates, .Backup_FadeRates, .FadeRates.Length)
             Array.Copy(.SceneLinkDelay, .Backup_SceneLinkDelay, .SceneLinkDelay.Length)
             Array.Copy(.SceneLinkScene, .Backup_SceneLinkScene, .SceneLinkScene.Length)
+            Array.Copy(.SwitchModePatch, .Backup_SwitchModePatch, .SwitchModePatch.Length)
+            Array.Copy(.Output144Chan, .Backup_Output144Chan, .Output144Chan.Length)
             Array.Copy(.RelaySwitchPatch, .Backup_RelaySwitchPatch, .RelaySwitchPatch.Length)
             Array.Copy(.RelaySwitchFunctions, .Backup_RelaySwitchFunctions, .RelaySwitchFunctions.Length)
             Array.Copy(.TimeClock_Active, .Backup_TimeClock_Active, .TimeClock_Active.Length)
