@@ -386,6 +386,192 @@ Partial Public Class DorlaTo
 #End Region
 
 #Region "Light Levels"
+    ''' <summary>
+    ''' One handler serves the twenty scene buttons; the scene number is read from the button's name.
+    ''' A click selects that scene: its levels go to the sliders and, online, the processor changes scene.
+    ''' </summary>
+    Private Sub cmd_LL_Scene_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles _
+            cmd_LL_Scene_01.Click, cmd_LL_Scene_02.Click, cmd_LL_Scene_03.Click, cmd_LL_Scene_04.Click, cmd_LL_Scene_05.Click, cmd_LL_Scene_06.Click, _
+            cmd_LL_Scene_07.Click, cmd_LL_Scene_08.Click, cmd_LL_Scene_09.Click, cmd_LL_Scene_10.Click, cmd_LL_Scene_11.Click, cmd_LL_Scene_12.Click, _
+            cmd_LL_Scene_13.Click, cmd_LL_Scene_14.Click, cmd_LL_Scene_15.Click, cmd_LL_Scene_16.Click, cmd_LL_Scene_17.Click, cmd_LL_Scene_18.Click, _
+            cmd_LL_Scene_19.Click, cmd_LL_Scene_20.Click
+        Send_SceneButton(CurrentSystem, sender)
+    End Sub
+
+    Private Sub cmd_LL_StoreToScene_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmd_LL_StoreToScene.Click
+        ' The store routine knows this button by its text, "Store To Current Scene".
+        Send_StoreToScene(CurrentSystem, sender)
+        cmd_LL_StoreToScene.BackColor = Color.Transparent
+    End Sub
+
+    Private Sub cmd_LL_StoreToAnyScene_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmd_LL_StoreToAnyScene.Click
+        ' The dialog stores the sliders into the scene the user picks there.
+        SaveToAnyScene.ShowDialog()
+    End Sub
+
+    Private Sub cmd_LL_FadeRates_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmd_LL_FadeRates.Click
+        FadeRatesDialog.ShowDialog()
+    End Sub
+
+    Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
+        ' The "Scene Link" button of gb_LL_SceneLink; the dialog saves the links and redraws this tab.
+        SceneLinkDialog.ShowDialog()
+    End Sub
+
+    ''' <summary>
+    ''' A moved slider keeps its level in SliderLevels, which the store and update routines read, and
+    ''' shows it in its label. The levels can then be sent with Update Levels.
+    ''' </summary>
+    Private Sub hsb_ZI_LightLevel_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles _
+            hsb_ZI_LightLevel_1.ValueChanged, hsb_ZI_LightLevel_2.ValueChanged, hsb_ZI_LightLevel_3.ValueChanged, hsb_ZI_LightLevel_4.ValueChanged, hsb_ZI_LightLevel_5.ValueChanged, hsb_ZI_LightLevel_6.ValueChanged, _
+            hsb_ZI_LightLevel_7.ValueChanged, hsb_ZI_LightLevel_8.ValueChanged, hsb_ZI_LightLevel_9.ValueChanged, hsb_ZI_LightLevel_10.ValueChanged, hsb_ZI_LightLevel_11.ValueChanged, hsb_ZI_LightLevel_12.ValueChanged, _
+            hsb_ZI_LightLevel_13.ValueChanged, hsb_ZI_LightLevel_14.ValueChanged, hsb_ZI_LightLevel_15.ValueChanged, hsb_ZI_LightLevel_16.ValueChanged, hsb_ZI_LightLevel_17.ValueChanged, hsb_ZI_LightLevel_18.ValueChanged, _
+            hsb_ZI_LightLevel_19.ValueChanged, hsb_ZI_LightLevel_20.ValueChanged, hsb_ZI_LightLevel_21.ValueChanged, hsb_ZI_LightLevel_22.ValueChanged, hsb_ZI_LightLevel_23.ValueChanged, hsb_ZI_LightLevel_24.ValueChanged, _
+            hsb_ZI_LightLevel_25.ValueChanged, hsb_ZI_LightLevel_26.ValueChanged, hsb_ZI_LightLevel_27.ValueChanged, hsb_ZI_LightLevel_28.ValueChanged, hsb_ZI_LightLevel_29.ValueChanged, hsb_ZI_LightLevel_30.ValueChanged, _
+            hsb_ZI_LightLevel_31.ValueChanged, hsb_ZI_LightLevel_32.ValueChanged, hsb_ZI_LightLevel_33.ValueChanged, hsb_ZI_LightLevel_34.ValueChanged, hsb_ZI_LightLevel_35.ValueChanged, hsb_ZI_LightLevel_36.ValueChanged, _
+            hsb_ZI_LightLevel_37.ValueChanged, hsb_ZI_LightLevel_38.ValueChanged, hsb_ZI_LightLevel_39.ValueChanged, hsb_ZI_LightLevel_40.ValueChanged, hsb_ZI_LightLevel_41.ValueChanged, hsb_ZI_LightLevel_42.ValueChanged, _
+            hsb_ZI_LightLevel_43.ValueChanged, hsb_ZI_LightLevel_44.ValueChanged, hsb_ZI_LightLevel_45.ValueChanged, hsb_ZI_LightLevel_46.ValueChanged, hsb_ZI_LightLevel_47.ValueChanged, hsb_ZI_LightLevel_48.ValueChanged, _
+            hsb_ZI_LightLevel_49.ValueChanged, hsb_ZI_LightLevel_50.ValueChanged, hsb_ZI_LightLevel_51.ValueChanged, hsb_ZI_LightLevel_52.ValueChanged, hsb_ZI_LightLevel_53.ValueChanged, hsb_ZI_LightLevel_54.ValueChanged, _
+            hsb_ZI_LightLevel_55.ValueChanged, hsb_ZI_LightLevel_56.ValueChanged, hsb_ZI_LightLevel_57.ValueChanged, hsb_ZI_LightLevel_58.ValueChanged, hsb_ZI_LightLevel_59.ValueChanged, hsb_ZI_LightLevel_60.ValueChanged, _
+            hsb_ZI_LightLevel_61.ValueChanged, hsb_ZI_LightLevel_62.ValueChanged, hsb_ZI_LightLevel_63.ValueChanged, hsb_ZI_LightLevel_64.ValueChanged, hsb_ZI_LightLevel_65.ValueChanged, hsb_ZI_LightLevel_66.ValueChanged, _
+            hsb_ZI_LightLevel_67.ValueChanged, hsb_ZI_LightLevel_68.ValueChanged, hsb_ZI_LightLevel_69.ValueChanged, hsb_ZI_LightLevel_70.ValueChanged, hsb_ZI_LightLevel_71.ValueChanged, hsb_ZI_LightLevel_72.ValueChanged, _
+            hsb_ZI_LightLevel_73.ValueChanged, hsb_ZI_LightLevel_74.ValueChanged, hsb_ZI_LightLevel_75.ValueChanged, hsb_ZI_LightLevel_76.ValueChanged, hsb_ZI_LightLevel_77.ValueChanged, hsb_ZI_LightLevel_78.ValueChanged, _
+            hsb_ZI_LightLevel_79.ValueChanged, hsb_ZI_LightLevel_80.ValueChanged, hsb_ZI_LightLevel_81.ValueChanged, hsb_ZI_LightLevel_82.ValueChanged, hsb_ZI_LightLevel_83.ValueChanged, hsb_ZI_LightLevel_84.ValueChanged, _
+            hsb_ZI_LightLevel_85.ValueChanged, hsb_ZI_LightLevel_86.ValueChanged, hsb_ZI_LightLevel_87.ValueChanged, hsb_ZI_LightLevel_88.ValueChanged, hsb_ZI_LightLevel_89.ValueChanged, hsb_ZI_LightLevel_90.ValueChanged, _
+            hsb_ZI_LightLevel_91.ValueChanged, hsb_ZI_LightLevel_92.ValueChanged, hsb_ZI_LightLevel_93.ValueChanged, hsb_ZI_LightLevel_94.ValueChanged, hsb_ZI_LightLevel_95.ValueChanged, hsb_ZI_LightLevel_96.ValueChanged
+        Dim thisBar As HScrollBar = sender
+        SliderLevels(CShort(thisBar.Name.Substring(thisBar.Name.LastIndexOf("_") + 1))) = thisBar.Value
+        SI_UpdateLevelLabels()
+        cmd_LL_UpdateLevels.Enabled = True
+    End Sub
+
+    ''' <summary>Steps slider n up or down by one, within its range.</summary>
+    Private Sub LL_StepSlider(ByVal intChannel As Short, ByVal bolRaise As Boolean)
+        Dim thisBar As HScrollBar = ZI_ChannelPanal.Controls("hsb_ZI_LightLevel_" & intChannel)
+        If bolRaise Then
+            thisBar.Value = Min(thisBar.Maximum, thisBar.Value + 1)
+        Else
+            thisBar.Value = Max(thisBar.Minimum, thisBar.Value - 1)
+        End If
+    End Sub
+
+    Private Sub cmd_ZI_RaiseLower_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles _
+            cmd_ZI_Raise_1.Click, cmd_ZI_Raise_2.Click, cmd_ZI_Raise_3.Click, cmd_ZI_Raise_4.Click, cmd_ZI_Raise_5.Click, cmd_ZI_Raise_6.Click, _
+            cmd_ZI_Raise_7.Click, cmd_ZI_Raise_8.Click, cmd_ZI_Raise_9.Click, cmd_ZI_Raise_10.Click, cmd_ZI_Raise_11.Click, cmd_ZI_Raise_12.Click, _
+            cmd_ZI_Raise_13.Click, cmd_ZI_Raise_14.Click, cmd_ZI_Raise_15.Click, cmd_ZI_Raise_16.Click, cmd_ZI_Raise_17.Click, cmd_ZI_Raise_18.Click, _
+            cmd_ZI_Raise_19.Click, cmd_ZI_Raise_20.Click, cmd_ZI_Raise_21.Click, cmd_ZI_Raise_22.Click, cmd_ZI_Raise_23.Click, cmd_ZI_Raise_24.Click, _
+            cmd_ZI_Raise_25.Click, cmd_ZI_Raise_26.Click, cmd_ZI_Raise_27.Click, cmd_ZI_Raise_28.Click, cmd_ZI_Raise_29.Click, cmd_ZI_Raise_30.Click, _
+            cmd_ZI_Raise_31.Click, cmd_ZI_Raise_32.Click, cmd_ZI_Raise_33.Click, cmd_ZI_Raise_34.Click, cmd_ZI_Raise_35.Click, cmd_ZI_Raise_36.Click, _
+            cmd_ZI_Raise_37.Click, cmd_ZI_Raise_38.Click, cmd_ZI_Raise_39.Click, cmd_ZI_Raise_40.Click, cmd_ZI_Raise_41.Click, cmd_ZI_Raise_42.Click, _
+            cmd_ZI_Raise_43.Click, cmd_ZI_Raise_44.Click, cmd_ZI_Raise_45.Click, cmd_ZI_Raise_46.Click, cmd_ZI_Raise_47.Click, cmd_ZI_Raise_48.Click, _
+            cmd_ZI_Raise_49.Click, cmd_ZI_Raise_50.Click, cmd_ZI_Raise_51.Click, cmd_ZI_Raise_52.Click, cmd_ZI_Raise_53.Click, cmd_ZI_Raise_54.Click, _
+            cmd_ZI_Raise_55.Click, cmd_ZI_Raise_56.Click, cmd_ZI_Raise_57.Click, cmd_ZI_Raise_58.Click, cmd_ZI_Raise_59.Click, cmd_ZI_Raise_60.Click, _
+            cmd_ZI_Raise_61.Click, cmd_ZI_Raise_62.Click, cmd_ZI_Raise_63.Click, cmd_ZI_Raise_64.Click, cmd_ZI_Raise_65.Click, cmd_ZI_Raise_66.Click, _
+            cmd_ZI_Raise_67.Click, cmd_ZI_Raise_68.Click, cmd_ZI_Raise_69.Click, cmd_ZI_Raise_70.Click, cmd_ZI_Raise_71.Click, cmd_ZI_Raise_72.Click, _
+            cmd_ZI_Raise_73.Click, cmd_ZI_Raise_74.Click, cmd_ZI_Raise_75.Click, cmd_ZI_Raise_76.Click, cmd_ZI_Raise_77.Click, cmd_ZI_Raise_78.Click, _
+            cmd_ZI_Raise_79.Click, cmd_ZI_Raise_80.Click, cmd_ZI_Raise_81.Click, cmd_ZI_Raise_82.Click, cmd_ZI_Raise_83.Click, cmd_ZI_Raise_84.Click, _
+            cmd_ZI_Raise_85.Click, cmd_ZI_Raise_86.Click, cmd_ZI_Raise_87.Click, cmd_ZI_Raise_88.Click, cmd_ZI_Raise_89.Click, cmd_ZI_Raise_90.Click, _
+            cmd_ZI_Raise_91.Click, cmd_ZI_Raise_92.Click, cmd_ZI_Raise_93.Click, cmd_ZI_Raise_94.Click, cmd_ZI_Raise_95.Click, cmd_ZI_Raise_96.Click, _
+            cmd_ZI_Lower_1.Click, cmd_ZI_Lower_2.Click, cmd_ZI_Lower_3.Click, cmd_ZI_Lower_4.Click, cmd_ZI_Lower_5.Click, cmd_ZI_Lower_6.Click, _
+            cmd_ZI_Lower_7.Click, cmd_ZI_Lower_8.Click, cmd_ZI_Lower_9.Click, cmd_ZI_Lower_10.Click, cmd_ZI_Lower_11.Click, cmd_ZI_Lower_12.Click, _
+            cmd_ZI_Lower_13.Click, cmd_ZI_Lower_14.Click, cmd_ZI_Lower_15.Click, cmd_ZI_Lower_16.Click, cmd_ZI_Lower_17.Click, cmd_ZI_Lower_18.Click, _
+            cmd_ZI_Lower_19.Click, cmd_ZI_Lower_20.Click, cmd_ZI_Lower_21.Click, cmd_ZI_Lower_22.Click, cmd_ZI_Lower_23.Click, cmd_ZI_Lower_24.Click, _
+            cmd_ZI_Lower_25.Click, cmd_ZI_Lower_26.Click, cmd_ZI_Lower_27.Click, cmd_ZI_Lower_28.Click, cmd_ZI_Lower_29.Click, cmd_ZI_Lower_30.Click, _
+            cmd_ZI_Lower_31.Click, cmd_ZI_Lower_32.Click, cmd_ZI_Lower_33.Click, cmd_ZI_Lower_34.Click, cmd_ZI_Lower_35.Click, cmd_ZI_Lower_36.Click, _
+            cmd_ZI_Lower_37.Click, cmd_ZI_Lower_38.Click, cmd_ZI_Lower_39.Click, cmd_ZI_Lower_40.Click, cmd_ZI_Lower_41.Click, cmd_ZI_Lower_42.Click, _
+            cmd_ZI_Lower_43.Click, cmd_ZI_Lower_44.Click, cmd_ZI_Lower_45.Click, cmd_ZI_Lower_46.Click, cmd_ZI_Lower_47.Click, cmd_ZI_Lower_48.Click, _
+            cmd_ZI_Lower_49.Click, cmd_ZI_Lower_50.Click, cmd_ZI_Lower_51.Click, cmd_ZI_Lower_52.Click, cmd_ZI_Lower_53.Click, cmd_ZI_Lower_54.Click, _
+            cmd_ZI_Lower_55.Click, cmd_ZI_Lower_56.Click, cmd_ZI_Lower_57.Click, cmd_ZI_Lower_58.Click, cmd_ZI_Lower_59.Click, cmd_ZI_Lower_60.Click, _
+            cmd_ZI_Lower_61.Click, cmd_ZI_Lower_62.Click, cmd_ZI_Lower_63.Click, cmd_ZI_Lower_64.Click, cmd_ZI_Lower_65.Click, cmd_ZI_Lower_66.Click, _
+            cmd_ZI_Lower_67.Click, cmd_ZI_Lower_68.Click, cmd_ZI_Lower_69.Click, cmd_ZI_Lower_70.Click, cmd_ZI_Lower_71.Click, cmd_ZI_Lower_72.Click, _
+            cmd_ZI_Lower_73.Click, cmd_ZI_Lower_74.Click, cmd_ZI_Lower_75.Click, cmd_ZI_Lower_76.Click, cmd_ZI_Lower_77.Click, cmd_ZI_Lower_78.Click, _
+            cmd_ZI_Lower_79.Click, cmd_ZI_Lower_80.Click, cmd_ZI_Lower_81.Click, cmd_ZI_Lower_82.Click, cmd_ZI_Lower_83.Click, cmd_ZI_Lower_84.Click, _
+            cmd_ZI_Lower_85.Click, cmd_ZI_Lower_86.Click, cmd_ZI_Lower_87.Click, cmd_ZI_Lower_88.Click, cmd_ZI_Lower_89.Click, cmd_ZI_Lower_90.Click, _
+            cmd_ZI_Lower_91.Click, cmd_ZI_Lower_92.Click, cmd_ZI_Lower_93.Click, cmd_ZI_Lower_94.Click, cmd_ZI_Lower_95.Click, cmd_ZI_Lower_96.Click
+        Dim thisButton As Button = sender
+        LL_StepSlider(CShort(thisButton.Name.Substring(thisButton.Name.LastIndexOf("_") + 1)), thisButton.Name.StartsWith("cmd_ZI_Raise_"))
+    End Sub
+
+    ''' <summary>Raise and Lower move every ticked channel of the zone together.</summary>
+    Private Sub cmd_LL_RaiseLower_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmd_LL_Raise.Click, cmd_LL_Lower.Click
+        For intChannel As Short = 1 To NumberOfControlChannels(CurrentSystem, CurrentZone)
+            If CType(ZI_ChannelPanal.Controls("chk_ZI_LightLevel_" & intChannel), CheckBox).Checked Then LL_StepSlider(intChannel, sender Is cmd_LL_Raise)
+        Next
+    End Sub
+
+    Private Sub cmd_LL_UpdateLevels_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmd_LL_UpdateLevels.Click
+        Write_CurrentLightLevels(CurrentSystem, CurrentZone)
+        cmd_LL_UpdateLevels.Enabled = False
+    End Sub
+
+    Private Sub cmd_LL_GetCurrentLevels_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmd_LL_GetCurrentLevels.Click
+        ' As SU_LightLevels does: the live levels are read again and put on the sliders.
+        bolCurrentLightLevels(CurrentSystem) = False
+        Get_CurrentLightLevels(CurrentSystem, CurrentZone)
+        For intChannel As Short = 1 To NumberOfControlChannels(CurrentSystem, CurrentZone)
+            SliderLevels(intChannel) = CurrentLightLevels(CurrentSystem, CurrentZone, intChannel)
+        Next
+        SI_SetAllLightLevelSliders()
+        cmd_LL_UpdateLevels.Enabled = False
+    End Sub
+
+    ''' <summary>
+    ''' Groups 1 to 3 are the user's own ticks; None (0) and All (4) are not stored, so their boxes
+    ''' are locked.
+    ''' </summary>
+    Private Sub rb_LL_Group_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles _
+            rb_LL_Group_1.CheckedChanged, rb_LL_Group_2.CheckedChanged, rb_LL_Group_3.CheckedChanged, rb_LL_Group_None.CheckedChanged, rb_LL_Group_All.CheckedChanged
+        Dim thisButton As RadioButton = sender
+        Dim intGroup As Short
+        If Not thisButton.Checked Then Exit Sub
+        If thisButton Is rb_LL_Group_None Then
+            intGroup = 0
+        ElseIf thisButton Is rb_LL_Group_All Then
+            intGroup = 4
+        Else
+            intGroup = CShort(thisButton.Name.Substring(thisButton.Name.LastIndexOf("_") + 1))
+        End If
+        LightLevels_CheckBoxes_Group(CurrentSystem, CurrentZone) = intGroup
+        SI_SetupCheckBoxes(CurrentSystem, CurrentZone)
+        If intGroup = 0 OrElse intGroup = 4 Then
+            SI_Disable_CheckBoxes()
+        Else
+            SI_Enable_CheckBoxes()
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' A tick puts the channel in the chosen group; the groups are kept per processor ID in
+    ''' My.Settings. SI_SetupCheckBoxes sets the boxes under bolDontUpdate.
+    ''' </summary>
+    Private Sub chk_ZI_LightLevel_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles _
+            chk_ZI_LightLevel_1.CheckedChanged, chk_ZI_LightLevel_2.CheckedChanged, chk_ZI_LightLevel_3.CheckedChanged, chk_ZI_LightLevel_4.CheckedChanged, chk_ZI_LightLevel_5.CheckedChanged, chk_ZI_LightLevel_6.CheckedChanged, _
+            chk_ZI_LightLevel_7.CheckedChanged, chk_ZI_LightLevel_8.CheckedChanged, chk_ZI_LightLevel_9.CheckedChanged, chk_ZI_LightLevel_10.CheckedChanged, chk_ZI_LightLevel_11.CheckedChanged, chk_ZI_LightLevel_12.CheckedChanged, _
+            chk_ZI_LightLevel_13.CheckedChanged, chk_ZI_LightLevel_14.CheckedChanged, chk_ZI_LightLevel_15.CheckedChanged, chk_ZI_LightLevel_16.CheckedChanged, chk_ZI_LightLevel_17.CheckedChanged, chk_ZI_LightLevel_18.CheckedChanged, _
+            chk_ZI_LightLevel_19.CheckedChanged, chk_ZI_LightLevel_20.CheckedChanged, chk_ZI_LightLevel_21.CheckedChanged, chk_ZI_LightLevel_22.CheckedChanged, chk_ZI_LightLevel_23.CheckedChanged, chk_ZI_LightLevel_24.CheckedChanged, _
+            chk_ZI_LightLevel_25.CheckedChanged, chk_ZI_LightLevel_26.CheckedChanged, chk_ZI_LightLevel_27.CheckedChanged, chk_ZI_LightLevel_28.CheckedChanged, chk_ZI_LightLevel_29.CheckedChanged, chk_ZI_LightLevel_30.CheckedChanged, _
+            chk_ZI_LightLevel_31.CheckedChanged, chk_ZI_LightLevel_32.CheckedChanged, chk_ZI_LightLevel_33.CheckedChanged, chk_ZI_LightLevel_34.CheckedChanged, chk_ZI_LightLevel_35.CheckedChanged, chk_ZI_LightLevel_36.CheckedChanged, _
+            chk_ZI_LightLevel_37.CheckedChanged, chk_ZI_LightLevel_38.CheckedChanged, chk_ZI_LightLevel_39.CheckedChanged, chk_ZI_LightLevel_40.CheckedChanged, chk_ZI_LightLevel_41.CheckedChanged, chk_ZI_LightLevel_42.CheckedChanged, _
+            chk_ZI_LightLevel_43.CheckedChanged, chk_ZI_LightLevel_44.CheckedChanged, chk_ZI_LightLevel_45.CheckedChanged, chk_ZI_LightLevel_46.CheckedChanged, chk_ZI_LightLevel_47.CheckedChanged, chk_ZI_LightLevel_48.CheckedChanged, _
+            chk_ZI_LightLevel_49.CheckedChanged, chk_ZI_LightLevel_50.CheckedChanged, chk_ZI_LightLevel_51.CheckedChanged, chk_ZI_LightLevel_52.CheckedChanged, chk_ZI_LightLevel_53.CheckedChanged, chk_ZI_LightLevel_54.CheckedChanged, _
+            chk_ZI_LightLevel_55.CheckedChanged, chk_ZI_LightLevel_56.CheckedChanged, chk_ZI_LightLevel_57.CheckedChanged, chk_ZI_LightLevel_58.CheckedChanged, chk_ZI_LightLevel_59.CheckedChanged, chk_ZI_LightLevel_60.CheckedChanged, _
+            chk_ZI_LightLevel_61.CheckedChanged, chk_ZI_LightLevel_62.CheckedChanged, chk_ZI_LightLevel_63.CheckedChanged, chk_ZI_LightLevel_64.CheckedChanged, chk_ZI_LightLevel_65.CheckedChanged, chk_ZI_LightLevel_66.CheckedChanged, _
+            chk_ZI_LightLevel_67.CheckedChanged, chk_ZI_LightLevel_68.CheckedChanged, chk_ZI_LightLevel_69.CheckedChanged, chk_ZI_LightLevel_70.CheckedChanged, chk_ZI_LightLevel_71.CheckedChanged, chk_ZI_LightLevel_72.CheckedChanged, _
+            chk_ZI_LightLevel_73.CheckedChanged, chk_ZI_LightLevel_74.CheckedChanged, chk_ZI_LightLevel_75.CheckedChanged, chk_ZI_LightLevel_76.CheckedChanged, chk_ZI_LightLevel_77.CheckedChanged, chk_ZI_LightLevel_78.CheckedChanged, _
+            chk_ZI_LightLevel_79.CheckedChanged, chk_ZI_LightLevel_80.CheckedChanged, chk_ZI_LightLevel_81.CheckedChanged, chk_ZI_LightLevel_82.CheckedChanged, chk_ZI_LightLevel_83.CheckedChanged, chk_ZI_LightLevel_84.CheckedChanged, _
+            chk_ZI_LightLevel_85.CheckedChanged, chk_ZI_LightLevel_86.CheckedChanged, chk_ZI_LightLevel_87.CheckedChanged, chk_ZI_LightLevel_88.CheckedChanged, chk_ZI_LightLevel_89.CheckedChanged, chk_ZI_LightLevel_90.CheckedChanged, _
+            chk_ZI_LightLevel_91.CheckedChanged, chk_ZI_LightLevel_92.CheckedChanged, chk_ZI_LightLevel_93.CheckedChanged, chk_ZI_LightLevel_94.CheckedChanged, chk_ZI_LightLevel_95.CheckedChanged, chk_ZI_LightLevel_96.CheckedChanged
+        If bolDontUpdate Then Exit Sub
+        Dim thisBox As CheckBox = sender
+        LightLevels_CheckBoxes(CurrentSystem, CurrentZone, CShort(thisBox.Name.Substring(thisBox.Name.LastIndexOf("_") + 1)), LightLevels_CheckBoxes_Group(CurrentSystem, CurrentZone)) = thisBox.Checked
+        LLCB_StoreSettings(LLCB_CreateStoreString(CurrentSystem))
+    End Sub
+
+    Private Sub cmd_LL_Group_SetClearAll_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmd_LL_Group_SetAll.Click, cmd_LL_Group_ClearAll.Click
+        For intChannel As Short = 1 To NumberOfControlChannels(CurrentSystem, CurrentZone)
+            CType(ZI_ChannelPanal.Controls("chk_ZI_LightLevel_" & intChannel), CheckBox).Checked = sender Is cmd_LL_Group_SetAll
+        Next
+    End Sub
 #End Region
 
 #Region "Time Clock and Relays"

@@ -1774,9 +1774,7 @@ Failed:
     End Function
 
     ''' <summary>
-    ''' Rebuilds LightLevels for all 16 zones, whatever the zone count. Zone data and levels are
-    ''' indexed by .CurrentSystem while memory comes from intProcessorAddress, so call this for the
-    ''' current system.
+    ''' Rebuilds LightLevels for all 16 zones, whatever the zone count.
     ''' </summary>
     Function Q57_Update_LightFade_Light(ByVal intProcessorAddress As Short, ByVal bolFromFile As Boolean) As Boolean
 
@@ -1803,14 +1801,14 @@ Failed:
                     ' uses.
                     NameRow = 8096 + (Row * 96)
 
-                    NameRowLength = .FirstChannelNumberOfZone(.CurrentSystem, Zone)
+                    NameRowLength = .FirstChannelNumberOfZone(intProcessorAddress, Zone)
 
                     NameRow = NameRow + NameRowLength
 
-                    For Channel As Short = 1 To .NumberOfControlChannels(.CurrentSystem, Zone)
+                    For Channel As Short = 1 To .NumberOfControlChannels(intProcessorAddress, Zone)
                         TempData = CompleteData(NameRow + Channel - 1)
                         RowData = Convert.ToInt16(TempData, 16)
-                        .LightLevels(.CurrentSystem, Zone, Channel, Row) = RowData
+                        .LightLevels(intProcessorAddress, Zone, Channel, Row) = RowData
                     Next
 
                     ' Channels past the zone's size are not stored. They get a fixed level chosen
@@ -1830,8 +1828,8 @@ Failed:
                     End Select
 
                     ' For a zone with 96 channels this runs from 97 to 96 and does nothing.
-                    For Channel As Short = .NumberOfControlChannels(.CurrentSystem, Zone) + 1 To 96
-                        .LightLevels(.CurrentSystem, Zone, Channel, Row) = NameRowLength
+                    For Channel As Short = .NumberOfControlChannels(intProcessorAddress, Zone) + 1 To 96
+                        .LightLevels(intProcessorAddress, Zone, Channel, Row) = NameRowLength
                     Next
                 Next
             Next

@@ -119,7 +119,7 @@ Module SceneControls
                         .cmd_LL_Scene_06.ForeColor = .colSceneIndication
                         .cmd_LL_Scene_06.PerformClick()
                     Case 7
-                        .cmd_LL_Scene_07.ForeColor = Color.Gray
+                        .cmd_LL_Scene_07.ForeColor = .colSceneIndication
                         .cmd_LL_Scene_07.PerformClick()
                     Case 8
                         .cmd_LL_Scene_08.ForeColor = .colSceneIndication
