@@ -383,6 +383,174 @@ Partial Public Class DorlaTo
         bolUpdate_BasicConfig(CurrentSystem) = True
         cmdUpdateProcessor.Visible = True
     End Sub
+
+    ''' <summary>
+    ''' Shown by SU_SystemSetup when a system is chosen: fills each zone's channel count and name.
+    ''' </summary>
+    Private Sub gb_SI_ZoneSetup_VisibleChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles gb_SI_ZoneSetup.VisibleChanged
+        If Not gb_SI_ZoneSetup.Visible Then Exit Sub
+        Get_Names_Zone(CurrentSystem)
+        bolDontUpdate = True
+        For intZone As Short = 1 To 16
+            CType(Controls.Find("nud_SI_Channel_" & intZone.ToString("D2"), True)(0), NumericUpDown).Value = NumberOfControlChannels(CurrentSystem, intZone)
+            Controls.Find("tb_SI_ZoneName_" & intZone.ToString("D2"), True)(0).Text = ZoneName(CurrentSystem, intZone)
+        Next
+        bolDontUpdate = False
+    End Sub
+
+    ''' <summary>
+    ''' A zone's channel count: past 96 channels in all the change goes back. Otherwise the zone table
+    ''' is counted again and each output stays on its channel.
+    ''' </summary>
+    Private Sub nud_SI_Channel_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles _
+            nud_SI_Channel_01.ValueChanged, nud_SI_Channel_02.ValueChanged, nud_SI_Channel_03.ValueChanged, nud_SI_Channel_04.ValueChanged, _
+            nud_SI_Channel_05.ValueChanged, nud_SI_Channel_06.ValueChanged, nud_SI_Channel_07.ValueChanged, nud_SI_Channel_08.ValueChanged, _
+            nud_SI_Channel_09.ValueChanged, nud_SI_Channel_10.ValueChanged, nud_SI_Channel_11.ValueChanged, nud_SI_Channel_12.ValueChanged, _
+            nud_SI_Channel_13.ValueChanged, nud_SI_Channel_14.ValueChanged, nud_SI_Channel_15.ValueChanged, nud_SI_Channel_16.ValueChanged
+        If bolDontUpdate Then Exit Sub
+        Dim thisBox As NumericUpDown = sender
+        Dim intUsed As Integer = SI_NumberOfControlsUsed()
+        If intUsed > 96 Then
+            SI_MaxControlReached()
+            thisBox.Value -= intUsed - 96
+            Exit Sub
+        End If
+        SI_Fill_OutputControlPatch_From_OutputChannelPatch()
+        SI_Setup_NumberOfControlChannels(CurrentSystem)
+        SI_Setup_FirstChannelNumberOfZone(CurrentSystem)
+        SI_Setup_NumberOfZonesInProcessor(CurrentSystem)
+        SI_Fill_OutputChannelPatch_From_OutputControlPatch()
+        SI_NumberOfZonesUsed()
+        nud_SI_NumberOfZones.Value = NumberOfZonesInProcessor(CurrentSystem)
+        bolUpdate_BasicConfig(CurrentSystem) = True
+        cmdUpdateProcessor.Visible = True
+    End Sub
+
+    ''' <summary>Zone, scene and channel names are kept as FormatSting_14 leaves them; Update writes
+    ''' those that differ from their backups.</summary>
+    Private Sub tb_SI_ZoneName_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles _
+            tb_SI_ZoneName_01.TextChanged, tb_SI_ZoneName_02.TextChanged, tb_SI_ZoneName_03.TextChanged, tb_SI_ZoneName_04.TextChanged, _
+            tb_SI_ZoneName_05.TextChanged, tb_SI_ZoneName_06.TextChanged, tb_SI_ZoneName_07.TextChanged, tb_SI_ZoneName_08.TextChanged, _
+            tb_SI_ZoneName_09.TextChanged, tb_SI_ZoneName_10.TextChanged, tb_SI_ZoneName_11.TextChanged, tb_SI_ZoneName_12.TextChanged, _
+            tb_SI_ZoneName_13.TextChanged, tb_SI_ZoneName_14.TextChanged, tb_SI_ZoneName_15.TextChanged, tb_SI_ZoneName_16.TextChanged
+        If bolDontUpdate Then Exit Sub
+        Dim thisBox As TextBox = sender
+        ZoneName(CurrentSystem, CShort(thisBox.Name.Substring(15))) = FormatSting_14(thisBox.Text) & ""
+        cmdUpdateProcessor.Visible = True
+    End Sub
+
+    Private Sub tb_ZI_SceneName_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles _
+            tb_ZI_SceneName_01.TextChanged, tb_ZI_SceneName_02.TextChanged, tb_ZI_SceneName_03.TextChanged, tb_ZI_SceneName_04.TextChanged, _
+            tb_ZI_SceneName_05.TextChanged, tb_ZI_SceneName_06.TextChanged, tb_ZI_SceneName_07.TextChanged, tb_ZI_SceneName_08.TextChanged, _
+            tb_ZI_SceneName_09.TextChanged, tb_ZI_SceneName_10.TextChanged, tb_ZI_SceneName_11.TextChanged, tb_ZI_SceneName_12.TextChanged, _
+            tb_ZI_SceneName_13.TextChanged, tb_ZI_SceneName_14.TextChanged, tb_ZI_SceneName_15.TextChanged, tb_ZI_SceneName_16.TextChanged, _
+            tb_ZI_SceneName_17.TextChanged, tb_ZI_SceneName_18.TextChanged, tb_ZI_SceneName_19.TextChanged, tb_ZI_SceneName_20.TextChanged
+        If bolDontUpdate Then Exit Sub
+        Dim thisBox As TextBox = sender
+        SceneName(CurrentSystem, CurrentZone, CShort(thisBox.Name.Substring(16))) = FormatSting_14(thisBox.Text) & ""
+        cmdUpdateProcessor.Visible = True
+    End Sub
+
+    Private Sub tb_ZI_ChanName_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles _
+            tb_ZI_ChanName_1.TextChanged, tb_ZI_ChanName_2.TextChanged, tb_ZI_ChanName_3.TextChanged, tb_ZI_ChanName_4.TextChanged, tb_ZI_ChanName_5.TextChanged, tb_ZI_ChanName_6.TextChanged, _
+            tb_ZI_ChanName_7.TextChanged, tb_ZI_ChanName_8.TextChanged, tb_ZI_ChanName_9.TextChanged, tb_ZI_ChanName_10.TextChanged, tb_ZI_ChanName_11.TextChanged, tb_ZI_ChanName_12.TextChanged, _
+            tb_ZI_ChanName_13.TextChanged, tb_ZI_ChanName_14.TextChanged, tb_ZI_ChanName_15.TextChanged, tb_ZI_ChanName_16.TextChanged, tb_ZI_ChanName_17.TextChanged, tb_ZI_ChanName_18.TextChanged, _
+            tb_ZI_ChanName_19.TextChanged, tb_ZI_ChanName_20.TextChanged, tb_ZI_ChanName_21.TextChanged, tb_ZI_ChanName_22.TextChanged, tb_ZI_ChanName_23.TextChanged, tb_ZI_ChanName_24.TextChanged, _
+            tb_ZI_ChanName_25.TextChanged, tb_ZI_ChanName_26.TextChanged, tb_ZI_ChanName_27.TextChanged, tb_ZI_ChanName_28.TextChanged, tb_ZI_ChanName_29.TextChanged, tb_ZI_ChanName_30.TextChanged, _
+            tb_ZI_ChanName_31.TextChanged, tb_ZI_ChanName_32.TextChanged, tb_ZI_ChanName_33.TextChanged, tb_ZI_ChanName_34.TextChanged, tb_ZI_ChanName_35.TextChanged, tb_ZI_ChanName_36.TextChanged, _
+            tb_ZI_ChanName_37.TextChanged, tb_ZI_ChanName_38.TextChanged, tb_ZI_ChanName_39.TextChanged, tb_ZI_ChanName_40.TextChanged, tb_ZI_ChanName_41.TextChanged, tb_ZI_ChanName_42.TextChanged, _
+            tb_ZI_ChanName_43.TextChanged, tb_ZI_ChanName_44.TextChanged, tb_ZI_ChanName_45.TextChanged, tb_ZI_ChanName_46.TextChanged, tb_ZI_ChanName_47.TextChanged, tb_ZI_ChanName_48.TextChanged, _
+            tb_ZI_ChanName_49.TextChanged, tb_ZI_ChanName_50.TextChanged, tb_ZI_ChanName_51.TextChanged, tb_ZI_ChanName_52.TextChanged, tb_ZI_ChanName_53.TextChanged, tb_ZI_ChanName_54.TextChanged, _
+            tb_ZI_ChanName_55.TextChanged, tb_ZI_ChanName_56.TextChanged, tb_ZI_ChanName_57.TextChanged, tb_ZI_ChanName_58.TextChanged, tb_ZI_ChanName_59.TextChanged, tb_ZI_ChanName_60.TextChanged, _
+            tb_ZI_ChanName_61.TextChanged, tb_ZI_ChanName_62.TextChanged, tb_ZI_ChanName_63.TextChanged, tb_ZI_ChanName_64.TextChanged, tb_ZI_ChanName_65.TextChanged, tb_ZI_ChanName_66.TextChanged, _
+            tb_ZI_ChanName_67.TextChanged, tb_ZI_ChanName_68.TextChanged, tb_ZI_ChanName_69.TextChanged, tb_ZI_ChanName_70.TextChanged, tb_ZI_ChanName_71.TextChanged, tb_ZI_ChanName_72.TextChanged, _
+            tb_ZI_ChanName_73.TextChanged, tb_ZI_ChanName_74.TextChanged, tb_ZI_ChanName_75.TextChanged, tb_ZI_ChanName_76.TextChanged, tb_ZI_ChanName_77.TextChanged, tb_ZI_ChanName_78.TextChanged, _
+            tb_ZI_ChanName_79.TextChanged, tb_ZI_ChanName_80.TextChanged, tb_ZI_ChanName_81.TextChanged, tb_ZI_ChanName_82.TextChanged, tb_ZI_ChanName_83.TextChanged, tb_ZI_ChanName_84.TextChanged, _
+            tb_ZI_ChanName_85.TextChanged, tb_ZI_ChanName_86.TextChanged, tb_ZI_ChanName_87.TextChanged, tb_ZI_ChanName_88.TextChanged, tb_ZI_ChanName_89.TextChanged, tb_ZI_ChanName_90.TextChanged, _
+            tb_ZI_ChanName_91.TextChanged, tb_ZI_ChanName_92.TextChanged, tb_ZI_ChanName_93.TextChanged, tb_ZI_ChanName_94.TextChanged, tb_ZI_ChanName_95.TextChanged, tb_ZI_ChanName_96.TextChanged
+        If bolDontUpdate Then Exit Sub
+        Dim thisBox As TextBox = sender
+        ControlChannelName(CurrentSystem, CurrentZone, CShort(thisBox.Name.Substring(15))) = FormatSting_14(thisBox.Text) & ""
+        cmdUpdateProcessor.Visible = True
+    End Sub
+
+    Private Sub cmd_SI_EditNames_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmd_SI_EditNames.Click
+        tb_EN_SystemName.Text = User_SystemName(CurrentSystem)
+        tb_EN_ProjectName.Text = User_ProjectName
+        tb_EN_DesignerName.Text = User_DesignerName
+        tb_EN_CompanyName.Text = User_CompanyName
+        gb_SI_EditNames.Visible = True
+    End Sub
+
+    ''' <summary>The names go straight to the processor's user memory, as the serial number does.</summary>
+    Private Sub cmd_EN_Save_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmd_EN_Save.Click
+        User_SystemName(CurrentSystem) = tb_EN_SystemName.Text
+        User_ProjectName = tb_EN_ProjectName.Text
+        User_DesignerName = tb_EN_DesignerName.Text
+        User_CompanyName = tb_EN_CompanyName.Text
+        Write_UserMemory(CurrentSystem, False)
+        lbl_SI_ProjectName.Text = "Project Name: " & User_ProjectName
+        lbl_SI_DesignerName.Text = "Designer Name: " & User_DesignerName
+        lbl_SI_CompanyName.Text = "Company Name: " & User_CompanyName
+        gb_SI_EditNames.Visible = False
+        SU_SystemSetup()
+    End Sub
+
+    Private Sub cmd_EN_Cancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmd_EN_Cancel.Click
+        gb_SI_EditNames.Visible = False
+    End Sub
+
+    ''' <summary>The preset menus write into the box they were opened on (CurrentTextBox).</summary>
+    Private Sub cms_Names_Opening(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles cms_ZoneNames.Opening, cms_SceneNames.Opening, cms_ChannelNames.Opening
+        CurrentTextBox = CType(sender, ContextMenuStrip).SourceControl.Name
+    End Sub
+
+    Private Sub cms_ZoneSceneNames_Item_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles _
+            cms_ZoneNames_Item1.Click, cms_ZoneNames_Item2.Click, cms_ZoneNames_Item3.Click, cms_ZoneNames_Item4.Click, cms_ZoneNames_Item5.Click, _
+            cms_ZoneNames_Item6.Click, cms_ZoneNames_Item7.Click, cms_ZoneNames_Item8.Click, cms_ZoneNames_Item9.Click, cms_ZoneNames_Item10.Click, _
+            cms_ZoneNames_Item11.Click, cms_ZoneNames_Item12.Click, cms_ZoneNames_Item13.Click, _
+            cms_SceneNames_Item1.Click, cms_SceneNames_Item2.Click, cms_SceneNames_Item3.Click, cms_SceneNames_Item4.Click, cms_SceneNames_Item5.Click, _
+            cms_SceneNames_Item6.Click, cms_SceneNames_Item7.Click, cms_SceneNames_Item8.Click, cms_SceneNames_Item9.Click, cms_SceneNames_Item10.Click
+        Dim thisBox As TextBox = Controls.Find(CurrentTextBox, True)(0)
+        thisBox.Text = CType(sender, ToolStripMenuItem).Text
+        thisBox.SelectionStart = thisBox.Text.Length
+    End Sub
+
+    ''' <summary>Choosing a channel of the zone shows the outputs patched to it.</summary>
+    Private Sub rb_ZI_ChanName_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles _
+            rb_ZI_ChanName_1.CheckedChanged, rb_ZI_ChanName_2.CheckedChanged, rb_ZI_ChanName_3.CheckedChanged, rb_ZI_ChanName_4.CheckedChanged, rb_ZI_ChanName_5.CheckedChanged, rb_ZI_ChanName_6.CheckedChanged, _
+            rb_ZI_ChanName_7.CheckedChanged, rb_ZI_ChanName_8.CheckedChanged, rb_ZI_ChanName_9.CheckedChanged, rb_ZI_ChanName_10.CheckedChanged, rb_ZI_ChanName_11.CheckedChanged, rb_ZI_ChanName_12.CheckedChanged, _
+            rb_ZI_ChanName_13.CheckedChanged, rb_ZI_ChanName_14.CheckedChanged, rb_ZI_ChanName_15.CheckedChanged, rb_ZI_ChanName_16.CheckedChanged, rb_ZI_ChanName_17.CheckedChanged, rb_ZI_ChanName_18.CheckedChanged, _
+            rb_ZI_ChanName_19.CheckedChanged, rb_ZI_ChanName_20.CheckedChanged, rb_ZI_ChanName_21.CheckedChanged, rb_ZI_ChanName_22.CheckedChanged, rb_ZI_ChanName_23.CheckedChanged, rb_ZI_ChanName_24.CheckedChanged, _
+            rb_ZI_ChanName_25.CheckedChanged, rb_ZI_ChanName_26.CheckedChanged, rb_ZI_ChanName_27.CheckedChanged, rb_ZI_ChanName_28.CheckedChanged, rb_ZI_ChanName_29.CheckedChanged, rb_ZI_ChanName_30.CheckedChanged, _
+            rb_ZI_ChanName_31.CheckedChanged, rb_ZI_ChanName_32.CheckedChanged, rb_ZI_ChanName_33.CheckedChanged, rb_ZI_ChanName_34.CheckedChanged, rb_ZI_ChanName_35.CheckedChanged, rb_ZI_ChanName_36.CheckedChanged, _
+            rb_ZI_ChanName_37.CheckedChanged, rb_ZI_ChanName_38.CheckedChanged, rb_ZI_ChanName_39.CheckedChanged, rb_ZI_ChanName_40.CheckedChanged, rb_ZI_ChanName_41.CheckedChanged, rb_ZI_ChanName_42.CheckedChanged, _
+            rb_ZI_ChanName_43.CheckedChanged, rb_ZI_ChanName_44.CheckedChanged, rb_ZI_ChanName_45.CheckedChanged, rb_ZI_ChanName_46.CheckedChanged, rb_ZI_ChanName_47.CheckedChanged, rb_ZI_ChanName_48.CheckedChanged, _
+            rb_ZI_ChanName_49.CheckedChanged, rb_ZI_ChanName_50.CheckedChanged, rb_ZI_ChanName_51.CheckedChanged, rb_ZI_ChanName_52.CheckedChanged, rb_ZI_ChanName_53.CheckedChanged, rb_ZI_ChanName_54.CheckedChanged, _
+            rb_ZI_ChanName_55.CheckedChanged, rb_ZI_ChanName_56.CheckedChanged, rb_ZI_ChanName_57.CheckedChanged, rb_ZI_ChanName_58.CheckedChanged, rb_ZI_ChanName_59.CheckedChanged, rb_ZI_ChanName_60.CheckedChanged, _
+            rb_ZI_ChanName_61.CheckedChanged, rb_ZI_ChanName_62.CheckedChanged, rb_ZI_ChanName_63.CheckedChanged, rb_ZI_ChanName_64.CheckedChanged, rb_ZI_ChanName_65.CheckedChanged, rb_ZI_ChanName_66.CheckedChanged, _
+            rb_ZI_ChanName_67.CheckedChanged, rb_ZI_ChanName_68.CheckedChanged, rb_ZI_ChanName_69.CheckedChanged, rb_ZI_ChanName_70.CheckedChanged, rb_ZI_ChanName_71.CheckedChanged, rb_ZI_ChanName_72.CheckedChanged, _
+            rb_ZI_ChanName_73.CheckedChanged, rb_ZI_ChanName_74.CheckedChanged, rb_ZI_ChanName_75.CheckedChanged, rb_ZI_ChanName_76.CheckedChanged, rb_ZI_ChanName_77.CheckedChanged, rb_ZI_ChanName_78.CheckedChanged, _
+            rb_ZI_ChanName_79.CheckedChanged, rb_ZI_ChanName_80.CheckedChanged, rb_ZI_ChanName_81.CheckedChanged, rb_ZI_ChanName_82.CheckedChanged, rb_ZI_ChanName_83.CheckedChanged, rb_ZI_ChanName_84.CheckedChanged, _
+            rb_ZI_ChanName_85.CheckedChanged, rb_ZI_ChanName_86.CheckedChanged, rb_ZI_ChanName_87.CheckedChanged, rb_ZI_ChanName_88.CheckedChanged, rb_ZI_ChanName_89.CheckedChanged, rb_ZI_ChanName_90.CheckedChanged, _
+            rb_ZI_ChanName_91.CheckedChanged, rb_ZI_ChanName_92.CheckedChanged, rb_ZI_ChanName_93.CheckedChanged, rb_ZI_ChanName_94.CheckedChanged, rb_ZI_ChanName_95.CheckedChanged, rb_ZI_ChanName_96.CheckedChanged
+        Dim thisButton As RadioButton = sender
+        If Not thisButton.Checked Then Exit Sub
+        CurrentControl = FirstChannelNumberOfZone(CurrentSystem, CurrentZone) + CShort(thisButton.Name.Substring(15))
+        SI_SetupOutputPatchDisplay(CurrentSystem, CurrentZone, CurrentControl)
+    End Sub
+
+    ''' <summary>
+    ''' Scenes per zone. Checked from code under bolDontUpdate the count is only shown; the display
+    ''' routine marks user memory pending when the user chose it.
+    ''' </summary>
+    Private Sub rb_ZI_Scenes_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles rb_ZI_5Scene.CheckedChanged, rb_ZI_9Scene.CheckedChanged, rb_ZI_20Scene.CheckedChanged
+        Dim thisButton As RadioButton = sender
+        If Not thisButton.Checked Then Exit Sub
+        Dim intScenes As Short = Val(thisButton.Name.Substring(6))
+        If Not bolDontUpdate Then User_NumberOfScenes(CurrentSystem, CurrentZone) = intScenes
+        SC_DisplayCorrectNumberOfScenes(intScenes, True)
+    End Sub
 #End Region
 
 #Region "Light Levels"

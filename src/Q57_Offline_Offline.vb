@@ -2458,7 +2458,7 @@ Module Q57_Offline_Offline
             ' Update the Project Name
             Name = ""
             For intCounter2 = 0 To 31
-                intTemp1 = (&H3D1F) + intCounter2
+                intTemp1 = (&H3D5F) + intCounter2
                 Try
                     Name = Name & Chr(System.Convert.ToInt16(strMemoryData1(intTemp1), 16))
                 Catch
@@ -2471,7 +2471,7 @@ Module Q57_Offline_Offline
             ' Update the Designer Name
             Name = ""
             For intCounter2 = 0 To 31
-                intTemp1 = (&H3D3F) + intCounter2
+                intTemp1 = (&H3D1F) + intCounter2
                 Try
                     Name = Name & Chr(System.Convert.ToInt16(strMemoryData1(intTemp1), 16))
                 Catch
@@ -2484,7 +2484,7 @@ Module Q57_Offline_Offline
             ' Update the Company Name
             Name = ""
             For intCounter2 = 0 To 31
-                intTemp1 = (&H3D5F) + intCounter2
+                intTemp1 = (&H3D3F) + intCounter2
                 Try
                     Name = Name & Chr(System.Convert.ToInt16(strMemoryData1(intTemp1), 16))
                 Catch

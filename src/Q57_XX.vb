@@ -3257,7 +3257,7 @@ Failed:
 
             For PointerAC As Short = 0 To 31
                 Try
-                    RowSceneChannels = RowSceneChannels + Chr(Convert.ToInt16(CompleteData(Convert.ToInt16("3D1F", 16) + PointerAC), 16))
+                    RowSceneChannels = RowSceneChannels + Chr(Convert.ToInt16(CompleteData(Convert.ToInt16("3D5F", 16) + PointerAC), 16))
                 Catch ex As Exception
                     RowSceneChannels = RowSceneChannels + " "
                 End Try
@@ -3269,7 +3269,7 @@ Failed:
 
             For PointerAC As Short = 0 To 31
                 Try
-                    RowSceneChannels = RowSceneChannels + Chr(Convert.ToInt16(CompleteData(Convert.ToInt16("3D3F", 16) + PointerAC), 16))
+                    RowSceneChannels = RowSceneChannels + Chr(Convert.ToInt16(CompleteData(Convert.ToInt16("3D1F", 16) + PointerAC), 16))
                 Catch ex As Exception
                     RowSceneChannels = RowSceneChannels + " "
                 End Try
@@ -3281,7 +3281,7 @@ Failed:
 
             For PointerAC As Short = 0 To 31
                 Try
-                    RowSceneChannels = RowSceneChannels + Chr(Convert.ToInt16(CompleteData(Convert.ToInt16("3D5F", 16) + PointerAC), 16))
+                    RowSceneChannels = RowSceneChannels + Chr(Convert.ToInt16(CompleteData(Convert.ToInt16("3D3F", 16) + PointerAC), 16))
                 Catch ex As Exception
                     RowSceneChannels = RowSceneChannels + " "
                 End Try

@@ -71,8 +71,8 @@ Partial Module SystemInfo_Functions
                     bolAllowSliders(i) = bolShowSliders
                     bolAllowRadioButtons(i) = bolShowRadioButtons
                     bolAllowCheckBoxes(i) = bolShowCheckBoxes
-                    ' This value is copied into the name box's ReadOnly property further down.
-                    bolAllowNameChangeArray(i) = bolAllowNameChange
+                    ' Its inverse is copied into the name box's ReadOnly property further down.
+                    bolAllowNameChangeArray(i) = Not bolAllowNameChange
                 Else
                     ' Rows past the count get every flag False, so no caller flag can make them
                     ' visible. Their name entry is not touched here and stays Nothing.
