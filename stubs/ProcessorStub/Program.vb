@@ -3,7 +3,8 @@
 ' memory image per processor and answers memory reads and writes, commits, the connect exchange,
 ' system information, scenes and the clock from that image and its state (protocol.md).
 ' Arguments: --single (one processor, index 0, old SIM) or --gateway 1,3 (processors at those
-' addresses 1..15, new SIM). The default is --gateway 1.
+' addresses 1..15, new SIM). The default is --gateway 1. --no-clock, last, makes processors
+' without a time clock: they refuse T commands.
 ' Every command gets some reply: under Mono, SerialPort.ReadExisting with nothing buffered waits
 ' for the next byte, so a command left unanswered would hang the program.
 Imports System.Collections.Generic
@@ -16,6 +17,7 @@ Module Program
 
     Private ReadOnly Procs As New Dictionary(Of Integer, Processor)
     Private SingleMode As Boolean
+    Private NoClock As Boolean
     Private Current As Integer                          ' sticky current processor for unprefixed commands
     Private Output As Stream
 
@@ -25,6 +27,7 @@ Module Program
     Private ReadOnly QueryPattern As New Regex("^(#\d\d)?([Yy]|T|\d{1,2}S)\?$")
 
     Sub Main(args As String())
+        NoClock = Array.IndexOf(args, "--no-clock") >= 0
         If args.Length > 0 AndAlso args(0) = "--single" Then
             SingleMode = True
             Procs(0) = New Processor(0)
@@ -116,6 +119,8 @@ Module Program
             Reply(Dump(p, body))
         ElseIf body = "Y?" OrElse body = "y?" Then
             Reply(SystemInfo(p))
+        ElseIf body.StartsWith("T") AndAlso NoClock Then
+            Reply(Bad)
         ElseIf body = "T?" Then
             Reply(ClockReply(p))
         ElseIf body.StartsWith("T") Then

@@ -40,6 +40,16 @@ Public Class TimeClockRelayTests
     End Sub
 
     <Fact>
+    Public Sub AProcessorWithoutAClockShowsNoClock()
+        UI.Run(Sub()
+                   Dim f = Processor.Connect(UI.Start(), "--no-clock")
+                   OnTab(f, f.tab_TimeClock)
+                   Assert.False(f.gb_TC_Cues.Visible)
+                   Assert.True(f.lbl_TC_NoClock.Visible)
+               End Sub)
+    End Sub
+
+    <Fact>
     Public Sub TheProcessorClockIsShownTicksAndIsSetToTheComputers()
         UI.Run(Sub()
                    Dim f = Processor.Connect(UI.Start())
