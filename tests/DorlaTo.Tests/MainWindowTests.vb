@@ -26,7 +26,7 @@ Public Class MainWindowTests
         UI.Run(Sub()
                    Processor.Start()
                    Dim ports = IO.Ports.SerialPort.GetPortNames()
-                   Assert.NotEmpty(ports)
+                   Assert.Contains(Processor.Link, ports)
                    My.Settings.ComPortName = "none-such"
                    Dim f = UI.Start()
                    Dim listed As String() = Nothing
@@ -34,16 +34,16 @@ Public Class MainWindowTests
                                                      Dim list = CType(d, ComPortSetupScreen).PortNameList
                                                      listed = list.Items.Cast(Of String).ToArray()
                                                      Assert.Equal(-1, list.SelectedIndex)
-                                                     list.SelectedItem = ports.Last()
+                                                     list.SelectedItem = Processor.Link
                                                      CType(d, ComPortSetupScreen).OK.PerformClick()
                                                  End Sub))
                    f.Menu_Setting_ComPortSettings.PerformClick()
                    Assert.Equal(ports, listed)
-                   Assert.Equal(ports.Last(), f.ComPort.PortName)
-                   Assert.Equal(ports.Last(), My.Settings.ComPortName)
+                   Assert.Equal(Processor.Link, f.ComPort.PortName)
+                   Assert.Equal(Processor.Link, My.Settings.ComPortName)
                    ' The next start applies the saved port.
                    My.Forms.DorlaTo = Nothing
-                   Assert.Equal(ports.Last(), UI.Start().ComPort.PortName)
+                   Assert.Equal(Processor.Link, UI.Start().ComPort.PortName)
                End Sub)
     End Sub
 
