@@ -61,8 +61,12 @@ Partial Public Class DorlaTo
         ' A new screen is built on every click, so each opening starts from that screen's own
         ' initial state, not from an earlier visit.
         Dim comPortSetup As New ComPortSetupScreen()
+        ' Online, changes are saved or discarded while the port is still open.
+        If bolOnline Then SU_ManageSaveDiscard()
         ' ShowDialog blocks this handler and input to this form until the settings screen closes.
         comPortSetup.ShowDialog()
+        ' The dialog closes the port; while online, Connect opens the chosen port again and reads it.
+        If bolOnline Then cmdConnect.PerformClick()
     End Sub
 
 End Class

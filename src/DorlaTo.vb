@@ -183,6 +183,7 @@ Partial Public Class DorlaTo
 #Region "Connect, Offline, Tree, Save and Discard"
     Private Sub cmdConnect_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdConnect.Click
         SU_ManageSaveDiscard()
+        ForgetProcessors()
         bolOnline = True
         ' GetSystemInfo opens the port, finds the processors and builds the tree.
         If Not GetSystemInfo() Then
@@ -197,14 +198,43 @@ Partial Public Class DorlaTo
     Private Sub cmdOffline_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdOffline.Click
         SU_ManageSaveDiscard()
         bolOnline = False
-        If ComPort.IsOpen Then ComPort.Close()
+        ForgetProcessors()
         ProcessorVersion(1) = "V57.Offline"
         Q57_Offline_SetFactoryDefaults(1)
         SetupTreeView()
     End Sub
 
+    ''' <summary>
+    ''' Closes the port and forgets the processors read before, so that Connect and Work Offline
+    ''' read each processor as on a first start.
+    ''' </summary>
+    Private Sub ForgetProcessors()
+        If ComPort.IsOpen Then ComPort.Close()
+        SystemTreeView.Nodes.Clear()
+        Array.Clear(ProcessorVersion, 0, ProcessorVersion.Length)
+        For intAddress As Integer = 0 To 16
+            User_SystemName(intAddress) = ""
+        Next
+        For Each bolRead As Array In New Array() {bolBasicConfig, bolRelaySwitch, bolZoneMastering, bolNames_ZoneNames, bolNames_SceneNames, _
+                bolNames_ChannelNames, bolLightFade_Light, bolLightFade_Fade, bolLightFade_Link, bolMinorConfig, bolZoneLink, _
+                bolCurrentLightLevels, bolTimeCues, bolSunSetRise, bolUserMemory, bolCheckForTimeClock, bolTimeClockAvailable}
+            Array.Clear(bolRead, 0, bolRead.Length)
+        Next
+    End Sub
+
     Private Sub SystemTreeView_BeforeSelect(ByVal sender As Object, ByVal e As System.Windows.Forms.TreeViewCancelEventArgs) Handles SystemTreeView.BeforeSelect
+        ' Saving rebuilds the selected processor's zone nodes (SetupTreeView_System); a node clicked
+        ' below it then gives way to the fresh zone in its zone's place.
+        Dim nodZone As TreeNode = e.Node
+        Do While nodZone.Level > 1
+            nodZone = nodZone.Parent
+        Loop
+        Dim intZone As Integer = nodZone.Index
         SU_ManageSaveDiscard()
+        If e.Node.TreeView Is Nothing Then
+            e.Cancel = True
+            If intZone < SystemTreeView.SelectedNode.Nodes.Count Then SystemTreeView.SelectedNode = SystemTreeView.SelectedNode.Nodes(intZone)
+        End If
     End Sub
 
     Private Sub SystemTreeView_AfterSelect(ByVal sender As Object, ByVal e As System.Windows.Forms.TreeViewEventArgs) Handles SystemTreeView.AfterSelect

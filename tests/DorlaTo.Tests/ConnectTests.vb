@@ -163,4 +163,58 @@ Public Class ConnectTests
                    Assert.Equal(CStr(AscW("T")), f.lbl_DecMemRead_02.Text)
                End Sub)
     End Sub
+
+    <Fact>
+    Public Sub SavingOnATreeClickWritesAndSelectsTheClickedZone()
+        UI.Run(Sub()
+                   Dim f = Processor.Connect(UI.Start())
+                   f.SystemTreeView.SelectedNode = f.SystemTreeView.Nodes(0)
+                   f.tb_SI_ZoneName_02.Text = "Hall"
+                   UI.Answer("Yes")
+                   f.SystemTreeView.SelectedNode = f.SystemTreeView.Nodes(0).Nodes(1)
+                   Assert.Equal("(Z-02)   Hall", f.SystemTreeView.SelectedNode.Text.TrimEnd())
+                   Assert.Equal(2, f.CurrentZone)
+                   f.bolNames_ZoneNames(1) = False
+                   ProcessorVersionSelect.Get_Names_Zone(1)
+                   Assert.Equal("Hall", f.ZoneName(1, 2).TrimEnd())
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub ASecondConnectOpensThePortAgainAndReadsTheProcessorAgain()
+        UI.Run(Sub()
+                   Dim f = Processor.Connect(UI.Start())
+                   f.MainTabs.SelectedTab = f.tab_TimeClock
+                   f.SystemTreeView.SelectedNode = f.SystemTreeView.Nodes(0)
+                   Assert.True(f.gb_TC_Cues.Visible)
+                   Processor.Start("--no-clock")
+                   f.cmdConnect.PerformClick()
+                   f.SystemTreeView.SelectedNode = f.SystemTreeView.Nodes(0)
+                   Assert.False(f.gb_TC_Cues.Visible)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub ComPortSettingsWhileConnectedGoesOnTalkingToTheProcessor()
+        UI.Run(Sub()
+                   Dim f = Processor.Connect(UI.Start())
+                   UI.Answer(New Action(Of Form)(Sub(d)
+                                                     CType(d, ComPortSetupScreen).PortNameList.SelectedItem = Processor.Link
+                                                     CType(d, ComPortSetupScreen).OK.PerformClick()
+                                                 End Sub))
+                   f.Menu_Setting_ComPortSettings.PerformClick()
+                   f.SystemTreeView.SelectedNode = f.SystemTreeView.Nodes(0)
+                   Assert.Equal("Processor Name : System 01", f.lbl_SI_ProcessorName.Text)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub WorkOfflineAfterConnectLeavesTheOfflineProcessorAlone()
+        UI.Run(Sub()
+                   Dim f = Processor.Connect(UI.Start(), "--gateway", "1,3")
+                   f.cmdOffline.PerformClick()
+                   Assert.Equal({"(S-01)   System 01"}, Labels(f.SystemTreeView.Nodes))
+                   Assert.Equal(1, f.SystemTreeView.Nodes(0).Nodes.Count)
+               End Sub)
+    End Sub
 End Class
