@@ -10872,7 +10872,6 @@ Partial Class DorlaTo
         '
         'clb_TC_Ques
         '
-        Me.clb_TC_Ques.CheckOnClick = True
         Me.clb_TC_Ques.Font = New System.Drawing.Font("Courier New", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.clb_TC_Ques.FormattingEnabled = True
         Me.clb_TC_Ques.Location = New System.Drawing.Point(6, 19)

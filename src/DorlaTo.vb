@@ -138,6 +138,11 @@ Partial Public Class DorlaTo
 
         AddCheckBox_SwitchMode()
         IntialRelayScreenSetup()
+        ' Mono shows a TextBox's own edit menu before its ContextMenuStrip; setting ContextMenu to Nothing
+        ' drops it, so a right-click on a name box opens the preset names.
+        For Each box As Control In gb_SI_ZoneSetup.Controls.Cast(Of Control).Concat(gb_ZI_SceneNames.Controls.Cast(Of Control)).Concat(ZI_ChannelPanal.Controls.Cast(Of Control))
+            If box.ContextMenuStrip IsNot Nothing Then box.ContextMenu = Nothing
+        Next
 
         ' Nothing is selected until a system is connected, worked offline or loaded from a file.
         HideAllGroupBoxes()
@@ -550,7 +555,8 @@ Partial Public Class DorlaTo
         If Not thisButton.Checked Then Exit Sub
         Dim intScenes As Short = Val(thisButton.Name.Substring(6))
         If Not bolDontUpdate Then User_NumberOfScenes(CurrentSystem, CurrentZone) = intScenes
-        SC_DisplayCorrectNumberOfScenes(intScenes, True)
+        ' The display's tiers count the scenes without OFF.
+        SC_DisplayCorrectNumberOfScenes(intScenes - 1, True)
     End Sub
 #End Region
 
@@ -565,6 +571,7 @@ Partial Public Class DorlaTo
             cmd_LL_Scene_13.Click, cmd_LL_Scene_14.Click, cmd_LL_Scene_15.Click, cmd_LL_Scene_16.Click, cmd_LL_Scene_17.Click, cmd_LL_Scene_18.Click, _
             cmd_LL_Scene_19.Click, cmd_LL_Scene_20.Click
         Send_SceneButton(CurrentSystem, sender)
+        SU_LL_SceneLinking()
     End Sub
 
     Private Sub cmd_LL_StoreToScene_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmd_LL_StoreToScene.Click

@@ -376,6 +376,10 @@ Module TreeView
             .lb_ZI_ZoneName.Text = "Zone Name : " & .ZoneName(lngSystem, lngZone)
 
             .lb_ZI_NumberOfControlChannels.Text = "Number Of Control Channels :" & .NumberOfControlChannels(lngSystem, lngZone)
+            ' Spare counts the channels left across the whole processor, as the zone view does.
+            For Z As Short = 1 To 16
+                lngHB = lngHB + .NumberOfControlChannels(lngSystem, Z)
+            Next
             .lb_ZI_NumberOfControlChannelsSpare.Text = "Number Of Control Channels Spare : " & (16 * 6) - lngHB
 
 

@@ -50,6 +50,8 @@ Public Class ZoneMaster
             Dim rad As New RadioButton
             rad.Text = CStr(i)
             rad.AutoSize = True
+            ' Where AutoSize is not honoured (Mono) the default width would cover the next column.
+            rad.Size = New System.Drawing.Size(40, 20)
             Dim pt As New Point
             ' Eight rows per column, 50 apart across and 20 down; for example zone 9 gets V = 0
             ' and H = 1, so it sits at (70, 20).

@@ -151,6 +151,22 @@ Public Class LightLevelsTests
                End Sub)
     End Sub
 
+    <Fact>
+    Public Sub ASceneButtonShowsThatScenesLink()
+        UI.Run(Sub()
+                   Dim f = OpenZone(UI.Start())
+                   UI.Answer(New Action(Of Form)(Sub(d)
+                                                     Dim sl = CType(d, SceneLinkDialog)
+                                                     sl.cb_Scene02.SelectedIndex = 2
+                                                     sl.nud_Sec02.Value = 5
+                                                     sl.cmd_Save.PerformClick()
+                                                 End Sub))
+                   f.Button3.PerformClick()
+                   f.cmd_LL_Scene_02.PerformClick()
+                   Assert.Equal("Link to S-03 after " & vbCrLf & "05Secs", f.lbl_LL_SceneLink.Text)
+               End Sub)
+    End Sub
+
     ' Faults in the rules these jobs rest on.
 
     <Fact>

@@ -11,10 +11,13 @@ Public Class SystemSetupTests
         Return f
     End Function
 
-    ''' <summary>A right-click on the box, as Mono's Control.WmContextMenu shows the box's menu.</summary>
-    Private Shared Sub RightClick(ByVal box As Control)
-        box.ContextMenuStrip.GetType().GetMethod("SetSourceControl", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(box.ContextMenuStrip, New Object() {box})
-        box.ContextMenuStrip.Show(box, Point.Empty)
+    ''' <summary>
+    ''' A real right-click on the box through the X server, then a real click on the item of the menu
+    ''' it opens at the mouse; Escape closes a menu of another kind, which would hold the test.
+    ''' </summary>
+    Private Shared Sub RightClick(ByVal box As Control, ByVal item As ToolStripItem)
+        Dim p = box.PointToScreen(New Point(5, box.Height \ 2))
+        UI.Xdo("mousemove", p.X, p.Y, "click", 3, "sleep", 1, "mousemove_relative", item.Bounds.X + 10, item.Bounds.Y + item.Height \ 2, "click", 1, "key", "Escape")
     End Sub
 
     <Fact>
@@ -82,16 +85,13 @@ Public Class SystemSetupTests
                    Dim f = UI.Start()
                    f.cmdOffline.PerformClick()
                    f.SystemTreeView.SelectedNode = f.SystemTreeView.Nodes(0).Nodes(0)
-                   RightClick(f.tb_ZI_SceneName_04)
-                   f.cms_SceneNames_Item3.PerformClick()
+                   RightClick(f.tb_ZI_SceneName_04, f.cms_SceneNames_Item3)
                    Assert.Equal("Relax", f.SceneName(1, 1, 4))
-                   RightClick(f.tb_ZI_ChanName_2)
-                   f.cms_ChannelNames_Item1.PerformClick()
+                   RightClick(f.tb_ZI_ChanName_2, f.cms_ChannelNames_Item1)
                    Assert.Equal(f.cms_ChannelNames_Item1.Text, f.ControlChannelName(1, 1, 2))
                    UI.Answer("No")     ' leaving the zone asks to save the changes
                    f.SystemTreeView.SelectedNode = f.SystemTreeView.Nodes(0)
-                   RightClick(f.tb_SI_ZoneName_03)
-                   f.cms_ZoneNames_Item2.PerformClick()
+                   RightClick(f.tb_SI_ZoneName_03, f.cms_ZoneNames_Item2)
                    Assert.Equal("Kitchen", f.ZoneName(1, 3))
                End Sub)
     End Sub
@@ -101,9 +101,10 @@ Public Class SystemSetupTests
         UI.Run(Sub()
                    Dim f = Online(True)
                    Assert.True(f.rb_ZI_9Scene.Checked)
-                   Assert.True(f.tb_ZI_SceneName_09.Enabled)
+                   ' Nine scenes are 1 to 8 and OFF, five are 1 to 4 and OFF.
+                   Assert.Equal({True, False}, {f.tb_ZI_SceneName_08.Enabled, f.tb_ZI_SceneName_09.Enabled})
                    f.rb_ZI_5Scene.Checked = True
-                   Assert.False(f.tb_ZI_SceneName_09.Enabled)
+                   Assert.Equal({True, False}, {f.tb_ZI_SceneName_04.Enabled, f.tb_ZI_SceneName_05.Enabled})
                    f.cmdUpdateProcessor.PerformClick()
                    f.bolUserMemory(1) = False
                    Get_UserMemory(1)
@@ -130,6 +131,17 @@ Public Class SystemSetupTests
     End Sub
 
     <Fact>
+    Public Sub AChannelNodeShowsTheSpareChannelsAsItsZoneDoes()
+        UI.Run(Sub()
+                   Dim f = Online(True)
+                   Dim spare = f.lb_ZI_NumberOfControlChannelsSpare.Text
+                   f.SystemTreeView.Nodes(0).Nodes(0).Expand()
+                   f.SystemTreeView.SelectedNode = f.SystemTreeView.Nodes(0).Nodes(0).Nodes(2)
+                   Assert.Equal(spare, f.lb_ZI_NumberOfControlChannelsSpare.Text)
+               End Sub)
+    End Sub
+
+    <Fact>
     Public Sub SwitchModeIsWrittenWithTheBasicConfiguration()
         UI.Run(Sub()
                    Dim f = Online(False)
@@ -146,16 +158,19 @@ Public Class SystemSetupTests
     Public Sub ZoneMasteringSaveAndExitWritesIt()
         UI.Run(Sub()
                    Dim f = Online(False)
+                   ' Real clicks on master 9 and controlled zone 12, whose boxes sit right of 1 and 4.
                    UI.Answer(New Action(Of Form)(Sub(d)
                                                      Dim zm = CType(d, ZoneMaster)
-                                                     CType(zm.gb_ZM_MasterZone.Controls("rb_MasterZone_1"), RadioButton).Checked = True
-                                                     CType(zm.gb_MZ_ControlledZone.Controls("chk_ControlledZone_3"), CheckBox).Checked = True
+                                                     For Each box In {zm.gb_ZM_MasterZone.Controls("rb_MasterZone_9"), zm.gb_MZ_ControlledZone.Controls("chk_ControlledZone_12")}
+                                                         Dim p = box.PointToScreen(New Point(6, box.Height \ 2))
+                                                         UI.Xdo("mousemove", p.X, p.Y, "click", 1)
+                                                     Next
                                                      zm.cmd_ZM_SaveAndExit.PerformClick()
                                                  End Sub))
                    f.cmd_ZoneMastering.PerformClick()
                    f.bolZoneMastering(1) = False
                    Get_ZoneMastering(1)
-                   Assert.True(f.ZoneMasteringPatch(1, 1, 3))
+                   Assert.True(f.ZoneMasteringPatch(1, 9, 12))
                End Sub)
     End Sub
 

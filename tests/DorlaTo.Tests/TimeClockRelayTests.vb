@@ -114,6 +114,23 @@ Public Class TimeClockRelayTests
     End Sub
 
     <Fact>
+    Public Sub AClickOnACueSelectsItAndOnlyItsTickBoxTurnsItOn()
+        UI.Run(Sub()
+                   Dim f = UI.Start()
+                   f.cmdOffline.PerformClick()
+                   OnTab(f, f.tab_TimeClock)
+                   Dim r = f.clb_TC_Ques.GetItemRectangle(2)
+                   Dim p = f.clb_TC_Ques.PointToScreen(New Point(r.X + 200, r.Y + r.Height \ 2))
+                   UI.Xdo("mousemove", p.X, p.Y, "click", 1)
+                   Assert.Equal(2, f.clb_TC_Ques.SelectedIndex)
+                   Assert.False(f.clb_TC_Ques.GetItemChecked(2) OrElse f.cmdUpdateProcessor.Visible)
+                   ' The tick box itself turns the cue on.
+                   UI.Xdo("mousemove", p.X - 193, p.Y, "click", 1)
+                   Assert.True(f.clb_TC_Ques.GetItemChecked(2) AndAlso f.cmdUpdateProcessor.Visible)
+               End Sub)
+    End Sub
+
+    <Fact>
     Public Sub DiscardAfterUpdateKeepsTheUpdatedCues()
         UI.Run(Sub()
                    Dim f = UI.Start()
