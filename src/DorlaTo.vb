@@ -819,6 +819,21 @@ Partial Public Class DorlaTo
     Private Sub SaveCurrentProcessorToFileToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SaveCurrentProcessorToFileToolStripMenuItem.Click
         Dim intSystem As Short = CShort(CurrentSystem)
 
+        ' Areas not yet read are read first (a read area keeps its edits), so none is saved as zeros.
+        Get_BasicConfig(intSystem)
+        Get_RelaySwitch(intSystem)
+        Get_ZoneMastering(intSystem)
+        Get_Names_Zone(intSystem)
+        For intZone As Short = 1 To 16
+            Get_Names_Scene(intSystem, intZone)
+        Next
+        Get_Names_Channel(intSystem)
+        Get_LightFade_Light(intSystem)
+        Get_LightFade_Fade(intSystem)
+        Get_LightFade_LinkScene(intSystem)
+        Get_TimeCues(intSystem)
+        Get_UserMemory(intSystem)
+
         ' With bolToFile True each Write_ routine appends its blocks to SaveToFileMemory as Intel-hex lines.
         SaveToFileMemory(intSystem) = ""
         Write_BasicConfig(intSystem, True)

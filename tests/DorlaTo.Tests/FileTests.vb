@@ -19,6 +19,9 @@ Public Class FileTests
         Dim f = UI.Start()
         f.cmdOffline.PerformClick()
         f.SystemTreeView.SelectedNode = f.SystemTreeView.Nodes(0)
+        ' Zone 1 open on the Light Levels tab, where its scenes and levels are read and edited.
+        f.MainTabs.SelectedTab = f.tab_LightLevels
+        f.SystemTreeView.SelectedNode = f.SystemTreeView.Nodes(0).Nodes(0)
         edit(f)
         UI.Answer(Choose(path))
         f.SaveCurrentProcessorToFileToolStripMenuItem.PerformClick()
@@ -99,6 +102,25 @@ Public Class FileTests
                    Next
                    ' Scene names are read for the zones in use only.
                    Assert.Equal(Row(saved.SceneName, 1).Take(42), Row(f2.SceneName, 0).Take(42))
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub ASaveRightAfterConnectHoldsTheProcessorsCuesAndRelays()
+        UI.Run(Sub()
+                   Dim f = Processor.Connect(UI.Start())
+                   ' The processor holds cue 1 (active, zone 1, 12:30, scene 3) and switch 10 to relay 7, function 4.
+                   For Each strRecord In {":094001000101000000000C1E0387", ":01012D0007CA", ":01016D00048D"}
+                       Comms.SendString2(strRecord & vbCr, "", False, 100)
+                   Next
+                   f.SystemTreeView.SelectedNode = f.SystemTreeView.Nodes(0)
+                   Dim path = TempFile()
+                   UI.Answer(Choose(path))
+                   f.SaveCurrentProcessorToFileToolStripMenuItem.PerformClick()
+                   Dim f2 = LoadFresh(path)
+                   Assert.True(f2.TimeClock_Active(0, 1) AndAlso f2.TimeClock_Zone(0, 1, 1))
+                   Assert.Equal({12S, 30S, 3S}, {f2.TimeClock_Time_Hour(0, 1), f2.TimeClock_Time_Min(0, 1), f2.TimeClock_Scene(0, 1)})
+                   Assert.Equal({"07", "04"}, {f2.FileMemory(0, &H12D), f2.FileMemory(0, &H16D)})
                End Sub)
     End Sub
 
