@@ -862,7 +862,10 @@ Partial Public Class DorlaTo
         Array.Clear(FileMemory, intSystem * 20481, 20481)
         For Each strLine As String In IO.File.ReadAllLines(OpenFileDialog.FileName)
             ' As in a download, one bad line fails the whole read.
-            If Not IntelHex.ReadHexLine(strLine, intSystem, True) Then Exit Sub
+            If Not IntelHex.ReadHexLine(strLine, intSystem, True) Then
+                MessageBox.Show("The file could not be read.", "Zendarex Systems Ltd.", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                Exit Sub
+            End If
         Next
         If ProcessorVersion(intSystem) = "" Then ProcessorVersion(intSystem) = "V57.Offline"
         Update_All(intSystem, True)

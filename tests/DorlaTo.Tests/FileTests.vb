@@ -29,10 +29,11 @@ Public Class FileTests
     End Function
 
     ''' <summary>Loads the file through the File menu in a fresh main window.</summary>
-    Private Shared Function LoadFresh(ByVal path As String) As DorlaTo
+    Private Shared Function LoadFresh(ByVal path As String, ByVal ParamArray answers() As Object) As DorlaTo
         My.Forms.DorlaTo = Nothing
         Dim f = UI.Start()
         UI.Answer(Choose(path))
+        UI.Answer(answers)
         f.LoadFromFileToolStripMenuItem.PerformClick()
         Return f
     End Function
@@ -131,7 +132,8 @@ Public Class FileTests
                    Dim lines = IO.File.ReadAllLines(path)
                    lines(1) = lines(1).Substring(0, lines(1).Length - 2) & "00"
                    IO.File.WriteAllLines(path, lines)
-                   Dim f2 = LoadFresh(path)
+                   Dim f2 = LoadFresh(path, "OK")
+                   Assert.StartsWith("The file could not be read.", UI.Shown.Last())
                    Assert.Empty(f2.SystemTreeView.Nodes)
                    Assert.Null(f2.ProcessorVersion(0))
                End Sub)
