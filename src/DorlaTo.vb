@@ -820,6 +820,8 @@ Partial Public Class DorlaTo
         Dim intSystem As Short = CShort(CurrentSystem)
 
         ' Areas not yet read are read first (a read area keeps its edits), so none is saved as zeros.
+        ' Reading takes new backups, so changes not yet sent are saved or discarded before.
+        SU_ManageSaveDiscard()
         Get_BasicConfig(intSystem)
         Get_RelaySwitch(intSystem)
         Get_ZoneMastering(intSystem)
