@@ -856,6 +856,23 @@ Partial Public Class DorlaTo
     Private Sub SaveCurrentProcessorToFileToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SaveCurrentProcessorToFileToolStripMenuItem.Click
         Dim intSystem As Short = CShort(CurrentSystem)
 
+        ' Areas not yet read are read first (a read area keeps its edits), so none is saved as zeros.
+        ' Reading takes new backups, so changes not yet sent are saved or discarded before.
+        SU_ManageSaveDiscard()
+        Get_BasicConfig(intSystem)
+        Get_RelaySwitch(intSystem)
+        Get_ZoneMastering(intSystem)
+        Get_Names_Zone(intSystem)
+        For intZone As Short = 1 To 16
+            Get_Names_Scene(intSystem, intZone)
+        Next
+        Get_Names_Channel(intSystem)
+        Get_LightFade_Light(intSystem)
+        Get_LightFade_Fade(intSystem)
+        Get_LightFade_LinkScene(intSystem)
+        Get_TimeCues(intSystem)
+        Get_UserMemory(intSystem)
+
         ' With bolToFile True each Write_ routine appends its blocks to SaveToFileMemory as Intel-hex lines.
         SaveToFileMemory(intSystem) = ""
         Write_BasicConfig(intSystem, True)
@@ -884,7 +901,10 @@ Partial Public Class DorlaTo
         Array.Clear(FileMemory, intSystem * 20481, 20481)
         For Each strLine As String In IO.File.ReadAllLines(OpenFileDialog.FileName)
             ' As in a download, one bad line fails the whole read.
-            If Not IntelHex.ReadHexLine(strLine, intSystem, True) Then Exit Sub
+            If Not IntelHex.ReadHexLine(strLine, intSystem, True) Then
+                MessageBox.Show("The file could not be read.", "Zendarex Systems Ltd.", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                Exit Sub
+            End If
         Next
         If ProcessorVersion(intSystem) = "" Then ProcessorVersion(intSystem) = "V57.Offline"
         Update_All(intSystem, True)

@@ -19,6 +19,9 @@ Public Class FileTests
         Dim f = UI.Start()
         f.cmdOffline.PerformClick()
         f.SystemTreeView.SelectedNode = f.SystemTreeView.Nodes(0)
+        ' Zone 1 open on the Light Levels tab, where its scenes and levels are read and edited.
+        f.MainTabs.SelectedTab = f.tab_LightLevels
+        f.SystemTreeView.SelectedNode = f.SystemTreeView.Nodes(0).Nodes(0)
         edit(f)
         UI.Answer(Choose(path))
         f.SaveCurrentProcessorToFileToolStripMenuItem.PerformClick()
@@ -26,10 +29,11 @@ Public Class FileTests
     End Function
 
     ''' <summary>Loads the file through the File menu in a fresh main window.</summary>
-    Private Shared Function LoadFresh(ByVal path As String) As DorlaTo
+    Private Shared Function LoadFresh(ByVal path As String, ByVal ParamArray answers() As Object) As DorlaTo
         My.Forms.DorlaTo = Nothing
         Dim f = UI.Start()
         UI.Answer(Choose(path))
+        UI.Answer(answers)
         f.LoadFromFileToolStripMenuItem.PerformClick()
         Return f
     End Function
@@ -103,13 +107,33 @@ Public Class FileTests
     End Sub
 
     <Fact>
+    Public Sub ASaveRightAfterConnectHoldsTheProcessorsCuesAndRelays()
+        UI.Run(Sub()
+                   Dim f = Processor.Connect(UI.Start())
+                   ' The processor holds cue 1 (active, zone 1, 12:30, scene 3) and switch 10 to relay 7, function 4.
+                   For Each strRecord In {":094001000101000000000C1E0387", ":01012D0007CA", ":01016D00048D"}
+                       Comms.SendString2(strRecord & vbCr, "", False, 100)
+                   Next
+                   f.SystemTreeView.SelectedNode = f.SystemTreeView.Nodes(0)
+                   Dim path = TempFile()
+                   UI.Answer(Choose(path))
+                   f.SaveCurrentProcessorToFileToolStripMenuItem.PerformClick()
+                   Dim f2 = LoadFresh(path)
+                   Assert.True(f2.TimeClock_Active(0, 1) AndAlso f2.TimeClock_Zone(0, 1, 1))
+                   Assert.Equal({12S, 30S, 3S}, {f2.TimeClock_Time_Hour(0, 1), f2.TimeClock_Time_Min(0, 1), f2.TimeClock_Scene(0, 1)})
+                   Assert.Equal({"07", "04"}, {f2.FileMemory(0, &H12D), f2.FileMemory(0, &H16D)})
+               End Sub)
+    End Sub
+
+    <Fact>
     Public Sub ALineWithABadChecksumIsRefused()
         UI.Run(Sub()
                    Dim path = SaveOffline(Sub(f) Exit Sub)
                    Dim lines = IO.File.ReadAllLines(path)
                    lines(1) = lines(1).Substring(0, lines(1).Length - 2) & "00"
                    IO.File.WriteAllLines(path, lines)
-                   Dim f2 = LoadFresh(path)
+                   Dim f2 = LoadFresh(path, "OK")
+                   Assert.StartsWith("The file could not be read.", UI.Shown.Last())
                    Assert.Empty(f2.SystemTreeView.Nodes)
                    Assert.Null(f2.ProcessorVersion(0))
                End Sub)
