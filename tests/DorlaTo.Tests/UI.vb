@@ -12,24 +12,40 @@ Public Module UI
     Private ReadOnly answers As New Queue(Of Object)
     Private WithEvents tmrAnswer As System.Windows.Forms.Timer
     Public Shown As New List(Of String)
+    Private failure As Exception
+
+    ''' <summary>
+    ''' An exception in an event that the message loop raises fails the test. Without a handler Mono
+    ''' shows its exception dialog, and a second one while that is shown ends the test process.
+    ''' </summary>
+    Private Sub OnThreadException(ByVal sender As Object, ByVal e As ThreadExceptionEventArgs)
+        If failure Is Nothing Then failure = e.Exception
+    End Sub
 
     Public Sub Run(ByVal body As Action)
-        Dim failure As Exception = Nothing
+        failure = Nothing
+        RemoveHandler Application.ThreadException, AddressOf OnThreadException
+        AddHandler Application.ThreadException, AddressOf OnThreadException
         Dim t As New Thread(Sub()
                                 Try
                                     body()
                                 Catch ex As Exception
-                                    failure = ex
+                                    If failure Is Nothing Then failure = ex
                                 Finally
                                     If tmrAnswer IsNot Nothing Then tmrAnswer.Dispose()
-                                    For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
+                                    For Each f As Form In Application.OpenForms.Cast(Of Form).Where(Function(w) Not w.InvokeRequired).ToList()
                                         f.Dispose()
                                     Next
                                 End Try
                             End Sub)
         t.SetApartmentState(ApartmentState.STA)
         t.Start()
-        If Not t.Join(TimeSpan.FromMinutes(3)) Then Throw New TimeoutException("test thread did not finish")
+        If Not t.Join(TimeSpan.FromMinutes(3)) Then
+            ' A hung test thread must not go on beside the next test.
+            t.Abort()
+            t.Join(TimeSpan.FromSeconds(10))
+            Throw New TimeoutException("test thread did not finish; dialogs: " & String.Join(" / ", Shown), failure)
+        End If
         If failure IsNot Nothing Then Throw New Exception(failure.Message, failure)
     End Sub
 
@@ -63,7 +79,12 @@ Public Module UI
             Dim message = f.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
             If message IsNot Nothing Then texts.Insert(0, CStr(message.GetValue(f)))
             Shown.Add(String.Join(" | ", texts))
-            If answers.Count = 0 Then Throw New InvalidOperationException("unanswered dialog: " & Shown.Last())
+            If answers.Count = 0 Then
+                ' The test fails, and the dialog is closed so that the job can end.
+                If failure Is Nothing Then failure = New InvalidOperationException("unanswered dialog: " & Shown.Last())
+                f.Close()
+                Exit For
+            End If
             Dim item = answers.Dequeue()
             If TypeOf item Is Action(Of Form) Then
                 CType(item, Action(Of Form))(f)
