@@ -61,7 +61,7 @@ Connected:
             DorlaTo.ComPort.DiscardInBuffer()
             DorlaTo.ComPort.Write(Chr(27) & vbCr & vbCr)
             Thread.Sleep(300)
-            Dim strProcessorResponse As String = DorlaTo.ComPort.ReadExisting
+            Dim strProcessorResponse As String = ReadComPort()
             ' A reply containing "*->" counts as not ready and is retried. Any other reply, even
             ' an empty one, counts as connected.
             If strProcessorResponse.Contains("*->") = False Then
@@ -80,6 +80,15 @@ Connected:
 
         Return True
 
+    End Function
+
+    ''' <summary>
+    ''' What the port holds, "" when nothing has arrived. Mono's ReadExisting waits for a byte when none
+    ''' is waiting (the port has no read timeout), where the callers here expect an empty string.
+    ''' </summary>
+    Private Function ReadComPort() As String
+        If DorlaTo.ComPort.BytesToRead = 0 Then Return ""
+        Return DorlaTo.ComPort.ReadExisting()
     End Function
 
     '***************************************************
@@ -105,7 +114,7 @@ Connected:
         DorlaTo.ComPort.Write(vbCr)
         Thread.Sleep(50)
 
-        strReadLine = DorlaTo.ComPort.ReadExisting
+        strReadLine = ReadComPort()
 
         ' One leading CRLF is removed, and the rest must be exactly the "->" prompt. Otherwise
         ' nothing is sent and "Error" is returned.
@@ -150,7 +159,7 @@ Connected:
 
         Loop
 
-        Dim strProcessorResponse As String = DorlaTo.ComPort.ReadExisting()
+        Dim strProcessorResponse As String = ReadComPort()
 
         ' A reset reply must end with "*" and any other reply with "->". The string "Error" is the
         ' failure signal callers compare against.
@@ -224,7 +233,7 @@ Connected:
 
         Loop
 
-        Dim strProcessorResponse As String = DorlaTo.ComPort.ReadExisting
+        Dim strProcessorResponse As String = ReadComPort()
 
         If bolShowSuccessMessage = True Then
             If strInfoText <> "" Then
@@ -692,7 +701,7 @@ End_It:
         DorlaTo.ComPort.Write(vbCr)
         Thread.Sleep(50)
 
-        Dim strReadLine As String = DorlaTo.ComPort.ReadExisting
+        Dim strReadLine As String = ReadComPort()
 
         If strReadLine.StartsWith(vbCrLf) Then
             strReadLine = strReadLine.Remove(0, 2)
@@ -739,7 +748,7 @@ End_It:
 
         Loop
 
-        Dim strProcessorResponse As String = DorlaTo.ComPort.ReadExisting()
+        Dim strProcessorResponse As String = ReadComPort()
 
         If bolProcessorReset = True Then
             If strProcessorResponse.EndsWith("*") = False Then

@@ -144,19 +144,26 @@ Partial Public Class DorlaTo
             If box.ContextMenuStrip IsNot Nothing Then box.ContextMenu = Nothing
         Next
 
-        ' Nothing is selected until a system is connected, worked offline or loaded from a file.
-        HideAllGroupBoxes()
-        SI_HideLightLevelSliders()
-        SI_HideChannelSelectRadioButtons()
-        lbl_SS_SelectSystem.Visible = True
-        lbl_LL_SelectZone.Visible = True
-        lbl_TC_SelectSystem.Visible = True
+        ShowNothingSelected()
         tmr_OneSec.Enabled = True
 
         ' The sizing code works on the form's default instance, so it follows the window only once
         ' the form is made.
         DorlaTo_Resize(Me, EventArgs.Empty)
         AddHandler Me.Resize, AddressOf DorlaTo_Resize
+    End Sub
+
+    ''' <summary>
+    ''' Nothing is selected until a system is connected, worked offline or loaded from a file.
+    ''' </summary>
+    Private Sub ShowNothingSelected()
+        HideAllGroupBoxes()
+        clb_TC_Ques.Items.Clear()
+        SI_HideLightLevelSliders()
+        SI_HideChannelSelectRadioButtons()
+        lbl_SS_SelectSystem.Visible = True
+        lbl_LL_SelectZone.Visible = True
+        lbl_TC_SelectSystem.Visible = True
     End Sub
 
     Private Sub DorlaTo_Resize(ByVal sender As Object, ByVal e As System.EventArgs)
@@ -215,7 +222,10 @@ Partial Public Class DorlaTo
     ''' </summary>
     Private Sub ForgetProcessors()
         If ComPort.IsOpen Then ComPort.Close()
+        ' Clearing the selected node would select another, which reads its processor.
+        SystemTreeView.SelectedNode = Nothing
         SystemTreeView.Nodes.Clear()
+        ShowNothingSelected()
         Array.Clear(ProcessorVersion, 0, ProcessorVersion.Length)
         For intAddress As Integer = 0 To 16
             User_SystemName(intAddress) = ""
@@ -859,7 +869,8 @@ Partial Public Class DorlaTo
         ' Areas not yet read are read first (a read area keeps its edits), so none is saved as zeros.
         ' Reading takes new backups, so changes not yet sent are saved or discarded before.
         SU_ManageSaveDiscard()
-        Get_BasicConfig(intSystem)
+        ' A processor the program does not work with (it warns) is not saved.
+        If Not Get_BasicConfig(intSystem) Then Exit Sub
         Get_RelaySwitch(intSystem)
         Get_ZoneMastering(intSystem)
         Get_Names_Zone(intSystem)
@@ -908,8 +919,10 @@ Partial Public Class DorlaTo
         Next
         If ProcessorVersion(intSystem) = "" Then ProcessorVersion(intSystem) = "V57.Offline"
         Update_All(intSystem, True)
-        ' Update_All leaves the time cues unflagged, and Get_TimeCues would then read them from elsewhere.
+        ' Update_All leaves these unflagged, and their Get_ routines would then read them from elsewhere.
         bolTimeCues(intSystem) = True
+        bolRelaySwitch(intSystem) = True
+        bolZoneMastering(intSystem) = True
         SetupTreeView()
     End Sub
 #End Region

@@ -22,6 +22,12 @@ Module Q57_XX
         ' A failed step does not stop the later ones; Success only records that some step failed.
         If tempSuccess = False Then Success = False
 
+        tempSuccess = Q57_Update_RelaySwitch(intProcessorAddress, bolFromFile)
+        If tempSuccess = False Then Success = False
+
+        tempSuccess = Q57_Update_ZoneMastering(intProcessorAddress, bolFromFile)
+        If tempSuccess = False Then Success = False
+
         tempSuccess = Q57_Update_Names_Zone(intProcessorAddress, bolFromFile)
         If tempSuccess = False Then Success = False
 

@@ -22,12 +22,14 @@ Public Class ZoneMaster
         Dim ctl As Control
         Dim chk As CheckBox
         Dim rad As RadioButton
+        bolDontUpdate = True
         For Each ctl In gb_MZ_ControlledZone.Controls
             If TypeOf ctl Is CheckBox Then
                 chk = ctl
                 chk.Checked = False
             End If
         Next
+        bolDontUpdate = False
         For Each ctl In gb_ZM_MasterZone.Controls
             If TypeOf ctl Is RadioButton Then
                 rad = ctl

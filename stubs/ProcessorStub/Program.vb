@@ -5,8 +5,7 @@
 ' Arguments: --single (one processor, index 0, old SIM) or --gateway 1,3 (processors at those
 ' addresses 1..15, new SIM). The default is --gateway 1. --no-clock, last, makes processors
 ' without a time clock: they refuse T commands.
-' Every command gets some reply: under Mono, SerialPort.ReadExisting with nothing buffered waits
-' for the next byte, so a command left unanswered would hang the program.
+' Every command gets some reply.
 Imports System.Collections.Generic
 Imports System.Globalization
 Imports System.IO

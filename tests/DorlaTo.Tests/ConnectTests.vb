@@ -32,6 +32,8 @@ Public Class ConnectTests
     Public Sub ConnectToAPortThatCannotOpenAsksAndLeavesAnEmptyTree()
         UI.Run(Sub()
                    Dim f = UI.Start()
+                   f.cmdOffline.PerformClick()
+                   f.SystemTreeView.SelectedNode = f.SystemTreeView.Nodes(0)
                    f.MainTabs.SelectedTab = f.tab_TimeClock
                    f.ComPort.PortName = "/dev/ttyUSB-none"
                    UI.Answer("No")
@@ -40,6 +42,27 @@ Public Class ConnectTests
                    Assert.False(f.bolOnline)
                    Assert.Equal(0, f.SystemTreeView.Nodes.Count)
                    Assert.Equal(0, f.MainTabs.SelectedIndex)
+                   ' The page of the processor selected before is hidden with the tree.
+                   Assert.False(f.gbProcessorInfo.Visible)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub ConnectToAPortWhereNothingAnswersEndsWithAnEmptyTree()
+        UI.Run(Sub()
+                   ' A pty pair that socat joins, with nothing behind its other end.
+                   Dim link = IO.Path.Combine(IO.Path.GetTempPath(), "dorlato-" & Guid.NewGuid().ToString("N"))
+                   Using socat = Diagnostics.Process.Start("socat", "pty,raw,echo=0,link=" & link & " pty,raw,echo=0")
+                       Do Until IO.File.Exists(link)
+                           UI.Pump(50)
+                       Loop
+                       Dim f = UI.Start()
+                       f.ComPort.PortName = link
+                       f.cmdConnect.PerformClick()
+                       socat.Kill()
+                       Assert.False(f.bolOnline)
+                       Assert.Empty(f.SystemTreeView.Nodes)
+                   End Using
                End Sub)
     End Sub
 
@@ -212,6 +235,11 @@ Public Class ConnectTests
     Public Sub WorkOfflineAfterConnectLeavesTheOfflineProcessorAlone()
         UI.Run(Sub()
                    Dim f = Processor.Connect(UI.Start(), "--gateway", "1,3")
+                   ' Clearing the tree with a processor selected reads nothing through the closed port.
+                   f.SystemTreeView.SelectedNode = f.SystemTreeView.Nodes(0)
+                   f.cmdConnect.PerformClick()
+                   Assert.Equal(2, f.SystemTreeView.Nodes.Count)
+                   f.SystemTreeView.SelectedNode = f.SystemTreeView.Nodes(0)
                    f.cmdOffline.PerformClick()
                    Assert.Equal({"(S-01)   System 01"}, Labels(f.SystemTreeView.Nodes))
                    Assert.Equal(1, f.SystemTreeView.Nodes(0).Nodes.Count)

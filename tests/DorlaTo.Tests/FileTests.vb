@@ -94,10 +94,31 @@ Public Class FileTests
                                               f.ControlChannelName(1, 1, 24) = "Spots"
                                               f.LightLevels(1, 1, 24, 20) = 77
                                               f.FadeRates(1, 1, 19) = 9
+                                              ' A weekday cue and a date cue 20 minutes before sunset, a switch patch and a zone master.
+                                              Get_TimeCues(1)
+                                              Get_RelaySwitch(1)
+                                              f.TimeClock_Active(1, 1) = True
+                                              f.TimeClock_Day(1, 1) = 3
+                                              f.TimeClock_Zone(1, 1, 16) = True
+                                              f.TimeClock_Time_Hour(1, 1) = 7
+                                              f.TimeClock_Date_Day(1, 2) = 24
+                                              f.TimeClock_Date_Month(1, 2) = 12
+                                              f.TimeClock_SunSet(1, 2) = True
+                                              f.TimeClock_BeforeNotAfter(1, 2) = True
+                                              f.TimeClock_Time_Min(1, 2) = 20
+                                              f.TimeClock_Scene(1, 2) = 4
+                                              f.RelaySwitchPatch(1, 22) = 9
+                                              f.RelaySwitchFunctions(1, 22) = 3
+                                              f.MainTabs.SelectedTab = f.tab_SystemSetup
+                                              f.SystemTreeView.SelectedNode = f.SystemTreeView.Nodes(0)
+                                              UI.Answer(SystemSetupTests.MasterZone(2, 3))
+                                              f.cmd_ZoneMastering.PerformClick()
                                           End Sub)
                    Dim f2 = LoadFresh(path)
                    For Each area In {"ZoneName", "ControlChannelName", "LightLevels", "FadeRates", "SceneLinkScene", "SceneLinkDelay",
-                                     "NumberOfControlChannels", "FirstChannelNumberOfZone", "OutputChannelPatch", "SwitchModePatch", "User_SystemName", "User_NumberOfScenes"}
+                                     "NumberOfControlChannels", "FirstChannelNumberOfZone", "OutputChannelPatch", "SwitchModePatch", "User_SystemName", "User_NumberOfScenes",
+                                     "TimeClock_Active", "TimeClock_Day", "TimeClock_Zone", "TimeClock_Time_Hour", "TimeClock_Date_Day", "TimeClock_Date_Month",
+                                     "TimeClock_SunSet", "TimeClock_BeforeNotAfter", "TimeClock_Time_Min", "TimeClock_Scene", "RelaySwitchPatch", "RelaySwitchFunctions", "ZoneMasteringPatch"}
                        Dim field = GetType(DorlaTo).GetField(area)
                        Assert.True(Row(field.GetValue(saved), 1).SequenceEqual(Row(field.GetValue(f2), 0)), area)
                    Next
@@ -110,8 +131,9 @@ Public Class FileTests
     Public Sub ASaveRightAfterConnectHoldsTheProcessorsCuesAndRelays()
         UI.Run(Sub()
                    Dim f = Processor.Connect(UI.Start())
-                   ' The processor holds cue 1 (active, zone 1, 12:30, scene 3) and switch 10 to relay 7, function 4.
-                   For Each strRecord In {":094001000101000000000C1E0387", ":01012D0007CA", ":01016D00048D"}
+                   ' The processor holds cue 1 (active, zone 1, 12:30, scene 3), switch 10 to relay 7, function 4,
+                   ' and zone 2 mastering zone 3.
+                   For Each strRecord In {":094001000101000000000C1E0387", ":01012D0007CA", ":01016D00048D", ":0101A7000453"}
                        Comms.SendString2(strRecord & vbCr, "", False, 100)
                    Next
                    f.SystemTreeView.SelectedNode = f.SystemTreeView.Nodes(0)
@@ -121,7 +143,24 @@ Public Class FileTests
                    Dim f2 = LoadFresh(path)
                    Assert.True(f2.TimeClock_Active(0, 1) AndAlso f2.TimeClock_Zone(0, 1, 1))
                    Assert.Equal({12S, 30S, 3S}, {f2.TimeClock_Time_Hour(0, 1), f2.TimeClock_Time_Min(0, 1), f2.TimeClock_Scene(0, 1)})
-                   Assert.Equal({"07", "04"}, {f2.FileMemory(0, &H12D), f2.FileMemory(0, &H16D)})
+                   ' The Zone Mastering dialog and the Relays tab show the file's values.
+                   f2.SystemTreeView.SelectedNode = f2.SystemTreeView.Nodes(0)
+                   UI.Answer(New Action(Of Form)(Sub(d) d.Close()))
+                   f2.cmd_ZoneMastering.PerformClick()
+                   f2.MainTabs.SelectedTab = f2.tab_Relays
+                   Assert.Equal({7S, 4S}, {f2.RelaySwitchPatch(0, 10), f2.RelaySwitchFunctions(0, 10)})
+                   Assert.True(f2.ZoneMasteringPatch(0, 2, 3))
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub NothingIsSavedWhenTheProgramRefusesTheProcessor()
+        UI.Run(Sub()
+                   ' No processor is chosen, and none stands at address 0.
+                   Dim f = Processor.Connect(UI.Start(), "--gateway", "1,3")
+                   UI.Answer("OK")
+                   f.SaveCurrentProcessorToFileToolStripMenuItem.PerformClick()
+                   Assert.Contains("will not work", UI.Shown.Single())
                End Sub)
     End Sub
 

@@ -5,6 +5,18 @@
 Public Class SystemSetupTests
 
     ''' <summary>Connects to the stand-in (processor 1) and selects the system, or its zone 1.</summary>
+    ''' <summary>Answers the Zone Mastering dialog: real clicks on a master and a controlled zone, then Save and Exit.</summary>
+    Friend Shared Function MasterZone(ByVal master As Integer, ByVal controlled As Integer) As Action(Of Form)
+        Return Sub(d)
+                   Dim zm = CType(d, ZoneMaster)
+                   For Each box In {zm.gb_ZM_MasterZone.Controls("rb_MasterZone_" & master), zm.gb_MZ_ControlledZone.Controls("chk_ControlledZone_" & controlled)}
+                       Dim p = box.PointToScreen(New Point(6, box.Height \ 2))
+                       UI.Xdo("mousemove", p.X, p.Y, "click", 1)
+                   Next
+                   zm.cmd_ZM_SaveAndExit.PerformClick()
+               End Sub
+    End Function
+
     Private Shared Function Online(ByVal zone As Boolean) As DorlaTo
         Dim f = Processor.Connect(UI.Start())
         f.SystemTreeView.SelectedNode = If(zone, f.SystemTreeView.Nodes(0).Nodes(0), f.SystemTreeView.Nodes(0))
@@ -158,16 +170,13 @@ Public Class SystemSetupTests
     Public Sub ZoneMasteringSaveAndExitWritesIt()
         UI.Run(Sub()
                    Dim f = Online(False)
-                   ' Real clicks on master 9 and controlled zone 12, whose boxes sit right of 1 and 4.
-                   UI.Answer(New Action(Of Form)(Sub(d)
-                                                     Dim zm = CType(d, ZoneMaster)
-                                                     For Each box In {zm.gb_ZM_MasterZone.Controls("rb_MasterZone_9"), zm.gb_MZ_ControlledZone.Controls("chk_ControlledZone_12")}
-                                                         Dim p = box.PointToScreen(New Point(6, box.Height \ 2))
-                                                         UI.Xdo("mousemove", p.X, p.Y, "click", 1)
-                                                     Next
-                                                     zm.cmd_ZM_SaveAndExit.PerformClick()
-                                                 End Sub))
+                   ' Master 9 and controlled zone 12, whose boxes sit right of 1 and 4.
+                   UI.Answer(MasterZone(9, 12))
                    f.cmd_ZoneMastering.PerformClick()
+                   ' Opened again, the dialog changes nothing.
+                   UI.Answer(New Action(Of Form)(Sub(d) CType(d, ZoneMaster).cmd_ZM_Exit.PerformClick()))
+                   f.cmd_ZoneMastering.PerformClick()
+                   Assert.True(f.ZoneMasteringPatch(1, 9, 12))
                    f.bolZoneMastering(1) = False
                    Get_ZoneMastering(1)
                    Assert.True(f.ZoneMasteringPatch(1, 9, 12))
