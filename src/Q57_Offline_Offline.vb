@@ -2107,48 +2107,19 @@ Module Q57_Offline_Offline
     End Function
 
     ''' <summary>
-    ''' Packs the 160 cues into the 9-byte records that Q57_Offline_Update_TimeCues reads, record n at
-    ''' &amp;H4001 + 9 * (n - 1), and hands &amp;H4001 to &amp;H45A0 to Comms.WriteMemoryBlock. With
-    ''' bolToFile False nothing is written and True is returned.
+    ''' Writes the 160 cues to the file as Q57_XX.Q57_Write_TimeCues does, in the records that
+    ''' Q57_Offline_Update_TimeCues reads. With bolToFile False nothing is written and True is returned.
     ''' </summary>
     Public Function Q57_Offline_Write_TimeCues(ByVal intProcessorAddress, ByVal bolToFile) As Boolean
 
         ' This function writes the Time Cues to the processor
-        Dim strMemoryData1(0 To &H45A0) As String
-        Dim intTemp1, intTemp2 As Integer
 
         ' Used if working offline and just accessing the file memory
         If bolToFile = False Then
             Return True
         End If
 
-        With DorlaTo
-            For intCounter2 As Short = 1 To 160
-                intTemp1 = &H4001 - 9 + (intCounter2 * 9)
-
-                ' Bit 0 active, bit 1 sunrise, bit 2 sunset, bit 3 before-not-after.
-                intTemp2 = If(.TimeClock_Active(intProcessorAddress, intCounter2), 1, 0) + If(.TimeClock_SunRise(intProcessorAddress, intCounter2), 2, 0) + _
-                    If(.TimeClock_SunSet(intProcessorAddress, intCounter2), 4, 0) + If(.TimeClock_BeforeNotAfter(intProcessorAddress, intCounter2), 8, 0)
-                strMemoryData1(intTemp1) = intTemp2.ToString("X2")
-
-                ' Zone k sets bit k - 1 of the mask, which is stored low byte first.
-                intTemp2 = 0
-                For intCounter3 As Short = 1 To 16
-                    If .TimeClock_Zone(intProcessorAddress, intCounter2, intCounter3) Then intTemp2 += 1 << (intCounter3 - 1)
-                Next intCounter3
-                strMemoryData1(intTemp1 + 1) = (intTemp2 And &HFF).ToString("X2")
-                strMemoryData1(intTemp1 + 2) = (intTemp2 >> 8).ToString("X2")
-
-                strMemoryData1(intTemp1 + 3) = .TimeClock_Day(intProcessorAddress, intCounter2).ToString("X2")
-                strMemoryData1(intTemp1 + 4) = .TimeClock_Date_Day(intProcessorAddress, intCounter2).ToString("X2")
-                strMemoryData1(intTemp1 + 5) = .TimeClock_Date_Month(intProcessorAddress, intCounter2).ToString("X2")
-                strMemoryData1(intTemp1 + 6) = .TimeClock_Time_Hour(intProcessorAddress, intCounter2).ToString("X2")
-                strMemoryData1(intTemp1 + 7) = .TimeClock_Time_Min(intProcessorAddress, intCounter2).ToString("X2")
-                strMemoryData1(intTemp1 + 8) = .TimeClock_Scene(intProcessorAddress, intCounter2).ToString("X2")
-            Next intCounter2
-        End With
-
-        Return Comms.WriteMemoryBlock(intProcessorAddress, "4001", "45A0", "Writing Time Cues to Processor", strMemoryData1, bolToFile)
+        Return Q57_Write_TimeCues(intProcessorAddress, bolToFile)
 
     End Function
 

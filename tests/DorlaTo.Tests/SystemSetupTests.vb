@@ -4,7 +4,6 @@
 ''' </summary>
 Public Class SystemSetupTests
 
-    ''' <summary>Connects to the stand-in (processor 1) and selects the system, or its zone 1.</summary>
     ''' <summary>Answers the Zone Mastering dialog: real clicks on a master and a controlled zone, then Save and Exit.</summary>
     Friend Shared Function MasterZone(ByVal master As Integer, ByVal controlled As Integer) As Action(Of Form)
         Return Sub(d)
@@ -17,6 +16,7 @@ Public Class SystemSetupTests
                End Sub
     End Function
 
+    ''' <summary>Connects to the stand-in (processor 1) and selects the system, or its zone 1.</summary>
     Private Shared Function Online(ByVal zone As Boolean) As DorlaTo
         Dim f = Processor.Connect(UI.Start())
         f.SystemTreeView.SelectedNode = If(zone, f.SystemTreeView.Nodes(0).Nodes(0), f.SystemTreeView.Nodes(0))
