@@ -164,6 +164,18 @@ Partial Public Class DorlaTo
         lbl_SS_SelectSystem.Visible = True
         lbl_LL_SelectZone.Visible = True
         lbl_TC_SelectSystem.Visible = True
+        ' As SU_LightLevels shows no zone; the output patch goes back to System Setup, where RefreshTab puts it.
+        For Each gb As GroupBox In New GroupBox() {gb_LL_LightLevel, gb_LL_SceneLink, gb_LL_FadeRate, gb_LL_SceneSelection, gb_ZI_ChannelPatch}
+            gb.Visible = False
+        Next
+        gb_ZI_ChannelPatch.Parent = gbZoneInfo
+        ' The cue settings hold no cue.
+        clb_TC_ZoneSelection.Items.Clear()
+        For Each rb As RadioButton In New RadioButton() {rb_TC_Day, rb_TC_Date, rb_TC_Normal, rb_TC_Sunrise, rb_TC_Sunset, rb_TC_Before, rb_TC_After}
+            rb.Checked = False
+        Next
+        lb_TC_DayOfWeek.SelectedIndex = -1 : lb_TC_Month.SelectedIndex = -1 : lb_TC_SceneSelection.SelectedIndex = -1
+        nud_TC_DayOfMonth.Value = 1 : nud_TC_Hours.Value = 0 : nud_TC_Mins.Value = 0
     End Sub
 
     Private Sub DorlaTo_Resize(ByVal sender As Object, ByVal e As System.EventArgs)

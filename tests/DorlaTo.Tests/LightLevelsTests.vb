@@ -179,4 +179,16 @@ Public Class LightLevelsTests
                    Assert.Equal(f.colSceneIndication, f.cmd_LL_Scene_07.ForeColor)
                End Sub)
     End Sub
+
+    <Fact>
+    Public Sub WorkOfflineLeavesNoZoneOnTheTab()
+        UI.Run(Sub()
+                   Dim f = OpenZone(Processor.Connect(UI.Start()))
+                   Dim p = f.cmd_LL_Scene_03.PointToScreen(New Point(10, 5))
+                   f.cmdOffline.PerformClick()
+                   ' Where the scene button was, a click finds no zone to send to.
+                   UI.Xdo("mousemove", p.X, p.Y, "click", 1)
+                   Assert.False(f.gb_LL_LightLevel.Visible OrElse f.gb_LL_SceneSelection.Visible OrElse f.gb_LL_FadeRate.Visible OrElse f.gb_LL_SceneLink.Visible)
+               End Sub)
+    End Sub
 End Class
