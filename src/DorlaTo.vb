@@ -143,6 +143,7 @@ Partial Public Class DorlaTo
         For Each box As Control In gb_SI_ZoneSetup.Controls.Cast(Of Control).Concat(gb_ZI_SceneNames.Controls.Cast(Of Control)).Concat(ZI_ChannelPanal.Controls.Cast(Of Control))
             If box.ContextMenuStrip IsNot Nothing Then box.ContextMenu = Nothing
         Next
+        KeepCaretsInText(Me)
 
         ShowNothingSelected()
         tmr_OneSec.Enabled = True

@@ -12,6 +12,7 @@ Partial Public Class FadeRatesDialog
     ''' </summary>
     Public Sub New()
         InitializeComponent()
+        KeepCaretsInText(Me)
     End Sub
 
     'Form overrides dispose to clean up the component list.

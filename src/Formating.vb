@@ -141,4 +141,21 @@ dontstop:
 
     End Function
 
+    ''' <summary>
+    ''' Under Mono a click right on the end of a one-character text puts the caret past it, where
+    ''' BackSpace, Delete or typing throws inside Mono. After each click in a text box of the form
+    ''' (also the text part of a NumericUpDown) the caret is put back at the end of the text.
+    ''' </summary>
+    Public Sub KeepCaretsInText(ByVal parent As Control)
+        For Each box As Control In parent.Controls
+            If TypeOf box Is TextBoxBase Then AddHandler box.MouseUp, AddressOf Caret_MouseUp
+            KeepCaretsInText(box)
+        Next
+    End Sub
+
+    Private Sub Caret_MouseUp(ByVal sender As Object, ByVal e As MouseEventArgs)
+        Dim box As TextBoxBase = CType(sender, TextBoxBase)
+        If box.SelectionStart > box.TextLength Then box.SelectionStart = box.TextLength
+    End Sub
+
 End Module

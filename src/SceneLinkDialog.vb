@@ -15,6 +15,7 @@ Partial Public Class SceneLinkDialog
         InitializeComponent()
 
         'Add any initialization after the InitializeComponent() call
+        KeepCaretsInText(Me)
 
     End Sub
 

@@ -170,6 +170,25 @@ Public Class LightLevelsTests
     ' Faults in the rules these jobs rest on.
 
     <Fact>
+    Public Sub ADelayIsEditedWithTheKeyboard()
+        UI.Run(Sub()
+                   Dim f = OpenZone(UI.Start())
+                   UI.Answer(New Action(Of Form)(Sub(d)
+                                                     Dim sl = CType(d, SceneLinkDialog)
+                                                     sl.cb_Scene02.SelectedIndex = 5
+                                                     ' A click right on the edge of the one digit "4", where Mono puts the caret past it.
+                                                     Dim box = sl.nud_Sec02.Controls.OfType(Of TextBox)().First()
+                                                     Dim p = box.PointToScreen(New Point(box.GetPositionFromCharIndex(1).X, box.Height \ 2))
+                                                     UI.Xdo("mousemove", p.X, p.Y, "click", 1, "key", "End", "BackSpace", "7", "Tab")
+                                                     Assert.Equal(7D, sl.nud_Sec02.Value)
+                                                     sl.cmd_Save.PerformClick()
+                                                 End Sub))
+                   f.Button3.PerformClick()
+                   Assert.Equal(7, f.SceneLinkDelay(1, 1, 2))
+               End Sub)
+    End Sub
+
+    <Fact>
     Public Sub ReturningToAZoneMarksItsCurrentScene()
         UI.Run(Sub()
                    Dim f = OpenZone(UI.Start())
