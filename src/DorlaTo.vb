@@ -165,7 +165,8 @@ Partial Public Class DorlaTo
         lbl_SS_SelectSystem.Visible = True
         lbl_LL_SelectZone.Visible = True
         lbl_TC_SelectSystem.Visible = True
-        ' As SU_LightLevels shows no zone; the output patch goes back to System Setup, where RefreshTab puts it.
+        ' Light Levels shows no zone, as SU_LightLevels does for zone 0; the output patch goes back into System
+        ' Setup's zone box, where RefreshTab puts it.
         For Each gb As GroupBox In New GroupBox() {gb_LL_LightLevel, gb_LL_SceneLink, gb_LL_FadeRate, gb_LL_SceneSelection, gb_ZI_ChannelPatch}
             gb.Visible = False
         Next
