@@ -46,6 +46,10 @@ Public Module UI
             t.Join(TimeSpan.FromSeconds(10))
             Throw New TimeoutException("test thread did not finish; dialogs: " & String.Join(" / ", Shown), failure)
         End If
+        ' Objects the test left are finalized now, between tests: Mono's GDI+ is not safe against
+        ' finalizers that run beside a test's drawing.
+        GC.Collect()
+        GC.WaitForPendingFinalizers()
         If failure IsNot Nothing Then Throw New Exception(failure.Message, failure)
     End Sub
 
