@@ -8,9 +8,9 @@ Public Class ComPortSetupScreen
         PortNameList.Items.Clear()
         PortNameList.Items.AddRange(PortsList)
         Dim PortIndex
-        ' FindString returns the first item that starts with the saved name, ignoring case, so
-        ' "COM1" can match "COM10".
-        PortIndex = PortNameList.FindString(My.Settings.ComPortName)
+        ' FindStringExact returns the first item whose whole text equals the saved name, ignoring
+        ' case, so "COM1" does not match "COM10".
+        PortIndex = PortNameList.FindStringExact(My.Settings.ComPortName)
         If PortIndex = -1 Then Exit Sub ' This port does not exist
         PortNameList.Text = PortsList(PortIndex)
 
