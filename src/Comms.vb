@@ -724,7 +724,8 @@ End_It:
         End While
 
         ' Milliseconds since midnight: 01:02:03.004 gives 3723004.
-        DorlaTo.RL_TimeRL_Sent = (Now.Second * 1000) + Now.Millisecond + (Now.Minute * 60 * 1000) + (Now.Hour * 60 * 60 * 1000)
+        Dim dtmSent As DateTime = Now
+        DorlaTo.RL_TimeRL_Sent = (dtmSent.Second * 1000) + dtmSent.Millisecond + (dtmSent.Minute * 60 * 1000) + (dtmSent.Hour * 60 * 60 * 1000)
 
         Do
             If bolProcessorReset = True Then
