@@ -18,10 +18,14 @@ Partial Public Class SceneLinkDialog
                         MessageBoxButtons.YesNo, MessageBoxIcon.Exclamation)
             If reply = DialogResult.Yes Then
                 SaveSceneLinkToProcessor()
+                Me.DialogResult = Windows.Forms.DialogResult.OK
+                Me.Close()
+                SU_LightLevels()
+                Exit Sub
             End If
         End If
 
-        ' Cancel is returned even after Yes saved the links.
+        ' Cancel is returned when no changes were saved.
         Me.DialogResult = Windows.Forms.DialogResult.Cancel
         Me.Close()
     End Sub
@@ -30,7 +34,7 @@ Partial Public Class SceneLinkDialog
         SaveSceneLinkToProcessor()
         Me.DialogResult = Windows.Forms.DialogResult.OK
         Me.Close()
-        ' Only this path refreshes light levels; saving through the exit prompt does not.
+        ' Refresh light levels after saving.
         SU_LightLevels()
     End Sub
 End Class
