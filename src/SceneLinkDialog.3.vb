@@ -469,8 +469,8 @@ Partial Public Class SceneLinkDialog
                     End If
                 End If
 
-                ' The Off entry is added for every row, whatever the count and whatever the row.
-                LinkStage(SceneCtr01, 18) = "Off - " & .SceneName(.CurrentSystem, .CurrentZone, 18)
+                ' The Off entry is added for every row except the Off row itself, whatever the count.
+                If SceneCtr01 <> 18 Then LinkStage(SceneCtr01, 18) = "Off - " & .SceneName(.CurrentSystem, .CurrentZone, 18)
 
                 ' Scene 19 is offered only when the count is at least 19, and scene 20 (below)
                 ' only when it is 20.
@@ -534,7 +534,7 @@ Partial Public Class SceneLinkDialog
             cb_Scene19.Items.Add("No Link")
             ' The entries are added in ascending scene order, skipping unset slots. So each list
             ' is compact, with no gaps for the row's own scene or for scenes beyond the count.
-            For SceneCtr02 = 1 To 19
+            For SceneCtr02 = 1 To 20
                 ' Slots never assigned are still Nothing and are skipped here. Every assigned
                 ' entry contains " - ", so it is never empty.
                 If LinkStage(1, SceneCtr02) <> Nothing Then cb_Scene01.Items.Add(LinkStage(1, SceneCtr02))
@@ -564,45 +564,64 @@ Partial Public Class SceneLinkDialog
             ' below the row number keep their own number as the index. Scenes above the row number
             ' drop by one, because the row's own scene is not listed. For example, row 5 linked to
             ' scene 7 selects index 6. If the mapped index is past the end of the list, setting
-            ' SelectedIndex throws ArgumentOutOfRangeException.
+            ' SelectedIndex throws ArgumentOutOfRangeException. A link to the Off scene is looked
+            ' up by its entry instead, since shorter lists place it earlier.
             TempStage = .SceneLinkScene(.CurrentSystem, .CurrentZone, 1) : If TempStage >= 1 Then TempStage -= 1
+            If .SceneLinkScene(.CurrentSystem, .CurrentZone, 1) = 18 Then TempStage = CShort(cb_Scene01.Items.IndexOf(LinkStage(1, 18)))
             cb_Scene01.SelectedIndex = TempStage
             TempStage = .SceneLinkScene(.CurrentSystem, .CurrentZone, 2) : If TempStage >= 2 Then TempStage -= 1
+            If .SceneLinkScene(.CurrentSystem, .CurrentZone, 2) = 18 Then TempStage = CShort(cb_Scene02.Items.IndexOf(LinkStage(2, 18)))
             cb_Scene02.SelectedIndex = TempStage
             TempStage = .SceneLinkScene(.CurrentSystem, .CurrentZone, 3) : If TempStage >= 3 Then TempStage -= 1
+            If .SceneLinkScene(.CurrentSystem, .CurrentZone, 3) = 18 Then TempStage = CShort(cb_Scene03.Items.IndexOf(LinkStage(3, 18)))
             cb_Scene03.SelectedIndex = TempStage
             TempStage = .SceneLinkScene(.CurrentSystem, .CurrentZone, 4) : If TempStage >= 4 Then TempStage -= 1
+            If .SceneLinkScene(.CurrentSystem, .CurrentZone, 4) = 18 Then TempStage = CShort(cb_Scene04.Items.IndexOf(LinkStage(4, 18)))
             cb_Scene04.SelectedIndex = TempStage
             TempStage = .SceneLinkScene(.CurrentSystem, .CurrentZone, 5) : If TempStage >= 5 Then TempStage -= 1
+            If .SceneLinkScene(.CurrentSystem, .CurrentZone, 5) = 18 Then TempStage = CShort(cb_Scene05.Items.IndexOf(LinkStage(5, 18)))
             cb_Scene05.SelectedIndex = TempStage
             TempStage = .SceneLinkScene(.CurrentSystem, .CurrentZone, 6) : If TempStage >= 6 Then TempStage -= 1
+            If .SceneLinkScene(.CurrentSystem, .CurrentZone, 6) = 18 Then TempStage = CShort(cb_Scene06.Items.IndexOf(LinkStage(6, 18)))
             cb_Scene06.SelectedIndex = TempStage
             TempStage = .SceneLinkScene(.CurrentSystem, .CurrentZone, 7) : If TempStage >= 7 Then TempStage -= 1
+            If .SceneLinkScene(.CurrentSystem, .CurrentZone, 7) = 18 Then TempStage = CShort(cb_Scene07.Items.IndexOf(LinkStage(7, 18)))
             cb_Scene07.SelectedIndex = TempStage
             TempStage = .SceneLinkScene(.CurrentSystem, .CurrentZone, 8) : If TempStage >= 8 Then TempStage -= 1
+            If .SceneLinkScene(.CurrentSystem, .CurrentZone, 8) = 18 Then TempStage = CShort(cb_Scene08.Items.IndexOf(LinkStage(8, 18)))
             cb_Scene08.SelectedIndex = TempStage
             TempStage = .SceneLinkScene(.CurrentSystem, .CurrentZone, 9) : If TempStage >= 9 Then TempStage -= 1
+            If .SceneLinkScene(.CurrentSystem, .CurrentZone, 9) = 18 Then TempStage = CShort(cb_Scene09.Items.IndexOf(LinkStage(9, 18)))
             cb_Scene09.SelectedIndex = TempStage
             TempStage = .SceneLinkScene(.CurrentSystem, .CurrentZone, 10) : If TempStage >= 10 Then TempStage -= 1
+            If .SceneLinkScene(.CurrentSystem, .CurrentZone, 10) = 18 Then TempStage = CShort(cb_Scene10.Items.IndexOf(LinkStage(10, 18)))
             cb_Scene10.SelectedIndex = TempStage
 
             TempStage = .SceneLinkScene(.CurrentSystem, .CurrentZone, 11) : If TempStage >= 11 Then TempStage -= 1
+            If .SceneLinkScene(.CurrentSystem, .CurrentZone, 11) = 18 Then TempStage = CShort(cb_Scene11.Items.IndexOf(LinkStage(11, 18)))
             cb_Scene11.SelectedIndex = TempStage
             TempStage = .SceneLinkScene(.CurrentSystem, .CurrentZone, 12) : If TempStage >= 12 Then TempStage -= 1
+            If .SceneLinkScene(.CurrentSystem, .CurrentZone, 12) = 18 Then TempStage = CShort(cb_Scene12.Items.IndexOf(LinkStage(12, 18)))
             cb_Scene12.SelectedIndex = TempStage
             TempStage = .SceneLinkScene(.CurrentSystem, .CurrentZone, 13) : If TempStage >= 13 Then TempStage -= 1
+            If .SceneLinkScene(.CurrentSystem, .CurrentZone, 13) = 18 Then TempStage = CShort(cb_Scene13.Items.IndexOf(LinkStage(13, 18)))
             cb_Scene13.SelectedIndex = TempStage
             TempStage = .SceneLinkScene(.CurrentSystem, .CurrentZone, 14) : If TempStage >= 14 Then TempStage -= 1
+            If .SceneLinkScene(.CurrentSystem, .CurrentZone, 14) = 18 Then TempStage = CShort(cb_Scene14.Items.IndexOf(LinkStage(14, 18)))
             cb_Scene14.SelectedIndex = TempStage
             TempStage = .SceneLinkScene(.CurrentSystem, .CurrentZone, 15) : If TempStage >= 15 Then TempStage -= 1
+            If .SceneLinkScene(.CurrentSystem, .CurrentZone, 15) = 18 Then TempStage = CShort(cb_Scene15.Items.IndexOf(LinkStage(15, 18)))
             cb_Scene15.SelectedIndex = TempStage
             TempStage = .SceneLinkScene(.CurrentSystem, .CurrentZone, 16) : If TempStage >= 16 Then TempStage -= 1
+            If .SceneLinkScene(.CurrentSystem, .CurrentZone, 16) = 18 Then TempStage = CShort(cb_Scene16.Items.IndexOf(LinkStage(16, 18)))
             cb_Scene16.SelectedIndex = TempStage
             TempStage = .SceneLinkScene(.CurrentSystem, .CurrentZone, 17) : If TempStage >= 17 Then TempStage -= 1
+            If .SceneLinkScene(.CurrentSystem, .CurrentZone, 17) = 18 Then TempStage = CShort(cb_Scene17.Items.IndexOf(LinkStage(17, 18)))
             cb_Scene17.SelectedIndex = TempStage
             TempStage = .SceneLinkScene(.CurrentSystem, .CurrentZone, 18) : If TempStage >= 18 Then TempStage -= 1
             cb_Scene18.SelectedIndex = TempStage
             TempStage = .SceneLinkScene(.CurrentSystem, .CurrentZone, 19) : If TempStage >= 19 Then TempStage -= 1
+            If .SceneLinkScene(.CurrentSystem, .CurrentZone, 19) = 18 Then TempStage = CShort(cb_Scene19.Items.IndexOf(LinkStage(19, 18)))
             cb_Scene19.SelectedIndex = TempStage
 
             ' The count is clamped to at least 1, so the Off row is never placed on top of row 1.
@@ -661,7 +680,7 @@ Partial Public Class SceneLinkDialog
                 temppt.Y = 390
                 lbl_Hrs18.Location = temppt
                 temppt.X = 385
-                temppt.Y = 396
+                temppt.Y = 386
                 nud_Min18.Location = temppt
                 temppt.X = 423
                 temppt.Y = 390
