@@ -463,6 +463,7 @@ Changes:
                 ' If the reply still contains "?" after 3 attempts, the function returns False and
                 ' the stored time is left unchanged.
                 If strText.Contains("?") Then Exit Function
+                If strText.IndexOf("-") < 1 Then Exit Function
                 ' "/" and spaces both become separators, and only the text before the first "-" is
                 ' kept, without its first character.
                 strText = strText.Replace("/", " ")
@@ -472,9 +473,9 @@ Changes:
                     ' Fields 0, 1 and 2 are the day, month and two-digit year; fields 3 and 4 are
                     ' skipped; fields 5 to 7 are hours, minutes and seconds. The values are added
                     ' to the default Date of year 1, so a year field of 9 gives 2009.
-                    TempDate = TempDate.AddDays(DateSections(0) - 1)
-                    TempDate = TempDate.AddMonths(DateSections(1) - 1)
                     TempDate = TempDate.AddYears((DateSections(2) + 2000) - 1)
+                    TempDate = TempDate.AddMonths(DateSections(1) - 1)
+                    TempDate = TempDate.AddDays(DateSections(0) - 1)
                     TempDate = TempDate.AddHours(DateSections(5))
                     TempDate = TempDate.AddMinutes(DateSections(6))
                     TempDate = TempDate.AddSeconds(DateSections(7))
@@ -507,14 +508,15 @@ Changes:
         ' The fields go in the order year, month, day, weekday, hour, minute, which differs from
         ' the day-first order of the reply. The year is cut to two digits, so 2031 sends "31", and
         ' the weekday counts Sunday as 0.
-        Command = Command & Now.Year.ToString.Substring(2) & " "
-        Command = Command & Now.Month & " "
-        Command = Command & Now.Date.Day & " "
-        Command = Command & CInt(Now.DayOfWeek) & " "
-        Command = Command & Now.Hour & " "
+        Command = Command & TempDate.Year.ToString.Substring(2) & " "
+        Command = Command & TempDate.Month & " "
+        Command = Command & TempDate.Day & " "
+        Command = Command & CInt(TempDate.DayOfWeek) & " "
+        Command = Command & TempDate.Hour & " "
         ' Numbers are sent unpadded and separated by spaces, and the command ends with CR.
-        Command = Command & Now.Minute & Chr(13)
+        Command = Command & TempDate.Minute & Chr(13)
         Result = Comms.SendString(Command, "", False)
+        Return Result <> "Error" AndAlso Not Result.Contains("?")
 
     End Function
 
