@@ -214,7 +214,7 @@ Module TreeView
                 ' This is the channel number outputs are matched against. First channel 12 plus
                 ' control 3 gives 15, and every output patched to 15 is listed under this control.
                 MyLogic = DorlaTo.FirstChannelNumberOfZone(intProcessorAddress, strItemName) + CurrentControlNo
-                strTemp = DorlaTo.ControlChannelName(intProcessorAddress, Z, CurrentControlNo)
+                strTemp = DorlaTo.ControlChannelName(intProcessorAddress, strItemName, CurrentControlNo)
 
                 strTemp4 = CurrentControlNo
                 If strTemp4.Length < 2 Then strTemp4 = "0" & strTemp4
