@@ -275,6 +275,11 @@ Partial Public Class SceneLinkDialog
                 'Set the link
                 .SceneLinkScene(.CurrentSystem, .CurrentZone, 19) = temp_scene
             End If
+            ' A zone with fewer than 17 scenes lists Off before index 17, so a slot set to Off is
+            ' stored as scene 18 by its entry.
+            For SceneCtr As Short = 1 To 19
+                If Convert.ToString(CType(Me.Controls.Find("cb_Scene" & SceneCtr.ToString("00"), True)(0), ComboBox).SelectedItem).StartsWith("Off - ") Then .SceneLinkScene(.CurrentSystem, .CurrentZone, SceneCtr) = 18
+            Next
             ' Runs once, after all nineteen slots have been stored for the current zone. Only the
             ' system number is passed, converted to Int16, together with False.
             Call ProcessorVersionSelect.Write_LightFade_LinkScene(CShort(.CurrentSystem), False)
