@@ -222,12 +222,13 @@ InvalidData:
         'Write to the processor
 
         Dim datestring(5) As String
-        datestring(0) = Now.Day.ToString("D2")
-        datestring(1) = Now.Month.ToString("D2")
-        datestring(2) = Now.Year.ToString("D4")
-        datestring(3) = Now.Hour.ToString("D2")
-        datestring(4) = Now.Minute.ToString("D2")
-        datestring(5) = Now.Second.ToString("D2")
+        Dim dtmNow As DateTime = Now
+        datestring(0) = dtmNow.Day.ToString("D2")
+        datestring(1) = dtmNow.Month.ToString("D2")
+        datestring(2) = dtmNow.Year.ToString("D4")
+        datestring(3) = dtmNow.Hour.ToString("D2")
+        datestring(4) = dtmNow.Minute.ToString("D2")
+        datestring(5) = dtmNow.Second.ToString("D2")
 
         ' The new ID is 14 decimal digits from the clock: two-digit day and month, four-digit
         ' year, then hour, minute and second. The two checksum digits built below complete it.
