@@ -189,6 +189,33 @@ Public Class LightLevelsTests
     End Sub
 
     <Fact>
+    Public Sub LinksToOffAndToTheLastScenesOpenAsStored()
+        UI.Run(Sub()
+                   Dim f = OpenZone(UI.Start())
+                   ' Nine scenes: Off stands right after scene 8 in each list.
+                   f.SceneLinkScene(1, 1, 2) = 18
+                   UI.Answer(New Action(Of Form)(Sub(d)
+                                                     Dim sl = CType(d, SceneLinkDialog)
+                                                     Assert.StartsWith("Off - ", sl.cb_Scene02.Text)
+                                                     sl.cb_Scene03.SelectedIndex = sl.cb_Scene03.Items.Count - 1
+                                                     sl.cmd_Save.PerformClick()
+                                                 End Sub))
+                   f.Button3.PerformClick()
+                   Assert.Equal(18S, f.SceneLinkScene(1, 1, 3))
+                   f.User_NumberOfScenes(1, 1) = 20
+                   f.SceneLinkScene(1, 1, 1) = 20
+                   f.SceneLinkScene(1, 1, 18) = 19
+                   UI.Answer(New Action(Of Form)(Sub(d)
+                                                     Dim sl = CType(d, SceneLinkDialog)
+                                                     Assert.StartsWith("20 - ", sl.cb_Scene01.Text)
+                                                     Assert.StartsWith("19 - ", sl.cb_Scene18.Text)
+                                                     sl.cmd_Exit.PerformClick()
+                                                 End Sub))
+                   f.Button3.PerformClick()
+               End Sub)
+    End Sub
+
+    <Fact>
     Public Sub ReturningToAZoneMarksItsCurrentScene()
         UI.Run(Sub()
                    Dim f = OpenZone(UI.Start())

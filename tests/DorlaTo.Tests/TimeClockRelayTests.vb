@@ -65,6 +65,9 @@ Public Class TimeClockRelayTests
                    ' Read back from the processor.
                    GetTimeClockTime(1)
                    Assert.InRange((Now - f.TimeClock_TimeandDate(1)).TotalSeconds, -5, 90)
+                   Comms.SendString("T24 2 29 4 12 0" & vbCr, "", False)
+                   GetTimeClockTime(1)
+                   Assert.Equal(New Date(2024, 2, 29), f.TimeClock_TimeandDate(1).Date)
                End Sub)
     End Sub
 
