@@ -1,5 +1,5 @@
 ' Stand-in for the lighting processor device: one processor's 64 KiB memory image, set up as a
-' configured processor by the memory map in protocol.md section 4, with its current scene per
+' configured processor by the program's memory map, with its current scene per
 ' zone and its clock (an offset from the real clock).
 Imports System.Text
 

@@ -1,7 +1,7 @@
 ' Stand-in for the lighting processor device: reads the bytes the program sends on standard input
 ' (a pty, through socat) and writes each reply to standard output in one write. It keeps one
 ' memory image per processor and answers memory reads and writes, commits, the connect exchange,
-' system information, scenes and the clock from that image and its state (protocol.md).
+' system information, scenes and the clock from that image and its state.
 ' Arguments: --single (one processor, index 0, old SIM) or --gateway 1,3 (processors at those
 ' addresses 1..15, new SIM). The default is --gateway 1. --no-clock, last, makes processors
 ' without a time clock: they refuse T commands.

@@ -1,4 +1,4 @@
-''' <summary>Issue 4: connect, work offline, the system tree, processor info, save and discard, memory read.</summary>
+''' <summary>Connect, work offline, the system tree, processor info, save and discard, memory read.</summary>
 Public Class ConnectTests
 
     Private Shared Function Labels(ByVal nodes As TreeNodeCollection) As String()

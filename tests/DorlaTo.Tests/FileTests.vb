@@ -1,4 +1,4 @@
-''' <summary>Issue 8: save the current processor to a file and load a system from a file.</summary>
+''' <summary>Save the current processor to a file and load a system from a file.</summary>
 Public Class FileTests
 
     ''' <summary>Answers Mono's file dialog: types the file name and clicks Save or Open.</summary>

@@ -1,4 +1,4 @@
-''' <summary>Issue 6: the Light Levels tab: scenes, levels, channel groups, store to scene, fade rates, scene links.</summary>
+''' <summary>The Light Levels tab: scenes, levels, channel groups, store to scene, fade rates, scene links.</summary>
 Public Class LightLevelsTests
 
     ''' <summary>Shows zone 1 of the first processor on the Light Levels tab, as the user picks it.</summary>

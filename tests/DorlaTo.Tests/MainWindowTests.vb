@@ -1,4 +1,4 @@
-''' <summary>Issue 2: start-up, COM port settings, the hidden memory-read tab, window size, Exit and Reset.</summary>
+''' <summary>Start-up, COM port settings, the hidden memory-read tab, window size, Exit and Reset.</summary>
 Public Class MainWindowTests
 
     <Fact>

@@ -1,5 +1,5 @@
 ''' <summary>
-''' Issue 5: the System Setup tab: zones, names, scenes per zone, channel patching, switch mode and
+''' The System Setup tab: zones, names, scenes per zone, channel patching, switch mode and
 ''' zone mastering. What Update writes is read back through the program's own Get_ routines.
 ''' </summary>
 Public Class SystemSetupTests

@@ -1,4 +1,4 @@
-''' <summary>Issue 7: time-clock cues, the processor's clock, relay switches.</summary>
+''' <summary>Time-clock cues, the processor's clock, relay switches.</summary>
 Public Class TimeClockRelayTests
 
     Private Shared Sub OnTab(ByVal f As DorlaTo, ByVal tab As TabPage)
