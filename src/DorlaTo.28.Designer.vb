@@ -12,7 +12,7 @@ Partial Class DorlaTo
     Friend WithEvents cms_ZoneNames_Item12 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents cms_ZoneNames_Item13 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents cmd_LL_FadeRates As Button
-    Friend WithEvents Button3 As Button
+    Friend WithEvents cmd_LL_SceneLink As Button
     Friend WithEvents lbl_LL_SceneLink As Label
     Friend WithEvents lblScreenSize As System.Windows.Forms.ToolStripStatusLabel
     Friend WithEvents cmd_LL_Raise As System.Windows.Forms.Button

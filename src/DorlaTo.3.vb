@@ -11,7 +11,7 @@ Partial Public Class DorlaTo
     Friend WithEvents rb_RlyPatch_None As System.Windows.Forms.RadioButton
     Friend WithEvents rb_Rly_SetRlySwitch As System.Windows.Forms.RadioButton
     Friend WithEvents rb_Rly_PatchSwitchToRelay As System.Windows.Forms.RadioButton
-    Friend WithEvents RadioButton1 As System.Windows.Forms.RadioButton
+    Friend WithEvents rb_Rly_None As System.Windows.Forms.RadioButton
     Friend WithEvents gb_Rly_RelayPatch As System.Windows.Forms.GroupBox
     Friend WithEvents gb_Rly_RelaySwitchSelect As System.Windows.Forms.GroupBox
     Friend WithEvents Label124 As System.Windows.Forms.Label

@@ -142,7 +142,7 @@ Partial Public Class DorlaTo
     ''' CheckedChanged fires on both the button losing the check and the one gaining it. Only the
     ''' newly checked one is acted on.
     ''' </summary>
-    Private Sub rb_RelaySetup_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles rb_Rly_SetRlySwitch.CheckedChanged, rb_Rly_PatchSwitchToRelay.CheckedChanged, RadioButton1.CheckedChanged
+    Private Sub rb_RelaySetup_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles rb_Rly_SetRlySwitch.CheckedChanged, rb_Rly_PatchSwitchToRelay.CheckedChanged, rb_Rly_None.CheckedChanged
         Dim thing As RadioButton = sender
         Dim Value As String = thing.Name
         If Not thing.Checked Then Exit Sub
@@ -161,7 +161,7 @@ Partial Public Class DorlaTo
                 gb_Rly_RelayPatch.Visible = False
                 gb_Rly_SwitchAddress.Visible = False
                 gb_Rly_SwitchFunction.Visible = False
-            ' RadioButton1 lands here and hides every relay group.
+            ' rb_Rly_None lands here and hides every relay group.
             Case Else
                 gb_ZI_ChannelPatch.Visible = False
                 gb_Rly_Relays.Visible = False

@@ -1183,7 +1183,7 @@ Partial Class DorlaTo
         Me.cmd_LL_FadeRates = New System.Windows.Forms.Button
         Me.gb_LL_SceneLink = New System.Windows.Forms.GroupBox
         Me.lbl_LL_SceneLink = New System.Windows.Forms.Label
-        Me.Button3 = New System.Windows.Forms.Button
+        Me.cmd_LL_SceneLink = New System.Windows.Forms.Button
         Me.lbl_LL_SelectZone = New System.Windows.Forms.Label
         Me.tab_TimeClock = New System.Windows.Forms.TabPage
         Me.gb_TC_Cues = New System.Windows.Forms.GroupBox
@@ -1217,7 +1217,7 @@ Partial Class DorlaTo
         Me.tab_Relays = New System.Windows.Forms.TabPage
         Me.rb_Rly_SetRlySwitch = New System.Windows.Forms.RadioButton
         Me.rb_Rly_PatchSwitchToRelay = New System.Windows.Forms.RadioButton
-        Me.RadioButton1 = New System.Windows.Forms.RadioButton
+        Me.rb_Rly_None = New System.Windows.Forms.RadioButton
         Me.gb_Rly_Relays = New System.Windows.Forms.GroupBox
         Me.Label124 = New System.Windows.Forms.Label
         Me.Label125 = New System.Windows.Forms.Label
@@ -10817,7 +10817,7 @@ Partial Class DorlaTo
         'gb_LL_SceneLink
         '
         Me.gb_LL_SceneLink.Controls.Add(Me.lbl_LL_SceneLink)
-        Me.gb_LL_SceneLink.Controls.Add(Me.Button3)
+        Me.gb_LL_SceneLink.Controls.Add(Me.cmd_LL_SceneLink)
         Me.gb_LL_SceneLink.Location = New System.Drawing.Point(450, 402)
         Me.gb_LL_SceneLink.Name = "gb_LL_SceneLink"
         Me.gb_LL_SceneLink.Size = New System.Drawing.Size(302, 65)
@@ -10833,12 +10833,12 @@ Partial Class DorlaTo
         Me.lbl_LL_SceneLink.Size = New System.Drawing.Size(105, 13)
         Me.lbl_LL_SceneLink.Text = "No Scene Link Set"
         '
-        'Button3
+        'cmd_LL_SceneLink
         '
-        Me.Button3.Location = New System.Drawing.Point(200, 20)
-        Me.Button3.Name = "Button3"
-        Me.Button3.Size = New System.Drawing.Size(90, 23)
-        Me.Button3.Text = "Scene Link"
+        Me.cmd_LL_SceneLink.Location = New System.Drawing.Point(200, 20)
+        Me.cmd_LL_SceneLink.Name = "cmd_LL_SceneLink"
+        Me.cmd_LL_SceneLink.Size = New System.Drawing.Size(90, 23)
+        Me.cmd_LL_SceneLink.Text = "Scene Link"
         '
         'lbl_LL_SelectZone
         '
@@ -11113,7 +11113,7 @@ Partial Class DorlaTo
         '
         Me.tab_Relays.Controls.Add(Me.rb_Rly_SetRlySwitch)
         Me.tab_Relays.Controls.Add(Me.rb_Rly_PatchSwitchToRelay)
-        Me.tab_Relays.Controls.Add(Me.RadioButton1)
+        Me.tab_Relays.Controls.Add(Me.rb_Rly_None)
         Me.tab_Relays.Controls.Add(Me.gb_Rly_Relays)
         Me.tab_Relays.Controls.Add(Me.gb_Rly_RelaySwitchSelect)
         Me.tab_Relays.Controls.Add(Me.gb_Rly_RelayPatch)
@@ -11141,13 +11141,13 @@ Partial Class DorlaTo
         Me.rb_Rly_PatchSwitchToRelay.Size = New System.Drawing.Size(147, 17)
         Me.rb_Rly_PatchSwitchToRelay.Text = "Patch Switch To Relay"
         '
-        'RadioButton1
+        'rb_Rly_None
         '
-        Me.RadioButton1.AutoSize = True
-        Me.RadioButton1.Location = New System.Drawing.Point(6, 50)
-        Me.RadioButton1.Name = "RadioButton1"
-        Me.RadioButton1.Size = New System.Drawing.Size(45, 17)
-        Me.RadioButton1.Text = "None"
+        Me.rb_Rly_None.AutoSize = True
+        Me.rb_Rly_None.Location = New System.Drawing.Point(6, 50)
+        Me.rb_Rly_None.Name = "rb_Rly_None"
+        Me.rb_Rly_None.Size = New System.Drawing.Size(45, 17)
+        Me.rb_Rly_None.Text = "None"
         '
         'gb_Rly_Relays
         '

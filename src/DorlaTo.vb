@@ -643,7 +643,7 @@ Partial Public Class DorlaTo
         FadeRatesDialog.ShowDialog()
     End Sub
 
-    Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
+    Private Sub cmd_LL_SceneLink_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmd_LL_SceneLink.Click
         ' The "Scene Link" button of gb_LL_SceneLink; the dialog saves the links and redraws this tab.
         SceneLinkDialog.ShowDialog()
     End Sub

@@ -142,7 +142,7 @@ Public Class LightLevelsTests
                                                      sl.nud_Sec01.Value = 5
                                                      sl.cmd_Save.PerformClick()
                                                  End Sub))
-                   f.Button3.PerformClick()
+                   f.cmd_LL_SceneLink.PerformClick()
                    Assert.Equal("Link to S-03 after " & vbCrLf & "01Mins 05Secs", f.lbl_LL_SceneLink.Text)
                    f.bolLightFade_Link(1) = False
                    Assert.True(Get_LightFade_LinkScene(1))
@@ -161,7 +161,7 @@ Public Class LightLevelsTests
                                                      sl.nud_Sec02.Value = 5
                                                      sl.cmd_Save.PerformClick()
                                                  End Sub))
-                   f.Button3.PerformClick()
+                   f.cmd_LL_SceneLink.PerformClick()
                    f.cmd_LL_Scene_02.PerformClick()
                    Assert.Equal("Link to S-03 after " & vbCrLf & "05Secs", f.lbl_LL_SceneLink.Text)
                End Sub)
@@ -183,7 +183,7 @@ Public Class LightLevelsTests
                                                      Assert.Equal(7D, sl.nud_Sec02.Value)
                                                      sl.cmd_Save.PerformClick()
                                                  End Sub))
-                   f.Button3.PerformClick()
+                   f.cmd_LL_SceneLink.PerformClick()
                    Assert.Equal(7, f.SceneLinkDelay(1, 1, 2))
                End Sub)
     End Sub
@@ -200,7 +200,7 @@ Public Class LightLevelsTests
                                                      sl.cb_Scene03.SelectedIndex = sl.cb_Scene03.Items.Count - 1
                                                      sl.cmd_Save.PerformClick()
                                                  End Sub))
-                   f.Button3.PerformClick()
+                   f.cmd_LL_SceneLink.PerformClick()
                    Assert.Equal(18S, f.SceneLinkScene(1, 1, 3))
                    f.User_NumberOfScenes(1, 1) = 20
                    f.SceneLinkScene(1, 1, 1) = 20
@@ -211,7 +211,7 @@ Public Class LightLevelsTests
                                                      Assert.StartsWith("19 - ", sl.cb_Scene18.Text)
                                                      sl.cmd_Exit.PerformClick()
                                                  End Sub))
-                   f.Button3.PerformClick()
+                   f.cmd_LL_SceneLink.PerformClick()
                End Sub)
     End Sub
 
