@@ -720,7 +720,6 @@ End_It:
         ' Spins until the output buffer is empty, so the time below is taken after the whole
         ' command has left it.
         While DorlaTo.ComPort.BytesToWrite > 0
-            Dim tmsd12 As Short = DorlaTo.ComPort.BytesToWrite
         End While
 
         ' Milliseconds since midnight: 01:02:03.004 gives 3723004.

@@ -18,18 +18,15 @@ Module Q57_Offline_Offline
     Public Sub Q57_Offline_SetFactoryDefaults(ByVal intProcessorAddress As Short)
         ' This sub loads factory default values into the processor memory
 
-        Dim intCounter1, intCounter2, intCounter3, intCounter4, intCounter5, intCounter6 As Short
-        Dim strMemBlockIn, strMemBlockOut, strCheckSum1, strCheckSum2 As String
+        Dim intCounter1, intCounter2, intCounter3, intCounter4, intCounter5 As Short
+        Dim strMemBlockIn As String
         Dim tempObject1, tempObject2, tempObject3, tempObject4 As Object
         Dim tempObject5, tempObject6, tempObject7, tempObject8 As Object
         Dim tempTime As Date                    ' Needed to set default value
         Dim strTime As String                   ' Needed to set default value
-        Dim i1, j1 As Short                     ' Needed to set default value
+        Dim j1 As Short                     ' Needed to set default value
         Dim k1 As String                        ' Needed to set default value
         Dim L1 As Object                        ' Needed to set default value
-        Dim i2, j2 As Short                     ' Needed to set default value
-        Dim k2 As String                        ' Needed to set default value
-        Dim L2 As Object                        ' Needed to set default value
         Dim intTimeChar As Short                ' Needed to set default value
         Dim strTimeChar As String               ' Needed to set default value
 
@@ -769,7 +766,6 @@ Module Q57_Offline_Offline
         ' This sub updates the relay switch variables with the data in memory
         Dim intTemp1 As Short = 0
         Dim Temp_Memory(0 To 20480) As String
-        Dim strTemp2, strTemp1 As String
         Dim UpdateRelayFunction, UpdateRelayPatch As String
 
         With DorlaTo
@@ -1034,7 +1030,7 @@ Module Q57_Offline_Offline
         Dim bolTemp1 As Boolean
         Dim intTemp4 As Short
         Dim cTemp1, cTemp2 As Char
-        Dim intTemp7, intTemp8 As Short
+        Dim intTemp7 As Short
 
 
         If bolToFile = False Then
@@ -1110,9 +1106,9 @@ Module Q57_Offline_Offline
         Dim itemp1 As Object = Nothing
         Dim Name As Object = Nothing
         Dim strMemoryData1(0 To 20480) As String
-        Dim strTemp1, strTemp2 As String
+        Dim strTemp1 As String
         Dim intCounter1, intCounter2 As Short
-        Dim cTemp1, cTemp2 As String
+        Dim cTemp1 As String
 
         With DorlaTo
 
@@ -1306,10 +1302,10 @@ Module Q57_Offline_Offline
         ' This sub updates the scene name variables with the data in memory
         Dim intTemp1, intTemp2, intTemp3 As Integer
         Dim strMemoryData1(0 To 20480) As String
-        Dim strTemp1, strTemp2 As String
+        Dim strTemp1 As String
         Dim itemp1 As Object = Nothing
         Dim Name As Object = Nothing
-        Dim cTemp1, cTemp2 As String
+        Dim cTemp1 As String
 
         With DorlaTo
 
@@ -1462,10 +1458,10 @@ Module Q57_Offline_Offline
         ' This sub updates the channel name variables with the data in memory
         Dim intTemp1, intTemp2, intTemp3 As Integer
         Dim strMemoryData1(0 To 20480) As String
-        Dim strTemp1, strTemp2 As String
+        Dim strTemp1 As String
         Dim itemp1 As Object = Nothing
         Dim Name As Object = Nothing
-        Dim cTemp1, cTemp2 As String
+        Dim cTemp1 As String
         Dim Included_Channel As Short = 1
 
         With DorlaTo
@@ -1547,7 +1543,7 @@ Module Q57_Offline_Offline
     ''' </summary>
     Public Function Q57_Offline_Write_LightFade_Light(ByVal intProcessorAddress As Int32, ByVal bolToFile As Boolean) As Boolean
         ' This function writes the Light Levels to the Processor
-        Dim intTemp1, intTemp2, intTemp3 As Short
+        Dim intTemp1, intTemp3 As Short
         Dim strMemoryData1(0 To 10111) As String
         Dim strTemp1 As String
         Dim bolTemp1 As Boolean
@@ -1748,7 +1744,7 @@ Module Q57_Offline_Offline
 
     Public Function Q57_Offline_Update_LightFade_Fade(ByVal intProcessorAddress As Short, ByVal bolFromFile As Boolean) As Boolean
         ' This sub updates the fade rate variables with the data in memory
-        Dim intTemp1, intTemp2, intTemp3 As Short
+        Dim intTemp1, intTemp2 As Short
         Dim strMemoryData1(0 To 20480) As String
         Dim strTemp1 As String
 
@@ -1841,7 +1837,7 @@ Module Q57_Offline_Offline
     ''' </summary>
     Public Function Q57_Offline_Write_LightFade_LinkScene(ByVal intProcessorAddress As Int32, ByVal bolToFile As Boolean) As Boolean
         ' This function writes the Scene Links to the Processor
-        Dim intCounter1, intTemp1, intCounter2 As Short
+        Dim intCounter1, intCounter2 As Short
         Dim strMemoryData1(0 To 11631) As String
         Dim intCounter3 As Short = 1
         Dim strTemp1 As String
@@ -1921,7 +1917,6 @@ Module Q57_Offline_Offline
     Public Function Q57_Offline_Update_LightFade_LinkScene(ByVal intProcessorAddress As Short, ByVal bolFromFile As Boolean) As Boolean
         ' This sub updates the scene link variables with the data in memory
         Dim strMemoryData1(0 To 20480) As String
-        Dim intTemp1, intTemp2, intTemp3 As Short
         Dim intTemp4, intTemp5 As Integer
         Dim intTemp6 As Short
         Dim strTemp1 As String
@@ -2062,7 +2057,7 @@ Module Q57_Offline_Offline
 
             ' Copies the stored levels of the zone's current scene into CurrentLightLevels.
             ' Nothing is read from a device in this version.
-            Dim intTemp1, intCounter2, intTemp2, intTemp3 As Short
+            Dim intTemp1, intCounter2, intTemp3 As Short
             With DorlaTo
                 intTemp1 = .CurrentScene(intProcessorAddress, intZone)
                 For intCounter2 = 1 To .NumberOfControlChannels(intProcessorAddress, intZone)
@@ -2125,7 +2120,7 @@ Module Q57_Offline_Offline
 
     Public Function Q57_Offline_Update_TimeCues(ByVal intProcessorAddress As Short, ByVal bolFromFile As Boolean) As Boolean
         ' This sub updates the time cue variables with the data in memory
-        Dim intTemp1, intTemp2, intTemp3 As Integer
+        Dim intTemp1 As Integer
         Dim strMemoryData1(0 To 20480) As String
         Dim itemp1 As Object = Nothing
         Dim Name As Object = Nothing
@@ -2414,9 +2409,8 @@ Module Q57_Offline_Offline
 
     Public Function Q57_Offline_Update_UserMemory(ByVal intProcessorAddress As Short, ByVal bolFromFile As Boolean) As Boolean
         ' This sub updates the user memory variables with the data in memory
-        Dim intTemp1, intTemp2, intTemp3 As Short
+        Dim intTemp1 As Short
         Dim strMemoryData1(0 To 20480) As String
-        Dim strTemp2, strTemp1 As String
         Dim itemp1 As Object = Nothing
         Dim Name As String = ""
         Dim bolTemp1 As Boolean
@@ -2566,7 +2560,6 @@ Module Q57_Offline_Offline
     ''' </summary>
     Public Function Q57_Offline_SceneButton(ByVal MyButton As System.Windows.Forms.Button) As Boolean
         Dim intTemp1 As Short
-        Dim intTemp3 As Short
 
         With DorlaTo
 

@@ -379,7 +379,6 @@ Failed:
             Next i
 
             Dim Success As Boolean = False
-            Const DontUpdate As Boolean = False
 
             'Send the data to the processor
             Success = WriteMemoryBlock(intProcessorAddress, "0000", "0111", "Writing Basic Config to Processor", Data, bolToFile)
@@ -610,7 +609,6 @@ Failed:
             Next i
 
             Dim Success As Boolean = False
-            Const DontUpdate As Boolean = False
 
             'Send the data to the processor
             Success = WriteMemoryBlock(intProcessorAddress, "0124", "01A3", "Writing Relay Switch date to Processor", Data, bolToFile)
@@ -804,7 +802,6 @@ Failed:
         End With
 
         Dim Success As Boolean = False
-        Const DontUpdate As Boolean = False
 
         'Send the data to the processor
         Success = WriteMemoryBlock(intProcessorAddress, "01A5", "01C4", "Writing Zone Mastering data to Processor", Data, bolToFile)
@@ -1029,7 +1026,6 @@ Failed:
         End With
 
         Dim Success As Boolean = False
-        Const DontUpdate As Boolean = False
 
         'Send the data to the processor
         Success = WriteMemoryBlock(intProcessorAddress, "029A", "0398", "Writing Zone Names to Processor", Data, bolToFile)
@@ -1288,7 +1284,6 @@ Failed:
         End With
 
         Dim Success As Boolean = False
-        Const DontUpdate As Boolean = False
 
         'Send the data to the processor
         Select Case intZone
@@ -1531,7 +1526,6 @@ Failed:
         End With
 
         Dim Success As Boolean = False
-        Const DontUpdate As Boolean = False
 
         'Send the data to the processor
         Success = WriteMemoryBlock(intProcessorAddress, "1659", "1BF8", "Writing Control Channel Names to Processor", Data, bolToFile)
@@ -1742,7 +1736,6 @@ Failed:
         Next tempSceneNum
 
         Dim Success As Boolean = False
-        Const DontUpdate As Boolean = False
 
         'Send the data to the processor
         'light levels
@@ -1890,7 +1883,6 @@ Failed:
         intEnd = Temp.ToString("X4")
 
         Dim Success As Boolean = False
-        Const DontUpdate As Boolean = False
 
 
         'Send the data to the processor
@@ -2023,7 +2015,6 @@ Failed:
         Next
 
         Dim Success As Boolean = False
-        Const DontUpdate As Boolean = False
 
         'fade rates
         Success = WriteMemoryBlock(intProcessorAddress, "2780", "29DF", "Writing Fade Rates to Processor", Data, bolToFile)
@@ -2211,7 +2202,6 @@ Failed:
         Next
 
         Dim Success As Boolean = False
-        Const DontUpdate As Boolean = False
 
         'scene links
         Success = WriteMemoryBlock(intProcessorAddress, "29E0", "2D6F", "Writing Scene Links to Processor", Data, bolToFile)
@@ -3179,7 +3169,6 @@ Failed:
         End With
 
         Dim Success As Boolean = False
-        Const DontUpdate As Boolean = False
 
         'Send the data to the processor
         Success = WriteMemoryBlock(intProcessorAddress, "3C10", "3C3F", "Writing User Memory to Processor", Data, bolToFile)

@@ -1,18 +1,16 @@
 Module TreeView
 
     Public Sub SetupTreeView()
-        Dim S, Z As Int16
+        Dim Z As Int16
         Dim CurrentProcessorNode As Int16 = 0
         Dim CurrentControlNode As Int16 = 0
         Dim RealSystemNumber As Int16 = 0
         Dim RealZoneNumber As Int16 = 0
         Dim intProcessorAddress As Int16
-        Dim strExtractZoneNumber As String
         Dim strTemp1 As String
         Dim strTemp2 As String
         Dim strTemp3 As String
         Dim strTemp4 As String
-        Dim strTemp5 As String
         Dim Curr_TreeView As System.Windows.Forms.TreeView
 
         Curr_TreeView = DorlaTo.SystemTreeView
@@ -82,14 +80,12 @@ Module TreeView
 
     Public Sub SetupTreeView_System(ByVal intProcessorAddress As Integer)
 
-        Dim Z, C As Integer
+        Dim Z As Integer
         Dim RealZoneNumber As Integer = 0   ' reset control place in treeview
         Dim CurrentNode As Int16
         Dim strTemp As String
         Dim strTemp4 As String
-        Dim DecodedZone As Integer
         Dim TreeNodeZone As System.Windows.Forms.TreeNode
-        Dim TestProcNo As Int16
         Dim TestProcNoC As Integer
 
         DorlaTo.SystemTreeView.BeginUpdate()
@@ -223,11 +219,9 @@ Module TreeView
                 TreeNodeZone.Nodes(Z - 1).Nodes.Add(strTemp)
 
 
-                Dim mmm
                 ' All 144 outputs are scanned. Each output shows under whichever control its patch
                 ' value equals, and outputs patched to no listed channel do not appear.
                 For mm = 1 To 144
-                    mmm = DorlaTo.OutputChannelPatch(intProcessorAddress, mm)
                     If DorlaTo.OutputChannelPatch(intProcessorAddress, mm) = MyLogic Then TreeNodeZone.Nodes(Z - 1).Nodes(ControlNode).Nodes.Add("Output " & mm)
                 Next
 
@@ -249,7 +243,6 @@ Module TreeView
         Dim Z, C As Integer
         Dim CurrentNode As Int16
         Dim TestProcNo As Int16
-        Dim TestProcNoC As Int16
         Dim MyLogic As Integer
         Dim ControlNode As Integer
         Dim strTemp As String
@@ -300,9 +293,7 @@ Module TreeView
                 ' from SetupTreeView_Zone, or this index throws.
                 TreeNodeZone.Nodes(Z - 1).Nodes(ControlNode).Nodes.Clear()
 
-                Dim mmm
                 For mm = 1 To 144
-                    mmm = DorlaTo.OutputChannelPatch(intProcessorAddress, mm)
                     If DorlaTo.OutputChannelPatch(intProcessorAddress, mm) = MyLogic Then TreeNodeZone.Nodes(Z - 1).Nodes(ControlNode).Nodes.Add("Output " & mm)
                 Next
 
@@ -323,7 +314,7 @@ Module TreeView
 
 
         Dim TV_Control_Address As String
-        Dim lngHB, lngZB, lngCB As Integer
+        Dim lngHB, lngCB As Integer
         Dim lngSystem, lngZone, lngControl As Integer
 
         TV_Control_Address = DorlaTo.SystemTreeView.SelectedNode.FullPath
@@ -333,9 +324,6 @@ Module TreeView
         ' a system, zone or control name would shift the parts read below.
         MyList = TV_Control_Address.Split("\")
 
-        Dim Addr1, Addr2, Addr3 As Integer
-        Dim MyHandle, MyZone As Integer
-        Dim HowmanyHandles As Integer
 
         lngSystem = 0
         lngZone = 0
