@@ -17,10 +17,7 @@ Partial Public Class SceneLinkDialog
                         "Fabrikam Lighting Co.", _
                         MessageBoxButtons.YesNo, MessageBoxIcon.Exclamation)
             If reply = DialogResult.Yes Then
-                SaveSceneLinkToProcessor()
-                Me.DialogResult = Windows.Forms.DialogResult.OK
-                Me.Close()
-                SU_LightLevels()
+                cmd_Save_Click(sender, e)
                 Exit Sub
             End If
         End If
