@@ -541,9 +541,8 @@ Module Q57_Offline_Offline
             Next intCounter2
 
 
-            ' Byte 273 closes zone 16's range. Copying zone 16's start into it makes zone 16 read
-            ' back with 273 minus 272, which is 0 channels.
-            strMemoryData1(273) = strMemoryData1(272)
+            ' Byte 273 closes zone 16's range: zone 16's start plus its channel count.
+            strMemoryData1(273) = Format_IntToString(.FirstChannelNumberOfZone(intProcessorAddress, 16) + .NumberOfControlChannels(intProcessorAddress, 16), 2)
 
 
             ' Write the memory block

@@ -313,7 +313,7 @@ Failed:
         With DorlaTo
 
             'First Copy the processor data that we currently have onto the new processor data
-            For i As Short = 0 To 481
+            For i As Short = 0 To 482
                 Data(i) = .ProcessorMemory(intProcessorAddress, i)
             Next i
 
@@ -360,8 +360,8 @@ Failed:
             Next i
 
             ' Byte 273 is the end value from which Q57_Update_BasicConfig subtracts zone 16's
-            ' start. Copying byte 272 into it makes zone 16 read back with size 0.
-            Data(273) = Data(272)
+            ' start: zone 16's start plus its size.
+            Data(273) = Format_IntToString(.FirstChannelNumberOfZone(intProcessorAddress, 16) + .NumberOfControlChannels(intProcessorAddress, 16), 2)
 
             'OUTPUT 144 CHANNELS
             'CHECK IF THERE IS CHANNEL OVER 97 -- IF SO CHANGE IT TO 144 CHANNELS
@@ -383,7 +383,7 @@ Failed:
             'Send the data to the processor
             Success = WriteMemoryBlock(intProcessorAddress, "0000", "0111", "Writing Basic Config to Processor", Data, bolToFile)
             'The last line needs to be re-written, this includes the control bytes of where the new data starts
-            Success = WriteMemoryBlock(intProcessorAddress, "01E1", "01E2", "Writing Basic Config to Processor", Data, bolToFile)
+            Success = WriteMemoryBlock(intProcessorAddress, "01E1", "01E2", "Writing Basic Config to Processor", Data, bolToFile) AndAlso Success
 
             Dim TempStr As String
 

@@ -46,6 +46,7 @@ Public Class SystemSetupTests
                    f.nud_SI_Channel_04.Value = 2
                    f.tb_SI_ZoneName_04.Text = "Lobby"
                    Assert.Equal(4, f.NumberOfZonesInProcessor(1))
+                   f.nud_SI_Channel_16.Value = 3
                    Assert.True(f.cmdUpdateProcessor.Visible)
                    f.cmdUpdateProcessor.PerformClick()
                    Assert.Equal("(Z-04)   Lobby", f.SystemTreeView.Nodes(0).Nodes(3).Text.TrimEnd())
@@ -53,7 +54,7 @@ Public Class SystemSetupTests
                    f.bolNames_ZoneNames(1) = False
                    Get_BasicConfig(1)
                    Get_Names_Zone(1)
-                   Assert.Equal({9S, 4S, 6S, 2S}, {f.NumberOfControlChannels(1, 1), f.NumberOfControlChannels(1, 2), f.NumberOfControlChannels(1, 3), f.NumberOfControlChannels(1, 4)})
+                   Assert.Equal({9S, 4S, 6S, 2S, 3S}, {f.NumberOfControlChannels(1, 1), f.NumberOfControlChannels(1, 2), f.NumberOfControlChannels(1, 3), f.NumberOfControlChannels(1, 4), f.NumberOfControlChannels(1, 16)})
                    Assert.Equal("Lobby", f.ZoneName(1, 4).TrimEnd())
                    ' Output 9 stays on zone 2's first channel, now channel 10.
                    Assert.Equal(10S, f.OutputChannelPatch(1, 9))
