@@ -1138,7 +1138,7 @@ Module Q57_Offline_Offline
             For intCounter1 = 0 To 15
                 ' Zone n (1-based) starts at &H2A9 + 15 * (n - 1), so zone 16 starts at &H38A.
                 intTemp3 = (&H2A9 + (intCounter1 * 15))         ' Updated for firmware version 01.05
-                itemp1 = Nothing
+                itemp1 = ""
                 intTemp1 = Convert.ToInt16(strMemoryData1(intTemp3), 16)
                 For intCounter2 = intTemp3 + 1 To (intTemp3 + intTemp1)
                     strTemp1 = strMemoryData1(intCounter2)
@@ -1147,8 +1147,7 @@ Module Q57_Offline_Offline
                     itemp1 = itemp1 + cTemp1
                 Next intCounter2
 
-                ' A zero length leaves itemp1 as Nothing, so the zone name is stored as Nothing.
-                ' There is no default name here.
+                ' A zero length leaves the zone name empty. There is no default name here.
                 .ZoneName(intProcessorAddress, intCounter1 + 1) = CType(itemp1, String)
 
             Next intCounter1
@@ -1485,7 +1484,7 @@ Module Q57_Offline_Offline
                     ' Example: for zone 2 starting at channel 24, its channel 1 is read from 5706
                     ' + 15 * 25 = 6081.
                     intTemp3 = (5706 + (.FirstChannelNumberOfZone(intProcessorAddress, zones) * 15)) + (channels * 15)
-                    itemp1 = Nothing
+                    itemp1 = ""
                     intTemp1 = Convert.ToInt16(strMemoryData1(intTemp3), 16)
                     For intCounter2 = intTemp3 + 1 To (intTemp3 + intTemp1)
                         strTemp1 = strMemoryData1(intCounter2)
@@ -1493,8 +1492,7 @@ Module Q57_Offline_Offline
                         cTemp1 = Chr(intTemp2)
                         itemp1 = itemp1 + cTemp1
                     Next intCounter2
-                    ' A zero length byte leaves itemp1 as Nothing, which replaces the default with
-                    ' Nothing.
+                    ' A zero length byte replaces the default with an empty name.
                     .ControlChannelName(intProcessorAddress, zones, channels) = CType(itemp1, String)
                     Included_Channel += 1
                 Next channels

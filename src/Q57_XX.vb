@@ -1071,7 +1071,7 @@ Failed:
         Dim TempSystemName As String
         Dim TempZoneName As String
         Dim TempData As String
-        Dim TempName As Object = Nothing
+        Dim TempName As Object = ""
 
         With DorlaTo
             For i As Short = 0 To 20480
@@ -1082,7 +1082,7 @@ Failed:
                 End If
             Next
 
-            ' With a length of 0 the name is left as Nothing, not an empty string.
+            ' With a length of 0 the name is an empty string.
             NameRowLength = Convert.ToInt16(CompleteData(666), 16)
             For CharPosition As Short = 1 To NameRowLength
                 TempData = CompleteData(CharPosition + 666)
@@ -1098,7 +1098,7 @@ Failed:
                 NameRowLength = Convert.ToInt16(CompleteData(681 + (Zone * 15)), 16)
                 ' Zone index runs from 0 here, so the length byte of zone Zone + 1 is at 681 +
                 ' Zone * 15.
-                TempName = Nothing
+                TempName = ""
                 For CharPosition As Integer = (681 + (Zone * 15) + 1) To ((681 + (Zone * 15)) + NameRowLength)
                     TempData = CompleteData(CharPosition)
                     NameRow = Convert.ToInt16(TempData, 16)
@@ -1603,7 +1603,7 @@ Failed:
                     NameRow = 5706 + (.FirstChannelNumberOfZone(intProcessorAddress, Zone) * 15) + (Channel * 15)
 
                     'The first byte at the beginnging of the row is the Channel name length
-                    TempName = Nothing
+                    TempName = ""
                     NameRowLength = Convert.ToInt16(CompleteData(NameRow), 16)
 
                     For ZonePosition As Integer = (NameRow + 1) To ((NameRow + NameRowLength))

@@ -93,6 +93,23 @@ Public Class SystemSetupTests
     End Sub
 
     <Fact>
+    Public Sub AClearedZoneNameIsReadBackEmptyAndNamesCanBeWrittenAgain()
+        UI.Run(Sub()
+                   Dim f = Online(False)
+                   f.tb_SI_ZoneName_02.Text = ""
+                   f.cmdUpdateProcessor.PerformClick()
+                   f.bolNames_ZoneNames(1) = False
+                   Get_Names_Zone(1)
+                   Assert.Equal("", f.ZoneName(1, 2))
+                   f.tb_SI_ZoneName_03.Text = "Hall"
+                   f.cmdUpdateProcessor.PerformClick()
+                   f.bolNames_ZoneNames(1) = False
+                   Get_Names_Zone(1)
+                   Assert.Equal("Hall", f.ZoneName(1, 3).TrimEnd())
+               End Sub)
+    End Sub
+
+    <Fact>
     Public Sub PresetMenusFillTheBoxTheyWereOpenedOn()
         UI.Run(Sub()
                    Dim f = UI.Start()
