@@ -2299,7 +2299,7 @@ Module Q57_Offline_Offline
 
             For intCounter2 = 1 To 16
                 intTemp1 = (&H3C10 + (intCounter2) - 1)
-                strMemoryData1(intTemp1) = .User_NumberOfScenes(.CurrentSystem, intCounter2)
+                strMemoryData1(intTemp1) = .User_NumberOfScenes(.CurrentSystem, intCounter2).ToString("X2")
             Next intCounter2
 
             ' Text is padded with spaces to 32 characters and cut at 32. If reading a character

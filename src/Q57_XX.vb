@@ -3069,7 +3069,7 @@ Failed:
                 ' Zone n's scene count goes to $3C10 + n - 1 (15376 to 15391), taken from
                 ' .CurrentSystem.
                 temp3 = (Convert.ToInt16("3C10", 16) + temp1) - 1
-                Data(temp3) = .User_NumberOfScenes(.CurrentSystem, temp1)
+                Data(temp3) = .User_NumberOfScenes(.CurrentSystem, temp1).ToString("X2")
             Next
         End With
 

@@ -139,6 +139,14 @@ Public Class SystemSetupTests
                    f.bolUserMemory(1) = False
                    Get_UserMemory(1)
                    Assert.Equal(5S, f.User_NumberOfScenes(1, 1))
+                   ' The processor holds the count as a byte: 20 is 14 hex.
+                   f.rb_ZI_20Scene.Checked = True
+                   f.cmdUpdateProcessor.PerformClick()
+                   f.MainTabs.TabPages.Add(f.tab_MemRead)
+                   f.MainTabs.SelectedTab = f.tab_MemRead
+                   f.nud_MemRead_StartAddress.Value = &H3C10
+                   f.cmd_GetMemory.PerformClick()
+                   Assert.Equal(20, CInt(f.nud_MemRead_01.Value))
                End Sub)
     End Sub
 
