@@ -297,7 +297,7 @@ Module Relay_Code
     End Sub
     ''' <summary>
     ''' Setting zone 1 and checking address "1" fires Rly_SwitchAddress, which selects switch 1 and
-    ''' loads its settings.
+    ''' loads its settings; when both were set already, switch 1 is checked and loaded directly.
     ''' </summary>
     Public Sub Rly_ResetSettings()
         With DorlaTo
@@ -313,6 +313,10 @@ Module Relay_Code
 
                 End If
             Next
+            ' With zone 1 and address 1 already set no change event fires, so switch 1 is loaded here.
+            Dim rb_Switch1 As RadioButton = .gb_Rly_RelaySwitchSelect.Controls("rb_RelaySwitch_1")
+            rb_Switch1.Checked = True
+            rb_Rly_RelaySwitch(rb_Switch1, EventArgs.Empty)
         End With
     End Sub
 #End Region

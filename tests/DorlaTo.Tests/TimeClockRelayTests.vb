@@ -165,6 +165,23 @@ Public Class TimeClockRelayTests
     End Sub
 
     <Fact>
+    Public Sub ShowingTheSwitchesAgainShowsSwitchOnesStoredRelay()
+        UI.Run(Sub()
+                   Dim f = UI.Start()
+                   f.cmdOffline.PerformClick()
+                   OnTab(f, f.tab_Relays)
+                   f.rb_Rly_PatchSwitchToRelay.Checked = True
+                   Dim relay7 = CType(f.gb_Rly_RelayPatch.Controls("rb_RelayPatch_7"), RadioButton)
+                   relay7.Checked = True
+                   f.cmdDiscardChanges.PerformClick()
+                   ' Zone 1 and address 1 are set already when the switches are shown again.
+                   f.rb_Rly_SetRlySwitch.Checked = True
+                   f.rb_Rly_PatchSwitchToRelay.Checked = True
+                   Assert.False(relay7.Checked)
+               End Sub)
+    End Sub
+
+    <Fact>
     Public Sub AFunctionIsStoredForTheSwitchClickedNotTheAddressShown()
         UI.Run(Sub()
                    Dim f = UI.Start()
