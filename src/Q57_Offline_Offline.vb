@@ -2003,28 +2003,28 @@ Module Q57_Offline_Offline
             Dim INPUT_Quantity, INPUT_Level, INPUT_Fade, INPUT_Link, INPUT_Room, INPUT_Time, INPUT_Input1, INPUT_Inhibit As Short
 
 
-            GLOBAL_Room_A = DorlaTo.ProcessorMemory(0, &H2DB4)
-            GLOBAL_Room_B = DorlaTo.ProcessorMemory(0, &H2DB5)
-            GLOBAL_Room_C = DorlaTo.ProcessorMemory(0, &H2DB6)
-            GLOBAL_Room_D = DorlaTo.ProcessorMemory(0, &H2DB7)
+            GLOBAL_Room_A = Convert.ToInt16(DorlaTo.ProcessorMemory(intProcessorAddress, &H2DB4), 16)
+            GLOBAL_Room_B = Convert.ToInt16(DorlaTo.ProcessorMemory(intProcessorAddress, &H2DB5), 16)
+            GLOBAL_Room_C = Convert.ToInt16(DorlaTo.ProcessorMemory(intProcessorAddress, &H2DB6), 16)
+            GLOBAL_Room_D = Convert.ToInt16(DorlaTo.ProcessorMemory(intProcessorAddress, &H2DB7), 16)
 
-            GLOBAL_Quantity = DorlaTo.ProcessorMemory(0, &H2DB9)
-            GLOBAL_Level = DorlaTo.ProcessorMemory(0, &H2DBA)
-            GLOBAL_Fade = DorlaTo.ProcessorMemory(0, &H2DBB)
-            GLOBAL_Link = DorlaTo.ProcessorMemory(0, &H2DBC)
-            GLOBAL_Room = DorlaTo.ProcessorMemory(0, &H2DBD)
-            GLOBAL_Time = DorlaTo.ProcessorMemory(0, &H2DBE)
-            GLOBAL_Input1 = DorlaTo.ProcessorMemory(0, &H2DBF)
-            GLOBAL_Inhibit = DorlaTo.ProcessorMemory(0, &H2DC0)
+            GLOBAL_Quantity = Convert.ToInt16(DorlaTo.ProcessorMemory(intProcessorAddress, &H2DB9), 16)
+            GLOBAL_Level = Convert.ToInt16(DorlaTo.ProcessorMemory(intProcessorAddress, &H2DBA), 16)
+            GLOBAL_Fade = Convert.ToInt16(DorlaTo.ProcessorMemory(intProcessorAddress, &H2DBB), 16)
+            GLOBAL_Link = Convert.ToInt16(DorlaTo.ProcessorMemory(intProcessorAddress, &H2DBC), 16)
+            GLOBAL_Room = Convert.ToInt16(DorlaTo.ProcessorMemory(intProcessorAddress, &H2DBD), 16)
+            GLOBAL_Time = Convert.ToInt16(DorlaTo.ProcessorMemory(intProcessorAddress, &H2DBE), 16)
+            GLOBAL_Input1 = Convert.ToInt16(DorlaTo.ProcessorMemory(intProcessorAddress, &H2DBF), 16)
+            GLOBAL_Inhibit = Convert.ToInt16(DorlaTo.ProcessorMemory(intProcessorAddress, &H2DC0), 16)
 
-            INPUT_Quantity = DorlaTo.ProcessorMemory(0, &H2DC1)
-            INPUT_Level = DorlaTo.ProcessorMemory(0, &H2DC2)
-            INPUT_Fade = DorlaTo.ProcessorMemory(0, &H2DC3)
-            INPUT_Link = DorlaTo.ProcessorMemory(0, &H2DC4)
-            INPUT_Room = DorlaTo.ProcessorMemory(0, &H2DC5)
-            INPUT_Time = DorlaTo.ProcessorMemory(0, &H2DC6)
-            INPUT_Input1 = DorlaTo.ProcessorMemory(0, &H2DC7)
-            INPUT_Inhibit = DorlaTo.ProcessorMemory(0, &H2DC8)
+            INPUT_Quantity = Convert.ToInt16(DorlaTo.ProcessorMemory(intProcessorAddress, &H2DC1), 16)
+            INPUT_Level = Convert.ToInt16(DorlaTo.ProcessorMemory(intProcessorAddress, &H2DC2), 16)
+            INPUT_Fade = Convert.ToInt16(DorlaTo.ProcessorMemory(intProcessorAddress, &H2DC3), 16)
+            INPUT_Link = Convert.ToInt16(DorlaTo.ProcessorMemory(intProcessorAddress, &H2DC4), 16)
+            INPUT_Room = Convert.ToInt16(DorlaTo.ProcessorMemory(intProcessorAddress, &H2DC5), 16)
+            INPUT_Time = Convert.ToInt16(DorlaTo.ProcessorMemory(intProcessorAddress, &H2DC6), 16)
+            INPUT_Input1 = Convert.ToInt16(DorlaTo.ProcessorMemory(intProcessorAddress, &H2DC7), 16)
+            INPUT_Inhibit = Convert.ToInt16(DorlaTo.ProcessorMemory(intProcessorAddress, &H2DC8), 16)
 
 
             Return True
