@@ -1631,11 +1631,11 @@ Module Q57_Offline_Offline
                 ' &H2000 and scene 20 at &H2720.
                 intTemp1 = &H1FA0 + (scenes * &H60)     ' MODIFIED
                 For intCounter3 = 1 To 16
-                    intTemp3 = intTemp1 + (.FirstChannelNumberOfZone(.CurrentSystem, intCounter3))
-                    For intCounter4 = 1 To .NumberOfControlChannels(.CurrentSystem, intCounter3)
+                    intTemp3 = intTemp1 + (.FirstChannelNumberOfZone(intProcessorAddress, intCounter3))
+                    For intCounter4 = 1 To .NumberOfControlChannels(intProcessorAddress, intCounter3)
                         strTemp1 = (strMemoryData1(intTemp3 + intCounter4 - 1))
                         intTemp2 = Convert.ToInt16(strTemp1, 16)
-                        .LightLevels(.CurrentSystem, intCounter3, intCounter4, scenes) = (intTemp2)
+                        .LightLevels(intProcessorAddress, intCounter3, intCounter4, scenes) = (intTemp2)
                     Next intCounter4
                 Next intCounter3
             Next scenes
