@@ -277,6 +277,8 @@ InvalidData:
         ' two digits, e.g. "#03" for address 3.
         If intProcessorAddress > 0 Then Data2 = "#" + intProcessorAddress.ToString("D2") + Data2
         Data3 = SendString2(Data2, "", False, 200)
+        ' A processor that does not take the new ID would fail the test on every pass.
+        If Data3 <> ControlChars.CrLf + "->" Then GoTo Failed
 
         DorlaTo.bolBasicConfig(intProcessorAddress) = False
 
@@ -2651,7 +2653,7 @@ Failed:
         Dim proc As Integer = intProcessorAddress
 
 
-        Dim Success As Boolean
+        Dim Success As Boolean = True
         Dim Temp2 As String
         Dim Temp3 As Integer
         Dim Que As Integer
@@ -2772,7 +2774,7 @@ Failed:
                         TempMemStr = TempMemStr + MemLocationData(TempC)
                     Next
                     If Temp2 <> TempMemStr Then
-                        Success = WriteMemoryBlock(intProcessorAddress, StartAddress, FinishAddress, TempString, CompleteData, bolToFile)
+                        Success = WriteMemoryBlock(intProcessorAddress, StartAddress, FinishAddress, TempString, CompleteData, bolToFile) AndAlso Success
                     End If
                 End If
             Next
@@ -3373,6 +3375,7 @@ Failed:
 
 Exit_And_NoGo:
 
+        Return Success
     End Function
 
 #End Region
